@@ -1,0 +1,844 @@
+Partial Class DepAcceuilPlancher
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Shows one button per entry of Liste_Chape_Interm, in list order: entry i goes on Button_(10
+    ''' + i). For example, 5 entries fill Button_10 to Button_14 with items 0 to 4, and 27 entries
+    ''' fill Button_10 to Button_36. With no As clause the return type is Object, and the only value
+    ''' ever returned is Nothing, so callers get nothing useful back.
+    ''' </summary>
+    Function affListeChape()
+
+
+        ' An Integer starts at 0, and the loop below relies on that starting value to count from
+        ' zero.
+        Dim count As Integer
+
+
+        ' This ends with count equal to Liste_Chape_Interm.Count. Count is read again on every
+        ' pass, so 4 entries mean 4 passes and count = 4. An empty list skips the loop and leaves
+        ' count at 0.
+        While count <> Liste_Chape_Interm.Count
+            count += 1
+        End While
+        ' This must run before the Select. The cases below only ever set Visible to True and never
+        ' back to False. Without it, a button left showing from an earlier, longer list would stay
+        ' on screen here. For example, going from 5 entries to 3 would leave Button_13 and
+        ' Button_14 showing old names.
+        effacerButtons_10()
+        ' Each Case is compared with a string literal while count is an Integer. Visual Basic
+        ' converts the string to a number for this comparison, so Case "3" matches count = 3. That
+        ' conversion depends on Option Strict being Off. With it On, these cases will not compile.
+        ' There is no Case Else. A count of 0, or anything above 27, matches nothing, so this
+        ' method makes no button visible at all. A list of 28 entries shows none of them, not the
+        ' first 27.
+        Select Case count
+            ' The cases are cumulative. Case "n" repeats every line of Case "n-1" and adds one
+            ' more button. Changing how one entry is shown means changing every case from that
+            ' entry's number up to 27.
+            Case "1"
+                Button_10.Visible = True
+                ' Item(0) is always on Button_10, whatever the count. Reordering
+                ' Liste_Chape_Interm reorders the labels. Entries with the same Nom produce
+                ' buttons with the same text, because nothing here filters duplicates.
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+            ' Two entries fill Button_10 and Button_11 (items 0 and 1).
+            Case "2"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+            Case "3"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+            Case "4"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+            Case "5"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+            Case "6"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+            Case "7"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+            Case "8"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+            Case "9"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+            ' The offset between button number and item index stays at 10 all the way down. Here
+            ' the tenth entry, item 9, lands on Button_19.
+            Case "10"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+            ' From here the button numbers pass 20. Button_20 carries item 10, so the offset of 10
+            ' still holds.
+            Case "11"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+            Case "12"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+            Case "13"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+            Case "14"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+            Case "15"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+            Case "16"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+            Case "17"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+            Case "18"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                ' Button_27 carries item 17, not item 27. The button number is always the item
+                ' index plus 10.
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+            Case "19"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+            Case "20"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+            Case "21"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+            Case "22"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+            Case "23"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+                Button_32.Visible = True
+                Button_32.Text = Liste_Chape_Interm.Item(22).Nom
+            Case "24"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+                Button_32.Visible = True
+                Button_32.Text = Liste_Chape_Interm.Item(22).Nom
+                Button_33.Visible = True
+                Button_33.Text = Liste_Chape_Interm.Item(23).Nom
+            Case "25"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+                Button_32.Visible = True
+                Button_32.Text = Liste_Chape_Interm.Item(22).Nom
+                Button_33.Visible = True
+                Button_33.Text = Liste_Chape_Interm.Item(23).Nom
+                Button_34.Visible = True
+                Button_34.Text = Liste_Chape_Interm.Item(24).Nom
+            Case "26"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+                Button_32.Visible = True
+                Button_32.Text = Liste_Chape_Interm.Item(22).Nom
+                Button_33.Visible = True
+                Button_33.Text = Liste_Chape_Interm.Item(23).Nom
+                Button_34.Visible = True
+                Button_34.Text = Liste_Chape_Interm.Item(24).Nom
+                Button_35.Visible = True
+                Button_35.Text = Liste_Chape_Interm.Item(25).Nom
+            ' This is the highest count handled. It uses Button_36 for item 26. Supporting a 28th
+            ' entry would need a new Case "28" that repeats all these lines and adds Button_37
+            ' with item 27. Until then, any longer list falls through the Select without showing
+            ' anything.
+            Case "27"
+                Button_10.Visible = True
+                Button_10.Text = Liste_Chape_Interm.Item(0).Nom
+                Button_11.Visible = True
+                Button_11.Text = Liste_Chape_Interm.Item(1).Nom
+                Button_12.Visible = True
+                Button_12.Text = Liste_Chape_Interm.Item(2).Nom
+                Button_13.Visible = True
+                Button_13.Text = Liste_Chape_Interm.Item(3).Nom
+                Button_14.Visible = True
+                Button_14.Text = Liste_Chape_Interm.Item(4).Nom
+                Button_15.Visible = True
+                Button_15.Text = Liste_Chape_Interm.Item(5).Nom
+                Button_16.Visible = True
+                Button_16.Text = Liste_Chape_Interm.Item(6).Nom
+                Button_17.Visible = True
+                Button_17.Text = Liste_Chape_Interm.Item(7).Nom
+                Button_18.Visible = True
+                Button_18.Text = Liste_Chape_Interm.Item(8).Nom
+                Button_19.Visible = True
+                Button_19.Text = Liste_Chape_Interm.Item(9).Nom
+                Button_20.Visible = True
+                Button_20.Text = Liste_Chape_Interm.Item(10).Nom
+                Button_21.Visible = True
+                Button_21.Text = Liste_Chape_Interm.Item(11).Nom
+                Button_22.Visible = True
+                Button_22.Text = Liste_Chape_Interm.Item(12).Nom
+                Button_23.Visible = True
+                Button_23.Text = Liste_Chape_Interm.Item(13).Nom
+                Button_24.Visible = True
+                Button_24.Text = Liste_Chape_Interm.Item(14).Nom
+                Button_25.Visible = True
+                Button_25.Text = Liste_Chape_Interm.Item(15).Nom
+                Button_26.Visible = True
+                Button_26.Text = Liste_Chape_Interm.Item(16).Nom
+                Button_27.Visible = True
+                Button_27.Text = Liste_Chape_Interm.Item(17).Nom
+                Button_28.Visible = True
+                Button_28.Text = Liste_Chape_Interm.Item(18).Nom
+                Button_29.Visible = True
+                Button_29.Text = Liste_Chape_Interm.Item(19).Nom
+                Button_30.Visible = True
+                Button_30.Text = Liste_Chape_Interm.Item(20).Nom
+                Button_31.Visible = True
+                Button_31.Text = Liste_Chape_Interm.Item(21).Nom
+                Button_32.Visible = True
+                Button_32.Text = Liste_Chape_Interm.Item(22).Nom
+                Button_33.Visible = True
+                Button_33.Text = Liste_Chape_Interm.Item(23).Nom
+                Button_34.Visible = True
+                Button_34.Text = Liste_Chape_Interm.Item(24).Nom
+                Button_35.Visible = True
+                Button_35.Text = Liste_Chape_Interm.Item(25).Nom
+                ' Button_36 is the last button this method ever shows. No case goes beyond it.
+                Button_36.Visible = True
+                Button_36.Text = Liste_Chape_Interm.Item(26).Nom
+        End Select
+        ' The caller always receives Nothing, whether the buttons were filled or not. So the
+        ' result cannot tell the caller how many entries were shown, or whether the count fell
+        ' outside 1 to 27.
+        Return Nothing
+    End Function
+
+End Class

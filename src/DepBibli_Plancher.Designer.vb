@@ -1,0 +1,431 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class DepBibli_Plancher
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DepBibli_Plancher))
+        Me.BT_Revet = New System.Windows.Forms.Button()
+        Me.BT_Réinitialiser = New System.Windows.Forms.Button()
+        Me.BT_DOWN = New System.Windows.Forms.Button()
+        Me.BT_UP = New System.Windows.Forms.Button()
+        Me.BT_retour = New System.Windows.Forms.Button()
+        Me.BT_Iso = New System.Windows.Forms.Button()
+        Me.BT_Dalle = New System.Windows.Forms.Button()
+        Me.BT_Sol = New System.Windows.Forms.Button()
+        Me.BT_MAJ_MAT = New System.Windows.Forms.Button()
+        Me.LBL_Epbase = New System.Windows.Forms.Label()
+        Me.BT_SUPPRM_MAT = New System.Windows.Forms.Button()
+        Me.LBL_description = New System.Windows.Forms.Label()
+        Me.LBL_lambda = New System.Windows.Forms.Label()
+        Me.LBL_nom = New System.Windows.Forms.Label()
+        Me.LBL_typemat = New System.Windows.Forms.Label()
+        Me.LB_ListMatériau = New System.Windows.Forms.ListBox()
+        Me.BT_NOUVEAU_MAT = New System.Windows.Forms.Button()
+        Me.BT_Chape = New System.Windows.Forms.Button()
+        Me.Label_7 = New System.Windows.Forms.Label()
+        Me.Label_6 = New System.Windows.Forms.Label()
+        Me.Label_4 = New System.Windows.Forms.Label()
+        Me.Label_5 = New System.Windows.Forms.Label()
+        Me.Label_3 = New System.Windows.Forms.Label()
+        Me.Label_2 = New System.Windows.Forms.Label()
+        Me.Label_1 = New System.Windows.Forms.Label()
+        Me.LBL_titre = New System.Windows.Forms.Label()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.PB_mat = New System.Windows.Forms.PictureBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PB_mat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BT_Revet
+        '
+        Me.BT_Revet.Location = New System.Drawing.Point(488, 185)
+        Me.BT_Revet.Name = "BT_Revet"
+        Me.BT_Revet.Size = New System.Drawing.Size(105, 40)
+        Me.BT_Revet.TabIndex = 63
+        Me.BT_Revet.Text = "Revêtement"
+        Me.BT_Revet.UseVisualStyleBackColor = True
+        '
+        'BT_Réinitialiser
+        '
+        Me.BT_Réinitialiser.Location = New System.Drawing.Point(136, 323)
+        Me.BT_Réinitialiser.Name = "BT_Réinitialiser"
+        Me.BT_Réinitialiser.Size = New System.Drawing.Size(122, 30)
+        Me.BT_Réinitialiser.TabIndex = 60
+        Me.BT_Réinitialiser.Text = "réinitialiser la liste"
+        Me.BT_Réinitialiser.UseVisualStyleBackColor = True
+        '
+        'BT_DOWN
+        '
+        Me.BT_DOWN.BackgroundImage = My.Resources.Resources.fleche_bas
+        Me.BT_DOWN.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BT_DOWN.Location = New System.Drawing.Point(19, 228)
+        Me.BT_DOWN.Name = "BT_DOWN"
+        Me.BT_DOWN.Size = New System.Drawing.Size(30, 30)
+        Me.BT_DOWN.TabIndex = 59
+        Me.BT_DOWN.UseVisualStyleBackColor = True
+        '
+        'BT_UP
+        '
+        Me.BT_UP.BackgroundImage = My.Resources.Resources.fleche_haut
+        Me.BT_UP.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BT_UP.Location = New System.Drawing.Point(19, 193)
+        Me.BT_UP.Name = "BT_UP"
+        Me.BT_UP.Size = New System.Drawing.Size(30, 30)
+        Me.BT_UP.TabIndex = 58
+        Me.BT_UP.UseVisualStyleBackColor = True
+        '
+        'BT_retour
+        '
+        Me.BT_retour.Location = New System.Drawing.Point(659, 61)
+        Me.BT_retour.Name = "BT_retour"
+        Me.BT_retour.Size = New System.Drawing.Size(105, 24)
+        Me.BT_retour.TabIndex = 56
+        Me.BT_retour.Text = "retour"
+        Me.BT_retour.UseVisualStyleBackColor = True
+        '
+        'BT_Iso
+        '
+        Me.BT_Iso.Location = New System.Drawing.Point(364, 185)
+        Me.BT_Iso.Name = "BT_Iso"
+        Me.BT_Iso.Size = New System.Drawing.Size(105, 40)
+        Me.BT_Iso.TabIndex = 55
+        Me.BT_Iso.Text = "Isolation"
+        Me.BT_Iso.UseVisualStyleBackColor = True
+        '
+        'BT_Dalle
+        '
+        Me.BT_Dalle.Location = New System.Drawing.Point(239, 185)
+        Me.BT_Dalle.Name = "BT_Dalle"
+        Me.BT_Dalle.Size = New System.Drawing.Size(111, 40)
+        Me.BT_Dalle.TabIndex = 54
+        Me.BT_Dalle.Text = "Dalle Plancher"
+        Me.BT_Dalle.UseVisualStyleBackColor = True
+        '
+        'BT_Sol
+        '
+        Me.BT_Sol.Location = New System.Drawing.Point(609, 185)
+        Me.BT_Sol.Name = "BT_Sol"
+        Me.BT_Sol.Size = New System.Drawing.Size(128, 40)
+        Me.BT_Sol.TabIndex = 53
+        Me.BT_Sol.Text = "Base du terre-plein"
+        Me.BT_Sol.UseVisualStyleBackColor = True
+        '
+        'BT_MAJ_MAT
+        '
+        Me.BT_MAJ_MAT.Location = New System.Drawing.Point(485, 358)
+        Me.BT_MAJ_MAT.Name = "BT_MAJ_MAT"
+        Me.BT_MAJ_MAT.Size = New System.Drawing.Size(122, 30)
+        Me.BT_MAJ_MAT.TabIndex = 52
+        Me.BT_MAJ_MAT.Text = "modifier ce matériau"
+        Me.BT_MAJ_MAT.UseVisualStyleBackColor = True
+        '
+        'LBL_Epbase
+        '
+        Me.LBL_Epbase.AutoSize = True
+        Me.LBL_Epbase.Location = New System.Drawing.Point(528, 232)
+        Me.LBL_Epbase.Name = "LBL_Epbase"
+        Me.LBL_Epbase.Size = New System.Drawing.Size(35, 13)
+        Me.LBL_Epbase.TabIndex = 51
+        Me.LBL_Epbase.Text = "label4"
+        '
+        'BT_SUPPRM_MAT
+        '
+        Me.BT_SUPPRM_MAT.Location = New System.Drawing.Point(357, 358)
+        Me.BT_SUPPRM_MAT.Name = "BT_SUPPRM_MAT"
+        Me.BT_SUPPRM_MAT.Size = New System.Drawing.Size(122, 30)
+        Me.BT_SUPPRM_MAT.TabIndex = 50
+        Me.BT_SUPPRM_MAT.Text = "supprimer ce matériau"
+        Me.BT_SUPPRM_MAT.UseVisualStyleBackColor = True
+        '
+        'LBL_description
+        '
+        Me.LBL_description.AutoSize = True
+        Me.LBL_description.Location = New System.Drawing.Point(528, 267)
+        Me.LBL_description.Name = "LBL_description"
+        Me.LBL_description.Size = New System.Drawing.Size(39, 13)
+        Me.LBL_description.TabIndex = 49
+        Me.LBL_description.Text = "Label3"
+        '
+        'LBL_lambda
+        '
+        Me.LBL_lambda.AutoSize = True
+        Me.LBL_lambda.Location = New System.Drawing.Point(528, 205)
+        Me.LBL_lambda.Name = "LBL_lambda"
+        Me.LBL_lambda.Size = New System.Drawing.Size(39, 13)
+        Me.LBL_lambda.TabIndex = 48
+        Me.LBL_lambda.Text = "Label3"
+        '
+        'LBL_nom
+        '
+        Me.LBL_nom.AutoSize = True
+        Me.LBL_nom.Location = New System.Drawing.Point(528, 182)
+        Me.LBL_nom.Name = "LBL_nom"
+        Me.LBL_nom.Size = New System.Drawing.Size(39, 13)
+        Me.LBL_nom.TabIndex = 47
+        Me.LBL_nom.Text = "Label2"
+        '
+        'LBL_typemat
+        '
+        Me.LBL_typemat.AutoSize = True
+        Me.LBL_typemat.Location = New System.Drawing.Point(528, 157)
+        Me.LBL_typemat.Name = "LBL_typemat"
+        Me.LBL_typemat.Size = New System.Drawing.Size(39, 13)
+        Me.LBL_typemat.TabIndex = 46
+        Me.LBL_typemat.Text = "Label1"
+        '
+        'LB_ListMatériau
+        '
+        Me.LB_ListMatériau.FormattingEnabled = True
+        Me.LB_ListMatériau.Location = New System.Drawing.Point(66, 157)
+        Me.LB_ListMatériau.Name = "LB_ListMatériau"
+        Me.LB_ListMatériau.Size = New System.Drawing.Size(279, 147)
+        Me.LB_ListMatériau.TabIndex = 45
+        '
+        'BT_NOUVEAU_MAT
+        '
+        Me.BT_NOUVEAU_MAT.Location = New System.Drawing.Point(611, 358)
+        Me.BT_NOUVEAU_MAT.Name = "BT_NOUVEAU_MAT"
+        Me.BT_NOUVEAU_MAT.Size = New System.Drawing.Size(139, 30)
+        Me.BT_NOUVEAU_MAT.TabIndex = 44
+        Me.BT_NOUVEAU_MAT.Text = "Ajouter un matériau"
+        Me.BT_NOUVEAU_MAT.UseVisualStyleBackColor = True
+        '
+        'BT_Chape
+        '
+        Me.BT_Chape.Location = New System.Drawing.Point(117, 185)
+        Me.BT_Chape.Name = "BT_Chape"
+        Me.BT_Chape.Size = New System.Drawing.Size(105, 40)
+        Me.BT_Chape.TabIndex = 64
+        Me.BT_Chape.Text = "Chape"
+        Me.BT_Chape.UseVisualStyleBackColor = True
+        '
+        'Label_7
+        '
+        Me.Label_7.AutoSize = True
+        Me.Label_7.Location = New System.Drawing.Point(577, 232)
+        Me.Label_7.Name = "Label_7"
+        Me.Label_7.Size = New System.Drawing.Size(21, 13)
+        Me.Label_7.TabIndex = 85
+        Me.Label_7.Text = "cm"
+        '
+        'Label_6
+        '
+        Me.Label_6.AutoSize = True
+        Me.Label_6.Location = New System.Drawing.Point(577, 205)
+        Me.Label_6.Name = "Label_6"
+        Me.Label_6.Size = New System.Drawing.Size(47, 13)
+        Me.Label_6.TabIndex = 84
+        Me.Label_6.Text = "W/(m.K)"
+        '
+        'Label_4
+        '
+        Me.Label_4.AutoSize = True
+        Me.Label_4.Location = New System.Drawing.Point(418, 232)
+        Me.Label_4.Name = "Label_4"
+        Me.Label_4.Size = New System.Drawing.Size(100, 13)
+        Me.Label_4.TabIndex = 83
+        Me.Label_4.Text = "Epaisseur de base :"
+        '
+        'Label_5
+        '
+        Me.Label_5.AutoSize = True
+        Me.Label_5.Location = New System.Drawing.Point(418, 267)
+        Me.Label_5.Name = "Label_5"
+        Me.Label_5.Size = New System.Drawing.Size(60, 13)
+        Me.Label_5.TabIndex = 82
+        Me.Label_5.Text = "Description"
+        '
+        'Label_3
+        '
+        Me.Label_3.AutoSize = True
+        Me.Label_3.Location = New System.Drawing.Point(418, 205)
+        Me.Label_3.Name = "Label_3"
+        Me.Label_3.Size = New System.Drawing.Size(72, 13)
+        Me.Label_3.TabIndex = 81
+        Me.Label_3.Text = "Conductivité :"
+        '
+        'Label_2
+        '
+        Me.Label_2.AutoSize = True
+        Me.Label_2.Location = New System.Drawing.Point(418, 182)
+        Me.Label_2.Name = "Label_2"
+        Me.Label_2.Size = New System.Drawing.Size(35, 13)
+        Me.Label_2.TabIndex = 80
+        Me.Label_2.Text = "Nom :"
+        '
+        'Label_1
+        '
+        Me.Label_1.AutoSize = True
+        Me.Label_1.Location = New System.Drawing.Point(418, 157)
+        Me.Label_1.Name = "Label_1"
+        Me.Label_1.Size = New System.Drawing.Size(95, 13)
+        Me.Label_1.TabIndex = 79
+        Me.Label_1.Text = "Type de matériau :"
+        '
+        'LBL_titre
+        '
+        Me.LBL_titre.AutoSize = True
+        Me.LBL_titre.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LBL_titre.Location = New System.Drawing.Point(170, 125)
+        Me.LBL_titre.Name = "LBL_titre"
+        Me.LBL_titre.Size = New System.Drawing.Size(486, 25)
+        Me.LBL_titre.TabIndex = 100
+        Me.LBL_titre.Text = "Sélectionnez la bibliothèque que vous voulez modifier :"
+        '
+        'PictureBox4
+        '
+        Me.PictureBox4.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.PictureBox4.Image = My.Resources.Resources.Icone_fermer
+        Me.PictureBox4.Location = New System.Drawing.Point(12, 12)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(46, 43)
+        Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox4.TabIndex = 101
+        Me.PictureBox4.TabStop = False
+        '
+        'PB_mat
+        '
+        Me.PB_mat.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.PB_mat.Location = New System.Drawing.Point(675, 132)
+        Me.PB_mat.Name = "PB_mat"
+        Me.PB_mat.Size = New System.Drawing.Size(22, 152)
+        Me.PB_mat.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PB_mat.TabIndex = 57
+        Me.PB_mat.TabStop = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = My.Resources.Resources.Bouton_calculer_petit
+        Me.PictureBox1.Location = New System.Drawing.Point(653, 55)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(117, 36)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 97
+        Me.PictureBox1.TabStop = False
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.Image = My.Resources.Resources.Bouton_calculer_grand
+        Me.PictureBox2.Location = New System.Drawing.Point(340, 346)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(424, 52)
+        Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox2.TabIndex = 98
+        Me.PictureBox2.TabStop = False
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.Image = My.Resources.Resources.Bouton_calculer_grand
+        Me.PictureBox3.Location = New System.Drawing.Point(106, 180)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(644, 52)
+        Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox3.TabIndex = 99
+        Me.PictureBox3.TabStop = False
+        '
+        'DepBibli_Plancher
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Azure
+        Me.ClientSize = New System.Drawing.Size(842, 450)
+        Me.Controls.Add(Me.PictureBox4)
+        Me.Controls.Add(Me.LBL_titre)
+        Me.Controls.Add(Me.Label_7)
+        Me.Controls.Add(Me.Label_6)
+        Me.Controls.Add(Me.Label_4)
+        Me.Controls.Add(Me.Label_5)
+        Me.Controls.Add(Me.Label_3)
+        Me.Controls.Add(Me.Label_2)
+        Me.Controls.Add(Me.Label_1)
+        Me.Controls.Add(Me.BT_Chape)
+        Me.Controls.Add(Me.BT_Revet)
+        Me.Controls.Add(Me.BT_Réinitialiser)
+        Me.Controls.Add(Me.BT_DOWN)
+        Me.Controls.Add(Me.BT_UP)
+        Me.Controls.Add(Me.PB_mat)
+        Me.Controls.Add(Me.BT_retour)
+        Me.Controls.Add(Me.BT_Iso)
+        Me.Controls.Add(Me.BT_Dalle)
+        Me.Controls.Add(Me.BT_Sol)
+        Me.Controls.Add(Me.BT_MAJ_MAT)
+        Me.Controls.Add(Me.LBL_Epbase)
+        Me.Controls.Add(Me.BT_SUPPRM_MAT)
+        Me.Controls.Add(Me.LBL_description)
+        Me.Controls.Add(Me.LBL_lambda)
+        Me.Controls.Add(Me.LBL_nom)
+        Me.Controls.Add(Me.LBL_typemat)
+        Me.Controls.Add(Me.LB_ListMatériau)
+        Me.Controls.Add(Me.BT_NOUVEAU_MAT)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.PictureBox3)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "DepBibli_Plancher"
+        Me.Text = "Pro' fluid 44"
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PB_mat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents BT_Revet As System.Windows.Forms.Button
+    Friend WithEvents BT_Réinitialiser As System.Windows.Forms.Button
+    Friend WithEvents BT_DOWN As System.Windows.Forms.Button
+    Friend WithEvents BT_UP As System.Windows.Forms.Button
+    Friend WithEvents PB_mat As System.Windows.Forms.PictureBox
+    Friend WithEvents BT_retour As System.Windows.Forms.Button
+    Friend WithEvents BT_Iso As System.Windows.Forms.Button
+    Friend WithEvents BT_Dalle As System.Windows.Forms.Button
+    Friend WithEvents BT_Sol As System.Windows.Forms.Button
+    Friend WithEvents BT_MAJ_MAT As System.Windows.Forms.Button
+    Friend WithEvents LBL_Epbase As System.Windows.Forms.Label
+    Friend WithEvents BT_SUPPRM_MAT As System.Windows.Forms.Button
+    Friend WithEvents LBL_description As System.Windows.Forms.Label
+    Friend WithEvents LBL_lambda As System.Windows.Forms.Label
+    Friend WithEvents LBL_nom As System.Windows.Forms.Label
+    Friend WithEvents LBL_typemat As System.Windows.Forms.Label
+    Friend WithEvents LB_ListMatériau As System.Windows.Forms.ListBox
+    Friend WithEvents BT_NOUVEAU_MAT As System.Windows.Forms.Button
+    Friend WithEvents BT_Chape As System.Windows.Forms.Button
+    Friend WithEvents Label_7 As System.Windows.Forms.Label
+    Friend WithEvents Label_6 As System.Windows.Forms.Label
+    Friend WithEvents Label_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_1 As System.Windows.Forms.Label
+    Friend WithEvents LBL_titre As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+End Class
