@@ -1,8 +1,8 @@
 Public Class Accueil
     ''' <summary>
-    ''' This stays 0 until Load reads the stored value, and it is written back unchanged on entry.
+    ''' 0 until Load reads the stored value; Contrat_de_licence sets it to 1 on acceptance.
     ''' </summary>
-    Dim acceptation As Integer
+    Friend acceptation As Integer
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Dim sw As IO.StreamWriter
         Dim NomSociete As String = TextBox1.Text

@@ -17,9 +17,10 @@ Public Class Contrat_de_licence
         ' bibpath without a backslash makes Substring throw.
         writer = My.Computer.FileSystem.OpenTextFileWriter(bibpath.Substring(0, bibpath.LastIndexOf("\")) + "\info.txt", False)
         'ecriture dans le fichier info.txt du nom de societe entre par l'utilisateur et du fait que l'utilisateur enregistre la societe, il accepte les termes du contrat de licence"
-        writer.WriteLine("nom societe = " + nom_societe)
+        writer.WriteLine("nom societe =" + nom_societe)
         writer.WriteLine("acceptation contrat licence = " & acceptation)
         writer.Close()
+        Accueil.acceptation = acceptation
         Form1.Show()
         Me.Close()
     End Sub
