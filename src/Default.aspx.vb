@@ -7,10 +7,6 @@ Partial Public Class DepAcceuilPlafond
     ''' The four material lists are read only at index 10 by this handler, so each must be
     ''' filled with at least eleven entries before a copy click.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Fills one of the nine layer rows with type, name, thickness and conductivity. Each row

@@ -7,9 +7,6 @@ Partial Public Class DepAcceuilMur
     ''' Nothing raises NullReferenceException, and one that is too short raises
     ''' ArgumentOutOfRangeException.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies list entry 0 of the selected category into the four boxes of the selected layer, then

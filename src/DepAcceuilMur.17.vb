@@ -7,9 +7,6 @@ Partial Public Class DepAcceuilMur
     ''' list throws ArgumentOutOfRangeException, and a list left as Nothing throws
     ''' NullReferenceException, but only when that category flag is the one selected.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the material at index 8 of the selected category list into the four boxes of the

@@ -3,11 +3,8 @@ Partial Public Class DepAcceuilMur
 
 
     'coucheinter1
-    Public Property Liste_Iso_Interm As List(Of Matériau)
     'coucheinter2
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
     'coucheinter3
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
 
 
     ''' <summary>

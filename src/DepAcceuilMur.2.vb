@@ -147,38 +147,8 @@ Partial Public Class DepAcceuilMur
 
 #Region "Données extérieures"
 
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-        Get
-            Return _List_Iso_Interm
-        End Get
-        Set(value As List(Of Matériau))
-            ' The setter stores the reference it is given. Changes the caller later makes to that
-            ' list show up through this property, and Nothing is accepted as is.
-            _List_Iso_Interm = value
-        End Set
-    End Property
 
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
-        Get
-            Return _List_StrucPort_Interm
-        End Get
-        Set(value As List(Of Matériau))
-            ' The same rule as Liste_Iso_Interm applies: the reference is stored unchecked, so
-            ' Nothing or a shared list passes straight through.
-            _List_StrucPort_Interm = value
-        End Set
-    End Property
 
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
-        Get
-            Return _List_Habillage_Interm
-        End Get
-        Set(value As List(Of Matériau))
-            ' The same rule applies: the reference is stored unchecked, and the getter returns
-            ' that same list object.
-            _List_Habillage_Interm = value
-        End Set
-    End Property
 
 #End Region
 

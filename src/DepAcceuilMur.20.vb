@@ -8,9 +8,6 @@ Partial Public Class DepAcceuilMur
     ''' needs at least 20 items; a shorter list throws ArgumentOutOfRangeException when its family
     ''' is selected.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
 
 
     ''' <summary>

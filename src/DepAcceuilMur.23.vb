@@ -5,15 +5,12 @@ Partial Public Class DepAcceuilMur
     ''' Read by fixed position in the click handlers. If a list is Nothing, a NullReferenceException
     ''' is raised on the first click that reaches its branch with a row flag set.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
     ''' <summary>
     ''' Used only when IsoSelec is False and StrucPortSelec is True.
     ''' </summary>
-    Public Property Liste_StrucPort_Interm As List(Of Matériau)
     ''' <summary>
     ''' Used only when neither IsoSelec nor StrucPortSelec is True.
     ''' </summary>
-    Public Property Liste_Habillage_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Fills one wall layer row from the 25th entry (index 24) of the active material list. That

@@ -6,10 +6,6 @@ Partial Public Class DepAcceuilPlafond
     ''' items. Otherwise the read throws ArgumentOutOfRangeException, and a list that was never
     ''' assigned throws NullReferenceException.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Handles a click on Button_19 in two steps. The first click shows the facing list and picks

@@ -5,10 +5,6 @@ Partial Public Class DepAcceuilPlafond
     ''' These lists are only read at index 13. They must be assigned before the confirm button is
     ''' clicked with the matching selection flag set.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Confirms the material for the row chosen by B1 to B9. When Dispo is False, the row gets an

@@ -5,10 +5,6 @@ Partial Public Class DepAcceuilPlafond
     ''' Button_10_Click reads only Item(0) of these lists. The material to place must therefore
     ''' already be at the front of the list for the category whose flag is set.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
 
     ''' <summary>

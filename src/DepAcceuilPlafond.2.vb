@@ -6,12 +6,6 @@ Partial Public Class DepAcceuilPlafond
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This auto-property has its own storage and is not the PrintDocument1 field. Assigning one
-    ''' leaves the other unchanged.
-    ''' </summary>
-    Private Property PrintDocument As System.Drawing.Printing.PrintDocument
-
-    ''' <summary>
     ''' The getter hands out the stored reference itself, so adding or removing items through it
     ''' changes the list this form holds. The setter stores the caller's list as given, Nothing
     ''' included, with no copy and no check.

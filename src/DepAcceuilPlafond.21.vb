@@ -7,10 +7,6 @@ Partial Public Class DepAcceuilPlafond
     ''' ArgumentOutOfRangeException, and a list that was never assigned throws
     ''' NullReferenceException.
     ''' </summary>
-    Public Property Liste_Parement_Interm() As List(Of Matériau)
-    Public Property Liste_Dalle_Interm() As List(Of Matériau)
-    Public Property Liste_Iso_Interm() As List(Of Matériau)
-    Public Property Liste_Revet_Interm() As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the fourth material of each chosen category into the chosen row's type, name,

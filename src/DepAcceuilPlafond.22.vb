@@ -5,10 +5,6 @@ Partial Public Class DepAcceuilPlafond
     ''' Button_14_Click reads index 4 of whichever list is selected. That list must not be Nothing
     ''' and must hold at least five entries, or the lookup throws.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the fifth entry (index 4) of the selected category list into the selected layer row,

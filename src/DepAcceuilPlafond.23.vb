@@ -8,15 +8,11 @@ Partial Public Class DepAcceuilPlafond
     'Variables bolléenes indiquant le choix matériaux
 
     'Declaration des listes Temporaires
-    Public Property Liste_Parement_Interm As List(Of Matériau)
     ''' <summary>
     ''' Button_15_Click reads these lists only at index 5, the sixth entry. Each list whose category
     ''' flag is True must be set and hold at least six items. A Nothing list raises
     ''' NullReferenceException, and a shorter one raises ArgumentOutOfRangeException.
     ''' </summary>
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     '---------------------------------------------------------------------------------------------------------------------------------          
     'Programme de Base            -  Bouton retour et Bouton Suivant 

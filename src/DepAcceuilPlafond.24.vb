@@ -236,22 +236,18 @@ Partial Public Class DepAcceuilPlafond
     ''' Button_16_Click reads only element 6 of this list. As an auto property it stays Nothing
     ''' until assigned, and that read then throws.
     ''' </summary>
-    Public Property Liste_Parement_Interm() As List(Of Matériau)
 
     ''' <summary>
     ''' Read at element 6 when DalleSelec is true. It needs at least seven items.
     ''' </summary>
-    Public Property Liste_Dalle_Interm() As List(Of Matériau)
 
     ''' <summary>
     ''' Read at element 6 when IsoSelec is true. It needs at least seven items.
     ''' </summary>
-    Public Property Liste_Iso_Interm() As List(Of Matériau)
 
     ''' <summary>
     ''' Read at element 6 when RevetSelec is true. It needs at least seven items, and its values
     ''' override the other lists if their flags are also set.
     ''' </summary>
-    Public Property Liste_Revet_Interm() As List(Of Matériau)
 #End Region
 End Class

@@ -5,13 +5,9 @@ Partial Public Class DepAcceuilPlafond
     ''' The four material lists are read by position, so each list's order decides which material
     ''' the sixteenth button gives.
     ''' </summary>
-    Public Property Liste_Parement_Interm() As List(Of Matériau)
 
-    Public Property Liste_Dalle_Interm() As List(Of Matériau)
 
-    Public Property Liste_Iso_Interm() As List(Of Matériau)
 
-    Public Property Liste_Revet_Interm() As List(Of Matériau)
 
     ''' <summary>
     ''' Index 15 is the sixteenth entry, because List indexes start at zero. Whichever list is read

@@ -4,14 +4,10 @@ Partial Public Class DepAcceuilPlafond
     ''' <summary>
     ''' Variables de form qui stocKe les différents éléments qui composent les volumes 
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
     ''' <summary>
     ''' These lists may stay Nothing while their selection flag is False, because the handler reads
     ''' a list only when its flag is set.
     ''' </summary>
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Handler that copies catalogue entry 17 of the selected category into one row of layer text

@@ -7,7 +7,6 @@ Partial Public Class DepAcceuilPlafond
     ''' Read at index 18 by Button_28_Click when ParementSelec is True; by then it must be set and
     ''' hold at least 19 entries.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
 
 #End Region
 
@@ -15,14 +14,12 @@ Partial Public Class DepAcceuilPlafond
     ''' <summary>
     ''' Read at index 18 when DalleSelec is True; same size rule as the facing list.
     ''' </summary>
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
 #End Region
 
 #Region "Onglet Iso"
     ''' <summary>
     ''' Read at index 18 when IsoSelec is True; same size rule as the facing list.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
 #End Region
 
 #Region "Onglet Revet"
@@ -30,7 +27,6 @@ Partial Public Class DepAcceuilPlafond
     ''' Read at index 18 when RevetSelec is True. This block runs last, so it overrides any other
     ''' category selected at the same time.
     ''' </summary>
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 #End Region
 
     ''' <summary>

@@ -6,28 +6,24 @@ Partial Public Class DepAcceuilPlafond
     ''' entries by then, or the list indexer throws ArgumentOutOfRangeException. If it is Nothing, a
     ''' NullReferenceException is thrown.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
 
 
     ''' <summary>
     ''' Same rule as the facing list: it is read only under DalleSelec, and only index 23, so it
     ''' needs 24 or more entries.
     ''' </summary>
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
 
 
     ''' <summary>
     ''' Same rule: it is read only under IsoSelec, and only index 23, so it needs 24 or more
     ''' entries.
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
 
 
     ''' <summary>
     ''' Same rule: it is read only under RevetSelec, and only index 23, so it needs 24 or more
     ''' entries.
     ''' </summary>
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
 
     ''' <summary>

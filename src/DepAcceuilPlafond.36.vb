@@ -5,10 +5,6 @@ Partial Public Class DepAcceuilPlafond
     ''' Each list is set from outside this handler and is read only at position 24. The list for a
     ''' category must be assigned before that category's flag is set and this button is clicked.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
 
     ''' <summary>

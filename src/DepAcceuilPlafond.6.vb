@@ -10,10 +10,6 @@ Partial Public Class DepAcceuilPlafond
     ''' These four lists are Nothing until their Deserialisation method runs, and each call replaces
     ''' the whole list with a new one read from file.
     ''' </summary>
-    Public Property Liste_Parement_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Loads the facing library: the saved file if it exists, otherwise the default _ini file.

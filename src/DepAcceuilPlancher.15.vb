@@ -7,16 +7,11 @@ Partial Public Class DepAcceuilPlancher
     ''' ArgumentOutOfRangeException. It must also not be Nothing, or the read throws
     ''' NullReferenceException.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Each of these lists is read here only at Item(10), so the same 11-entry rule applies
     ''' whenever its layer is selected.
     ''' </summary>
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Two-step handler. With Dispo False it shows the slab list and marks slab as the selected

@@ -6,11 +6,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Button_22 is clicked must hold at least 13 entries. The handler reads index 12 directly, and
     ''' a shorter list throws ArgumentOutOfRangeException.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Handler for one entry button of the material lists. It has two modes, set by Dispo. While

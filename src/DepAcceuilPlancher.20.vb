@@ -4,27 +4,22 @@ Partial Public Class DepAcceuilPlancher
     ''' <summary>
     ''' Liste intermédiaire Matériaux pour la chape
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Liste intermédiaire Matériaux pour le sol
     ''' </summary>
-    Public Property Liste_Sol_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Liste intermédiaire Matériaux pour la dalle
     ''' </summary>
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Liste intermédiaire Matériaux pour l'isolant
     ''' </summary>
-    Public Property Liste_Iso_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Liste intermédiaire Matériaux pour le revêtement
     ''' </summary>
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the type, name, thickness and lambda of the chosen layer's material into the flagged

@@ -6,15 +6,10 @@ Partial Public Class DepAcceuilPlancher
     ''' items. With fewer items, ArgumentOutOfRangeException is thrown. A list that was never
     ''' assigned is Nothing and throws NullReferenceException.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
 
-    Public Property Liste_Sol_Interm As List(Of Matériau)
 
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
 
-    Public Property Liste_Iso_Interm As List(Of Matériau)
 
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies TypeMat, Nom, Epbase and lambda of the item at index 2 of the active layer's list

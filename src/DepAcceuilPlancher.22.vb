@@ -11,11 +11,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Button_13_Click reads entry 3 of whichever of these lists is active. That list must be
     ''' assigned and hold at least four materials before the button is clicked, or the read throws.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the fourth material (index 3) of the active layer's list into the selected row, then

@@ -4,15 +4,10 @@ Partial Public Class DepAcceuilPlancher
     'Déclaration des variables (1 par bouton)
 
     'Déclaration d'une matrice pour la liste de Listes de Matériaux
-    Public Property Liste_Chape_Interm As List(Of Matériau)
     ''' <summary>
     ''' These lists must be assigned before Button_16 is clicked with the matching category flag
     ''' set, because the handler indexes them with no check for Nothing or length.
     ''' </summary>
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies one material into one layer row: the first True category flag picks the list, then

@@ -5,11 +5,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Button_25_Click reads only item 15 of these lists. Whatever fills them must leave at least
     ''' 16 entries in the list of the active category.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
 
 

@@ -5,11 +5,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Material lists per category, set from outside the form. Each is read only at index 16, so
     ''' each needs at least 17 entries before the fill button is used.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies one fixed material from the list of the selected category into the four boxes of the

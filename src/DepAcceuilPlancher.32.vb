@@ -6,11 +6,6 @@ Partial Public Class DepAcceuilPlancher
     ''' category is read, and it must hold at least 19 items, or reading index 18 throws
     ''' ArgumentOutOfRangeException.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies entry 18 of the selected category's list into the chosen row, then resets the

@@ -5,11 +5,6 @@ Partial Public Class DepAcceuilPlancher
     ''' These lists are public and filled from outside the form. The confirmation handler reads only
     ''' their item at index 20.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies the confirmed material into the selected layer row and then clears the catalogue

@@ -7,11 +7,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Nothing throws NullReferenceException. Either way the handler stops before the resets at its
     ''' end, so Dispo and the category flag keep their previous values.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
     ''' <summary>
     ''' Copies item 21 of the list for the selected category into the boxes of the selected row:

@@ -8,11 +8,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Button_35_Click indexes all five lists directly with no Nothing or length check, so they
     ''' have to be assigned before that button can be clicked.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau) 'Cette Variable est la liste globale dans laquelle on viendra extraire les objets "Matériau" de chape
-    Public Property Liste_Sol_Interm As List(Of Matériau) 'Cette Variable est la liste globale dans laquelle on viendra extraire les objets "Matériau"
-    Public Property Liste_Dalle_Interm As List(Of Matériau) 'Cette Variable est la liste globale dans laquelle on viendra extraire les objets "Matériau" de Dalle
-    Public Property Liste_Iso_Interm As List(Of Matériau) 'Cette Variable est la liste globale dans laquelle on viendra extraire les objets "Matériau" isolant
-    Public Property Liste_Revet_Interm As List(Of Matériau) 'Cette Variable est la liste globale dans laquelle on viendra extraire les objets "Matériau" revetements
 
 #Region "Bouttons de validation et retour"
     ''' <summary>

@@ -1,7 +1,6 @@
 Partial Public Class DepAcceuilPlancher
     Inherits System.Windows.Forms.Form
 
-    Public Property Liste_Sol_Interm As List(Of Matériau)
 
     Private Sub DepAcceuilPlancher_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         CB_nombre_comp.DataSource = {"_ 2 composants _", "_ 3 composants _", "_ 4 composants _", "_ 5 composants _", "_ 6 composants _", "_ 7 composants _", "_ 8 composants _", "_ 9 composants _"}

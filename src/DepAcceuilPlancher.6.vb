@@ -6,11 +6,6 @@ Partial Public Class DepAcceuilPlancher
     ''' Each list stays Nothing until its Deserialisation_* method has run. Code reading a list
     ''' before that gets Nothing, not an empty list.
     ''' </summary>
-    Public Property Liste_Chape_Interm As List(Of Matériau)
-    Public Property Liste_Sol_Interm As List(Of Matériau)
-    Public Property Liste_Dalle_Interm As List(Of Matériau)
-    Public Property Liste_Iso_Interm As List(Of Matériau)
-    Public Property Liste_Revet_Interm As List(Of Matériau)
 
 #End Region
 
