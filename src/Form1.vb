@@ -5,4 +5,7 @@ Public Class Form1
         DepAcceuilGenerale.Show()
     End Sub
 
+    Private Sub BT_Sanitaire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Sanitaire.Click
+        Installations_alimentation_d_eau_sanitaire.Show()
+    End Sub
 End Class

@@ -1,4 +1,7 @@
 Partial Public Class Installations_alimentation_d_eau_sanitaire
+    ' Method of the last calculation: 1 = individual, 2 = collective.
+    Dim affichage As Integer
+    Dim memoryImage As Bitmap
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         Dim EV As Double
@@ -79,15 +82,14 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
                 Dim tx2 As String = TextBox42.Text
                 tx2 = Replace(tx2, ".", ",")
 
-                ' These two checks only show a message and do not leave the method, so the
-                ' calculation below still runs.
+                ' These two checks show a message and leave the method before the calculation.
                 If ComboBox18.Text > 0 And TextBox41.Text = "" Then
                     MsgBox("Veuillez indiquer un débit minimal (en l/s) pour la catégorie 'Autre appareil'")
-
+                    Exit Sub
                 End If
                 If ComboBox18.Text > 0 And TextBox42.Text = "" Then
                     MsgBox("Veuillez indiquer le coefficient de l'appareil pour la catégorie 'Autre appareil'")
-
+                    Exit Sub
                 End If
 
                 'calcul du débit en l/s
@@ -180,17 +182,20 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
                 ' the small-count case back to D4.
                 If Sumv8 <= 5 Then
                     TextBox36.Text = Format(Lfu, "#.##")
+                    affichage = 1
 
                 End If
 
                 If Sumv8 > 5 Then
 
                     TextBox36.Text = Format(D4 * 1000, "#.##")
+                    affichage = 2
 
                 End If
 
                 If V8_EAU_F > 15 And Sumv8 <= 5 Then
                     TextBox36.Text = Format(D4 * 1000, "#.##")
+                    affichage = 2
                 End If
 
                 ' The flow shown follows Sumv4, while the diameter above follows Sumv8. The two
@@ -224,8 +229,8 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
                 End If
 
                 ' Without this prompt dm stays 0, which matches neither DialogResult.Yes nor
-                ' DialogResult.No. The Select Case then leaves the results chosen above, and
-                ' affichage is not assigned. A coefficient of exactly 15 with more than 5
+                ' DialogResult.No. The Select Case then leaves the results and the affichage
+                ' chosen above. A coefficient of exactly 15 with more than 5
                 ' appliances gets no prompt and keeps the collective result.
                 If Sumv8 > 5 And V8_EAU_F < 15 Then
                     dm = MessageBox.Show("Votre coéfficient est inferieur à 15 tandis que votre somme d'appareils est superieur à 5. Souhaitez-vous continuer le calcul en méthode collective [Oui] ou en individuelle [Non] ?",
@@ -496,4 +501,102 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
 
     End Sub
 
+    Private Sub Installations_alimentation_d_eau_sanitaire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ComboBox17.Items.Add("Tube acier galvanisé")
+        ComboBox17.Items.Add("Tube PER")
+        ComboBox17.Items.Add("Tube cuivre")
+        For Each cb As ComboBox In {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15, ComboBox16, ComboBox18}
+            For i As Integer = 0 To 100
+                cb.Items.Add(i)
+            Next
+        Next
+    End Sub
+    ' Slider 1 to 16 gives 0.25 to 4 m/s; 8 is the starting 2 m/s.
+    Private Sub TrackBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
+        TextBox34.Text = TrackBar1.Value * 0.25
+    End Sub
+    Private Sub PictureBox5_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.MouseEnter
+        PictureBox5.Image = My.Resources.Acceuil_clique
+    End Sub
+    Private Sub PictureBox5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.MouseLeave
+        PictureBox5.Image = My.Resources.Acceuil
+    End Sub
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+        Me.Close()
+    End Sub
+    Private Sub PictureBox6_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.MouseEnter
+        PictureBox6.Image = My.Resources.Imprimer_clique
+    End Sub
+    Private Sub PictureBox6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.MouseLeave
+        PictureBox6.Image = My.Resources.Imprimer
+    End Sub
+    Private Sub CaptureScreen()
+        Dim myGraphics As Graphics = Me.CreateGraphics()
+        Dim s As Size = Me.Size
+        memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
+        Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
+        Dim dc1 As IntPtr = myGraphics.GetHdc()
+        Dim dc2 As IntPtr = memoryGraphics.GetHdc()
+        BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, 13369376)
+        myGraphics.ReleaseHdc(dc1)
+        memoryGraphics.ReleaseHdc(dc2)
+    End Sub
+    Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr,
+       ByVal nXDest As Integer, ByVal nYDest As Integer,
+       ByVal nWidth As Integer, ByVal nHeight As Integer,
+       ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer,
+       ByVal nYSrc As Integer, ByVal dwRop As Integer) As Long
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        e.Graphics.DrawImage(memoryImage, 0, 0)
+    End Sub
+    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+        CaptureScreen()
+        PrintDocument1.DefaultPageSettings.Landscape = True
+        PrintDocument1.Print()
+    End Sub
+    Private Sub PictureBox7_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox7.MouseEnter
+        PictureBox7.Image = My.Resources.Remise_à_zéro_clique
+    End Sub
+    Private Sub PictureBox7_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox7.MouseLeave
+        PictureBox7.Image = My.Resources.Remise_à_zéro
+    End Sub
+    ' Reset clears the counts, the material, "Autre appareil" and the results. The coefficients,
+    ' the bath capacity and the speed stay.
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
+        For Each cb As ComboBox In {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15, ComboBox16, ComboBox18}
+            cb.Text = "0"
+        Next
+        ComboBox17.Text = "Séléctionner un matériau pour l'alimentation"
+        For Each tb As TextBox In {TextBox41, TextBox42, TextBox18, TextBox19, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40, TextBox43, TextBox44, TextBox45}
+            tb.Text = ""
+        Next
+        affichage = 0
+    End Sub
+    Private Sub PictureBox8_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox8.MouseEnter
+        PictureBox8.Image = My.Resources.Aide_sur_la_page_clique
+    End Sub
+    Private Sub PictureBox8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox8.MouseLeave
+        PictureBox8.Image = My.Resources.Aide_sur_la_page
+    End Sub
+    Private Sub PictureBox9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseEnter
+        PictureBox9.Image = My.Resources.Bouton_FAQ_clique
+    End Sub
+    Private Sub PictureBox9_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseLeave
+        PictureBox9.Image = My.Resources.Bouton_FAQ
+    End Sub
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+        FAQ.Show()
+    End Sub
+    Private Sub PictureBox12_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox12.MouseEnter
+        PictureBox12.Image = My.Resources.Feuille_de_calcul_clique
+    End Sub
+    Private Sub PictureBox12_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox12.MouseLeave
+        PictureBox12.Image = My.Resources.Feuille_de_calcul
+    End Sub
+    ' Only the individual method has a calculation sheet.
+    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
+        If affichage = 1 Then
+            Feuille_de_calcul___Simultanéité_individuelle.Show()
+        End If
+    End Sub
 End Class

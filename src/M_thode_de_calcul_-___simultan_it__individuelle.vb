@@ -28,28 +28,28 @@ Public Class Feuille_de_calcul___Simultanéité_individuelle
             PictureBox2.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox3.Text > 0 Then
-            PictureBox2.Visible = True
+            PictureBox8.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox4.Text > 0 Then
-            PictureBox2.Visible = True
+            PictureBox8.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox5.Text > 0 Then
-            PictureBox8.Visible = True
+            PictureBox2.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox6.Text > 0 Then
-            PictureBox8.Visible = True
+            PictureBox9.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox7.Text > 0 Then
-            PictureBox2.Visible = True
+            PictureBox7.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox8.Text > 0 Then
             PictureBox9.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox9.Text > 0 Then
-            PictureBox7.Visible = True
+            PictureBox3.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox10.Text > 0 Then
-            PictureBox9.Visible = True
+            PictureBox3.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox11.Text > 0 Then
             PictureBox3.Visible = True
@@ -58,23 +58,23 @@ Public Class Feuille_de_calcul___Simultanéité_individuelle
             PictureBox3.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox13.Text > 0 Then
-            PictureBox3.Visible = True
+            PictureBox8.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 Then
-            PictureBox3.Visible = True
+            PictureBox10.Visible = True
         End If
         If Installations_alimentation_d_eau_sanitaire.ComboBox15.Text > 0 Then
             PictureBox8.Visible = True
         End If
-        If Installations_alimentation_d_eau_sanitaire.ComboBox16.Text > 0 Then
+        If Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 Then
             PictureBox10.Visible = True
         End If
         ' A bathtub volume of exactly 150 shows the lower row. PictureBox10 labels both volume
         ' rows.
-        If (Installations_alimentation_d_eau_sanitaire.ComboBox16.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text <= 150) Then
+        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text <= 150) Then
             PictureBox11.Visible = True
         End If
-        If (Installations_alimentation_d_eau_sanitaire.ComboBox16.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text > 150) Then
+        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text > 150) Then
             PictureBox12.Visible = True
         End If
         Label20.Text = Accueil.TextBox1.Text
