@@ -8,4 +8,9 @@ Public Class Form1
     Private Sub BT_Sanitaire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Sanitaire.Click
         Installations_alimentation_d_eau_sanitaire.Show()
     End Sub
+
+    Private Sub BT_Aerauliques_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Aerauliques.Click
+        Conduites_aérauliques.Show()
+    End Sub
+
 End Class

@@ -985,6 +985,7 @@ Partial Class PDC_conduites_aérauliques
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(72, 20)
         Me.TextBox7.TabIndex = 10
+        Me.TextBox7.Text = "0"
         Me.TextBox7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'TextBox6
@@ -994,6 +995,7 @@ Partial Class PDC_conduites_aérauliques
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(65, 20)
         Me.TextBox6.TabIndex = 9
+        Me.TextBox6.Text = "0"
         Me.TextBox6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label5

@@ -426,8 +426,8 @@ Public Class PDC_conduites_aérauliques
     End Sub
 
     ''' <summary>
-    ''' This runs the whole calculation. It proposes a duct size, computes the linear and singular
-    ''' losses, and then refreshes the per-fitting coefficients and totals.
+    ''' This runs the whole calculation. It proposes a duct size, computes the linear loss,
+    ''' refreshes the per-fitting coefficients and totals, and then sums them into the singular loss.
     ''' </summary>
     Private Sub picturebox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
 
@@ -461,13 +461,7 @@ Public Class PDC_conduites_aérauliques
         Dim Coef_conique As Double
         Dim Coef_ζ As Double
 
-        ' DN, a and b are read here, before the sizing tables below rewrite TextBox11, TextBox10
-        ' and TextBox12. The linear loss therefore uses the dimensions shown when the button was
-        ' pressed, not the ones this click proposes.
         L = CDbl(TextBox9.Text)
-        DN = CDbl(TextBox11.Text)
-        a = CDbl(TextBox10.Text)
-        b = CDbl(TextBox12.Text)
         ' Theoretical diameter D = √(4Q/(π·v)), with Q converted from m³/h to m³/s by dividing by
         ' 3600, then scaled to mm and rounded to a whole number. Example: 500 m³/h at 5 m/s gives
         ' √(0.5556/15.708) = 0.1881 m, so 188 mm.
@@ -521,7 +515,7 @@ Public Class PDC_conduites_aérauliques
             TextBox11.Text = 560
         End If
         If RadioButton1.Checked And ComboBox2.Text = "Acier Galvanisé" And Vitesse <= 311724.5 And Vitesse > 246300.9 Then
-            TextBox11.Text = 600
+            TextBox11.Text = 630
         End If
         If RadioButton1.Checked And ComboBox2.Text = "Acier Galvanisé" And Vitesse <= 395919.2 And Vitesse > 311724.5 Then
             TextBox11.Text = 710
@@ -915,7 +909,7 @@ Public Class PDC_conduites_aérauliques
 
 
         If RadioButton2.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
-            TextBox2.Visible = True
+            TextBox3.Visible = True
         End If
 
         If RadioButton1.Checked Then
@@ -1084,12 +1078,16 @@ Public Class PDC_conduites_aérauliques
             Label14.Visible = True
         End If
 
+        ' DN, a and b are read once the sizing tables above have proposed them for this click.
+        DN = CDbl(TextBox11.Text)
+        a = CDbl(TextBox10.Text)
+        b = CDbl(TextBox12.Text)
         ' Pertes de charges linéaires
-        PDC_linéaire = CDbl(Format(3000000 * (Math.Pow(CDbl(Conduites_aérauliques.TextBox9.Text), 1.9) / Math.Pow(DN, 5)) * L * 0.001, "#.##"))
+        PDC_linéaire = CDbl(Format(3000000 * (Math.Pow(CDbl(Conduites_aérauliques.TextBox9.Text), 1.9) / Math.Pow(DN, 5)) * L * 0.001, "0.##"))
         ' The line above gives Pa from flow Q in m³/h and DN in mm, at 3000000·Q^1.9/DN^5 per
         ' metre, with L in mm scaled to metres by 0.001. Example: Q = 500, DN = 200, L = 500 gives
         ' 3000000 × 134287 / 3.2e11 ≈ 1.26 Pa/m, so about 0.63 Pa. A result below 0.005 formats as
-        ' an empty string, and CDbl then throws.
+        ' 0.
         If RadioButton1.Checked Then
             TextBox6.Text = PDC_linéaire
         End If
@@ -1100,27 +1098,10 @@ Public Class PDC_conduites_aérauliques
         ' 100 × 100 mm it is 1.3 × 316.23 / 3.761 ≈ 109.3 mm, and it then takes the place of DN in
         ' the same loss formula. Both losses are computed in either mode, and only the checked
         ' radio button decides which one reaches TextBox6.
-        PDC_linéaire = CDbl(Format(3000000 * (Math.Pow(CDbl(Conduites_aérauliques.TextBox9.Text), 1.9) / Math.Pow(Dth, 5) * L * 0.001), "#.##"))
+        PDC_linéaire = CDbl(Format(3000000 * (Math.Pow(CDbl(Conduites_aérauliques.TextBox9.Text), 1.9) / Math.Pow(Dth, 5) * L * 0.001), "0.##"))
         If RadioButton2.Checked Then
             TextBox6.Text = PDC_linéaire
         End If
-
-        'PDC_singulière
-        W1 = TextBox32.Text
-        W2 = TextBox31.Text
-        W3 = TextBox30.Text
-        W4 = TextBox29.Text
-        W5 = TextBox28.Text
-        W6 = TextBox27.Text
-        W7 = TextBox26.Text
-        Coef_ζ = W1 + W2 + W3 + W4 + W5 + W6 + W7
-        ' "#.##" formats 0 as an empty string, so TextBox25 is blank when every total is zero.
-        TextBox25.Text = Format(Coef_ζ, "#.##")
-
-        ' 0.6·v² is the dynamic pressure ρv²/2 in Pa with ρ = 1.2 kg/m³ and v in m/s. Example: ζ =
-        ' 1.5 at 5 m/s gives 1.5 × 0.6 × 25 = 22.5 Pa.
-        PDC_singulière = Coef_ζ * 0.6 * Math.Pow(CDbl(Conduites_aérauliques.TextBox8.Text), 2)
-        TextBox7.Text = Format(PDC_singulière, "#.##")
 
         ' Ajout des coefficients de PDC singulière pour les réduction et extensiond
         d = CDbl(TextBox8.Text)
@@ -1143,8 +1124,8 @@ Public Class PDC_conduites_aérauliques
         TextBox18.Text = Format(Coef_brusque, "#.##")
         TextBox32.Text = Format(Coef_brusque, "#.##")
         ' A zero count makes the product 0, and "#.##" formats 0 as an empty string. Writing 0
-        ' explicitly keeps both boxes numeric, so the sum at the top of this handler can read
-        ' TextBox32 back on the next click.
+        ' explicitly keeps both boxes numeric, so the sum at the end of this handler can read
+        ' TextBox32 back.
         If ComboBox1.Text = "0" Then
             TextBox18.Text = 0
         End If
@@ -1252,6 +1233,23 @@ Public Class PDC_conduites_aérauliques
             TextBox24.Text = 0.29
         End If
         TextBox26.Text = CDbl(TextBox24.Text) * Z10
+
+        'PDC_singulière
+        W1 = TextBox32.Text
+        W2 = TextBox31.Text
+        W3 = TextBox30.Text
+        W4 = TextBox29.Text
+        W5 = TextBox28.Text
+        W6 = TextBox27.Text
+        W7 = TextBox26.Text
+        Coef_ζ = W1 + W2 + W3 + W4 + W5 + W6 + W7
+        ' "#.##" formats 0 as an empty string, so TextBox25 is blank when every total is zero.
+        TextBox25.Text = Format(Coef_ζ, "#.##")
+
+        ' 0.6·v² is the dynamic pressure ρv²/2 in Pa with ρ = 1.2 kg/m³ and v in m/s. Example: ζ =
+        ' 1.5 at 5 m/s gives 1.5 × 0.6 × 25 = 22.5 Pa.
+        PDC_singulière = Coef_ζ * 0.6 * Math.Pow(CDbl(Conduites_aérauliques.TextBox8.Text), 2)
+        TextBox7.Text = Format(PDC_singulière, "#.##")
     End Sub
 
 
@@ -1341,8 +1339,8 @@ Public Class PDC_conduites_aérauliques
     End Sub
 
     Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
-        ' The sheet is blocked when both results are exactly "0", which is the state after a
-        ' reset.
+        ' The sheet is blocked when both results are exactly "0", which is the state at start and
+        ' after a reset.
         If TextBox6.Text = "0" And TextBox7.Text = "0" Then
             MsgBox("Vous devez au préalable effectuer le calcul pour avoir accès à la feuille de calcul")
         Else
@@ -1359,7 +1357,7 @@ Public Class PDC_conduites_aérauliques
         PictureBox9.Image = My.Resources.Bouton_FAQ
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
         FAQ.Show()
     End Sub
 
