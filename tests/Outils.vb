@@ -30,14 +30,17 @@ Friend Module Outils
         End Get
     End Property
 
-    ' Ferme tout et démarre Accueil comme le programme (licence acceptée si demandé).
+    ' Ferme tout et démarre Accueil comme le programme (licence acceptée si demandé). L'hôte de test
+    ' n'est pas à côté de l'exécutable : la bibliothèque est celle copiée avec PrireNo.exe.
     Public Sub Demarrer(Optional ByVal licenceAcceptee As Boolean = True)
         For Each fo As Form In Application.OpenForms.Cast(Of Form).ToList()
             fo.Dispose()
         Next
+        Application.DoEvents()
         File.WriteAllLines(InfoTxt, {"nom societe =Société Test", "acceptation contrat licence = " & If(licenceAcceptee, 1, 0)})
         F.Accueil = Nothing
         F.Accueil.Show()
+        Global.PrireNo.GlobalVar.bibpath = Path.GetDirectoryName(GetType(Global.PrireNo.Accueil).Assembly.Location) & "\bibliothèque"
     End Sub
 
     ' Nombre de pages imprimées par l'imprimante PDF (~/PDF), après attente d'une nouvelle.

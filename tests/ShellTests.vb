@@ -41,6 +41,7 @@ Public Class ShellTests
         Clic(F.Accueil.PictureBox9)
         F.Quitter_oui_non.Button1.PerformClick()
         Assert.Empty(Application.OpenForms)
+        Application.DoEvents()
     End Sub
 
     <Fact>
