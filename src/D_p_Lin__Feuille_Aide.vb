@@ -1,4 +1,7 @@
-' À écrire (placeholder de construction) : formulaire appelé par les écrans de déperditions.
+' Page d'aide de l'écran des déperditions linéiques (PageAcceuilLineique, icône Aide).
 Public Class Dép_Liné_Feuille_Aide
-    Inherits System.Windows.Forms.Form
+
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Me.Close()
+    End Sub
 End Class

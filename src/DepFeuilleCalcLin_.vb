@@ -126,6 +126,8 @@ Public Class DepFeuilleCalcLiné
                     PB_Feuille.Image = My.Resources.Bg_OL_PB
                 ElseIf PageAcceuilLineique.CB_PB.Text = "dallage" Then
                     PB_Feuille.Image = My.Resources.Bg_dallage_PB
+                Else
+                    PB_Feuille.Image = My.Resources.Bg_BP_PB
                 End If
             ElseIf PageAcceuilLineique.CB_PB.Text = "dallage" Then
                 PB_Feuille.Image = My.Resources.BB_BPLO__dallage_PB
@@ -141,7 +143,7 @@ Public Class DepFeuilleCalcLiné
                 End If
             ElseIf PageAcceuilLineique.CB_mur.Text = "béton de granulats" Then
                 If PageAcceuilLineique.CB_PB.Text = "béton à ossature lourde" Then
-                    PB_Feuille.Image = My.Resources.Bg_BP_PI
+                    PB_Feuille.Image = My.Resources.Bg_OL_PI
                 Else
                     PB_Feuille.Image = My.Resources.Bg_BP_PI
                 End If

@@ -7,17 +7,16 @@ Partial Public Class PageAcceuilLineique
     ''' <summary>
     ''' Handler for the psi calculation. It picks one chart case from the junction choice
     ''' (CB_choix), floor type (CB_PB), wall type (CB_mur), wall insulation (CB_isomur) and floor
-    ''' insulation (CB_isoPB), then writes the result to TB_psi. psi is not reset here. When no case
-    ''' below matches the entries, the value left from an earlier run is what gets range-checked and
-    ''' displayed.
+    ''' insulation (CB_isoPB), then writes the result to TB_psi. psi starts from 0 on each click.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles Button1.Click
+        psi = 0
         ' The intermediate-floor junction is the one choice that does not require CB_isoPB. The
         ' intermediate block below never tests that box, so any floor insulation entry, even an
         ' empty one, is accepted there.
         If CB_choix.Text = "plancher intermédiaire / mur" Then
             ' This warning does not end the handler. Execution goes on into the numeric checks. An
-            ' empty selection then matches none of the cases, and psi keeps its previous value.
+            ' empty selection then matches none of the cases, and psi stays 0.
             If CB_mur.Text = "" Or CB_PB.Text = "" Or CB_isomur.Text = "" Then
                 MsgBox("Vous devez remplir toutes les cases pour réaliser le calcul de psi")
             End If
@@ -103,9 +102,9 @@ Partial Public Class PageAcceuilLineique
                             '*************************************************
                             If CB_PB.Text = "béton à ossature lourde" And CB_mur.Text = "brique" And CB_isomur.Text = "extérieure" And CB_isoPB.Text = "par dessus" Then
                                 If plein = True Then
-                                    psi = itePT(20, emur, 30, 0.46, 0.552)
+                                    psi = itePT(20, emur, 30, 0.46, 0.575)
                                 ElseIf plein = False Then
-                                    psi = itePT(20, emur, 30, 0.31, 0.372)
+                                    psi = itePT(20, emur, 30, 0.31, 0.3875)
                                 End If
                             End If
                             '*********************
@@ -421,11 +420,9 @@ Partial Public Class PageAcceuilLineique
                         ' and "plancher bas / mur". No case above assigns psi for "plancher
                         ' intermédiaire / mur".
                         If CB_choix.Text = "plancher haut / mur" Then
-                            ' Val reads the leading number with a period as the decimal separator
-                            ' and gives 0 for text it cannot read. So "30,5" reads as 30 and gets
-                            ' no correction. The factor applies only strictly above 30; d = 30
-                            ' keeps the chart value.
-                            If Val(TB_d.Text) > 30 Then
+                            ' verifd has accepted d as a number. The factor applies only strictly
+                            ' above 30; d = 30 keeps the chart value.
+                            If CDbl(TB_d.Text) > 30 Then
                                 ' Upper-floor factor 0.9. For example, a chart psi of 0.5 becomes
                                 ' 0.45.
                                 psi = psi * 0.9
@@ -436,7 +433,7 @@ Partial Public Class PageAcceuilLineique
                                 TB_psi.Text = Format(psi, "0.###")
                             End If
                         ElseIf CB_choix.Text = "plancher bas / mur" Then
-                            If Val(TB_d.Text) > 30 Then
+                            If CDbl(TB_d.Text) > 30 Then
                                 ' Lower-floor factor 0.88, a little stronger than the upper one.
                                 ' For example, 0.5865 × 0.88 = 0.51612, displayed as 0.516.
                                 psi = psi * 0.88
