@@ -5,8 +5,6 @@ Public Class LineiqueTests
 
     ' Accueil → Form1 → Déperditions → Linéique.
     Private Function Ouvrir() As PageAcceuilLineique
-        ' Le message de fin laissé par un Application.Exit (test Quitter) fermerait la première boîte modale.
-        Application.DoEvents()
         Demarrer()
         Clic(F.Accueil.PictureBox2)
         F.Form1.BT_Deperditions.PerformClick()
