@@ -40,7 +40,7 @@ Friend Module Outils
         File.WriteAllLines(InfoTxt, {"nom societe =Société Test", "acceptation contrat licence = " & If(licenceAcceptee, 1, 0)})
         F.Accueil = Nothing
         F.Accueil.Show()
-        Global.PrireNo.GlobalVar.bibpath = Path.GetDirectoryName(GetType(Global.PrireNo.Accueil).Assembly.Location) & "\bibliothèque"
+        Global.PrireNo.GlobalVar.bibpath = Path.GetDirectoryName(New Uri(GetType(Global.PrireNo.Accueil).Assembly.CodeBase).LocalPath) & "\bibliothèque"
     End Sub
 
     ' Nombre de pages imprimées par l'imprimante PDF (~/PDF), après attente d'une nouvelle.
