@@ -143,7 +143,7 @@ Public Class AjoutMat
             NouveauMat.TypeMat = CB_typemat.Text
             NouveauMat.Nom = TXT_nom.Text
             NouveauMat.lambda = TXT_lambda.Text
-            NouveauMat.Epbase = Val(TXT_EpBase.Text)
+            NouveauMat.Epbase = CDbl(TXT_EpBase.Text)
             NouveauMat.Description = TXT_Description.Text
 
 

@@ -95,8 +95,8 @@ Public Class DepBibli_Plafond
     End Sub
 
     ''' <summary>
-    ''' The four lists are created empty before deserialising. If an XML file is missing, its list
-    ''' stays empty rather than Nothing.
+    ''' The four lists are created empty before deserialising. If a user XML file is missing, its
+    ''' list is read from the default _ini file.
     ''' </summary>
     Private Sub Dép_Bibli_Plafond_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _Liste_Parement = New List(Of Matériau)
@@ -202,13 +202,13 @@ Public Class DepBibli_Plafond
     End Sub
 
     ''' <summary>
-    ''' Only runs if the file exists; otherwise the list keeps its current content. On success the
+    ''' Reads the user file, or the default _ini file while there is none. On success the
     ''' list object is replaced, not refilled, so any reference held to the old list no longer
     ''' matches what is saved.
     ''' </summary>
     Private Sub Deserialisation_Parement()
-        If IO.File.Exists(bibpath & "\Bibli_Parement.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Parement.xml")
+        If IO.File.Exists(bibpath & "\Bibli_Parement.xml") Or IO.File.Exists(bibpath & "\Bibli_Parement_ini.xml") Then
+            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Parement.xml"), "\Bibli_Parement.xml", "\Bibli_Parement_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Parement = CType(XSer.Deserialize(Flux), List(Of Matériau))
             Flux.Close()
@@ -236,8 +236,8 @@ Public Class DepBibli_Plafond
     End Sub
 
     Private Sub Deserialisation_dalle_plafond()
-        If IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Dalle_Plafond.xml")
+        If IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond_ini.xml") Then
+            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml"), "\Bibli_Dalle_Plafond.xml", "\Bibli_Dalle_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Dalle_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
             Flux.Close()
@@ -262,8 +262,8 @@ Public Class DepBibli_Plafond
     End Sub
 
     Private Sub Deserialisation_iso_plafond()
-        If IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Iso_Plafond.xml")
+        If IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Iso_Plafond_ini.xml") Then
+            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml"), "\Bibli_Iso_Plafond.xml", "\Bibli_Iso_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Iso_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
             Flux.Close()
@@ -288,8 +288,8 @@ Public Class DepBibli_Plafond
     End Sub
 
     Private Sub Deserialisation_revet_plafond()
-        If IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Revet_Plafond.xml")
+        If IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Revet_Plafond_ini.xml") Then
+            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml"), "\Bibli_Revet_Plafond.xml", "\Bibli_Revet_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Revet_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
             Flux.Close()
@@ -795,7 +795,8 @@ Public Class DepBibli_Plafond
             End If
             UpdateListe_revet_plafond()
         End If
-
+        ' The rebuilt list has no selection: nothing to delete until a material is picked again.
+        BT_SUPPRM_MAT.Visible = False
     End Sub
 
     Private Sub BT_UP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_UP.Click

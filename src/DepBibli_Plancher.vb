@@ -110,6 +110,7 @@ Public Class DepBibli_Plancher
         'deserialisation des données dans la fenetre d'acceuil via un appel de fonction
         DepAcceuilPlancher.Deserialisation_Chape_Interm()
         DepAcceuilPlancher.Deserialisation_Sol_Interm()
+        DepAcceuilPlancher.Deserialisation_Dalle_Interm()
         DepAcceuilPlancher.Deserialisation_Iso_Interm()
         DepAcceuilPlancher.Deserialisation_Revet_Interm()
 
@@ -253,12 +254,12 @@ Public Class DepBibli_Plancher
     End Sub
 
     Private Sub Deserialisation_Sol()
-        ' The file is read only if it exists. Otherwise the list keeps its current content, which
-        ' at load is the empty list created in Load.
-        If File.Exists(bibpath & "\Bibli_Sol.xml") Then
+        ' The user file is read if it exists, otherwise the default _ini file. With neither, the
+        ' list keeps its current content, which at load is the empty list created in Load.
+        If File.Exists(bibpath & "\Bibli_Sol.xml") Or File.Exists(bibpath & "\Bibli_Sol_ini.xml") Then
             Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & "\Bibli_Sol.xml")
+            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Sol.xml"), "\Bibli_Sol.xml", "\Bibli_Sol_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             ' Deserialize replaces the list object itself, so any reference taken to the previous
             ' list no longer follows the library.
@@ -288,10 +289,10 @@ Public Class DepBibli_Plancher
     End Sub
 
     Private Sub Deserialisation_Chape()
-        If File.Exists(bibpath & "\Bibli_Chape.xml") Then
+        If File.Exists(bibpath & "\Bibli_Chape.xml") Or File.Exists(bibpath & "\Bibli_Chape_ini.xml") Then
             Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & "\Bibli_Chape.xml")
+            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Chape.xml"), "\Bibli_Chape.xml", "\Bibli_Chape_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_chape = reader.Deserialize(StreamRead)
             StreamRead.Close()
@@ -317,10 +318,10 @@ Public Class DepBibli_Plancher
     End Sub
 
     Private Sub Deserialisation_dalle_plancher()
-        If File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml") Then
+        If File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Dalle_Plancher_ini.xml") Then
             Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & "\Bibli_Dalle_Plancher.xml")
+            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml"), "\Bibli_Dalle_Plancher.xml", "\Bibli_Dalle_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_dalle_plancher = reader.Deserialize(StreamRead)
             StreamRead.Close()
@@ -346,10 +347,10 @@ Public Class DepBibli_Plancher
     End Sub
 
     Private Sub Deserialisation_iso_plancher()
-        If File.Exists(bibpath & "\Bibli_Iso_Plancher.xml") Then
+        If File.Exists(bibpath & "\Bibli_Iso_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Iso_Plancher_ini.xml") Then
             Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & "\Bibli_Iso_Plancher.xml")
+            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Iso_Plancher.xml"), "\Bibli_Iso_Plancher.xml", "\Bibli_Iso_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Iso_plancher = reader.Deserialize(StreamRead)
             StreamRead.Close()
@@ -375,10 +376,10 @@ Public Class DepBibli_Plancher
     End Sub
 
     Private Sub Deserialisation_revet_plancher()
-        If File.Exists(bibpath & "\Bibli_Revet_Plancher.xml") Then
+        If File.Exists(bibpath & "\Bibli_Revet_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Revet_Plancher_ini.xml") Then
             Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & "\Bibli_Revet_Plancher.xml")
+            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Revet_Plancher.xml"), "\Bibli_Revet_Plancher.xml", "\Bibli_Revet_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_revet_plancher = reader.Deserialize(StreamRead)
             StreamRead.Close()
@@ -1065,6 +1066,8 @@ Public Class DepBibli_Plancher
 
             UpdateListe_revet_plancher()
         End If
+        ' The rebuilt list has no selection: nothing to delete until a material is picked again.
+        BT_SUPPRM_MAT.Visible = False
     End Sub
 #End Region
 #End Region

@@ -293,9 +293,9 @@ Public Class DepBibli_mur
     End Sub
     Private Sub Deserialisation_Iso_mur()
         'vérification de l'existence du fichier
-        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml") Then
+        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_mur.xml")
+            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml"), "\Bibli_Iso_mur.xml", "\Bibli_Iso_mur_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Iso_mur = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
             lecteur.Close()
@@ -321,9 +321,9 @@ Public Class DepBibli_mur
     End Sub
     Private Sub Deserialisation_StrucPort()
         'vérification de l'existence du fichier
-        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml") Then
+        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_StrucPort.xml")
+            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml"), "\Bibli_StrucPort.xml", "\Bibli_StrucPort_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_StrucPort = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
             lecteur.Close()
@@ -346,9 +346,9 @@ Public Class DepBibli_mur
     End Sub
     Private Sub Deserialisation_Habillage()
         'vérification de l'existence du fichier
-        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml") Then
+        If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Habillage.xml")
+            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml"), "\Bibli_Habillage.xml", "\Bibli_Habillage_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Habillage = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
             lecteur.Close()
@@ -783,6 +783,8 @@ Public Class DepBibli_mur
             End If
             UpdateListe_Habillage()
         End If
+        ' The rebuilt list has no selection: nothing to delete until a material is picked again.
+        BT_SUPPRM_MAT.Visible = False
     End Sub
 
     Private Sub BT_UP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_UP.Click

@@ -499,7 +499,7 @@ Public Class ModifMat
         ' size set when the type was chosen.
         PB_mat.Size = New System.Drawing.Size(10, 85)
         A = TXT_EpBase.Text
-        If (A Is Nothing Or Not IsNumeric(A)) AndAlso Val(A) <> 0 Then
+        If Not (A Is Nothing Or Not IsNumeric(A)) AndAlso Val(A) <> 0 Then
             PB_mat.Size = New System.Drawing.Size(A, 85)
         End If
     End Sub
