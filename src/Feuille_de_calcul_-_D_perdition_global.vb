@@ -20,13 +20,17 @@ Public Class Feuille_de_calcul___Déperdition_global
         ' Each grid row becomes one column of labels: x starts at 70 and moves 40 right per row
         ' (70, 110, 150…), while the seven fields stack from y+30 to y+210, 30 apart.
         For m = 1 To nbscroll
-            Label_Scroll(m).Text = New String(CType(dep_global.DataGridView1.Rows(m).Cells("nom").Value, Char()))
-            Label_U(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("U").Value, Char()))
-            Label_S(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("S").Value, Char()))
-            Label_Ti(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("Ti").Value, Char()))
-            Label_Te(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("Te").Value, Char()))
-            Label_b(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("b").Value, Char()))
-            Label_Dep(m).Text = New String(CType(dep_global.DataGridView1.Rows(m - 1).Cells("Dep").Value, Char()))
+            For Each colonne In {Label_Scroll, Label_U, Label_S, Label_Ti, Label_Te, Label_b, Label_Dep}
+                colonne(m - 1) = New Label With {.AutoSize = True}
+                Controls.Add(colonne(m - 1))
+            Next
+            Label_Scroll(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("nom").Value)
+            Label_U(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("U").Value)
+            Label_S(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("S").Value)
+            Label_Ti(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("Ti").Value)
+            Label_Te(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("Te").Value)
+            Label_b(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("b").Value)
+            Label_Dep(m - 1).Text = CStr(dep_global.DataGridView1.Rows(m - 1).Cells("Dep").Value)
             Label_Scroll(m - 1).Location = New System.Drawing.Point(x, y + 30)
             Label_U(m - 1).Location = New System.Drawing.Point(x, y + 60)
             Label_S(m - 1).Location = New System.Drawing.Point(x, y + 90)

@@ -6,17 +6,12 @@ Imports System.Xml.Serialization
 Public Class BibliothequeTests
     Implements IDisposable
 
-    ' Le dossier bibliothèque copié avec les tests (Application.StartupPath est celui de l'hôte de test).
+    ' Le dossier bibliothèque copié avec les tests, celui que Demarrer donne au programme.
     Private ReadOnly Property Dossier As String
         Get
             Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bibliothèque")
         End Get
     End Property
-
-    Private Sub Ouvrir()
-        Demarrer()
-        Global.PrireNo.GlobalVar.bibpath = Dossier
-    End Sub
 
     ' Les fichiers de l'utilisateur sont effacés : les autres tests relisent les listes _ini.
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -33,7 +28,7 @@ Public Class BibliothequeTests
 
     ' Lance l'action ; chaque formulaire attendu (dialogue ou boîte de message, par nom de type) reçoit,
     ' dès qu'il s'ouvre et dans l'ordre, ce que l'utilisateur y fait.
-    Private Sub Dialogues(ByVal action As Action, ParamArray ByVal etapes() As Object)
+    Friend Shared Sub Dialogues(ByVal action As Action, ParamArray ByVal etapes() As Object)
         Dim attente As New Queue(Of Object)(etapes)
         Dim erreur As Exception = Nothing
         Dim tours = 0
@@ -76,7 +71,7 @@ Public Class BibliothequeTests
 
     <Fact>
     Public Sub Ajout_depuis_l_ecran_plancher_enregistre_et_relu()
-        Ouvrir()
+        Demarrer()
         Dim plancher = F.DepAcceuilPlancher
         plancher.Show()
         Dim b = F.DepBibli_Plancher
@@ -109,7 +104,7 @@ Public Class BibliothequeTests
 
     <Fact>
     Public Sub Modification_depuis_l_ecran_plafond()
-        Ouvrir()
+        Demarrer()
         Dim plafond = F.DepAcceuilPlafond
         plafond.Show()
         Dim b = F.DepBibli_Plafond
@@ -137,7 +132,7 @@ Public Class BibliothequeTests
 
     <Fact>
     Public Sub Mur_ordre_reinitialisation_et_suppression()
-        Ouvrir()
+        Demarrer()
         Dim b = F.DepBibli_mur
         b.Show()
         b.BT_StrucPort.PerformClick()
@@ -165,7 +160,7 @@ Public Class BibliothequeTests
 
     <Fact>
     Public Sub Ajout_refuse_un_lambda_non_numerique()
-        Ouvrir()
+        Demarrer()
         Dim b = F.DepBibli_Plafond
         b.Show()
         b.BT_Revet.PerformClick()

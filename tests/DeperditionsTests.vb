@@ -34,4 +34,34 @@ Public Class DeperditionsTests
         Assert.False(g.IsDisposed)
         Assert.Equal(3, F.dep_global.DataGridView1.RowCount)
     End Sub
+
+    <Fact>
+    Public Sub Feuille_de_calcul_et_methode_s_affichent_et_s_impriment()
+        Demarrer()
+        Dim g = F.dep_global
+        g.Show()
+        g.DataGridView1.Rows.Add("Mur 1", 0.5, "10", "2", "1", "19", "-7")
+        g.DataGridView1.Rows.Add("Plafond 1", 0.25, "20", "1", "0,8", "19", "-7")
+        Dim avant = PagesImprimees(-1)
+        ' Le dialogue d'impression est accepté tel quel (imprimante PDF par défaut).
+        Dim imprimer As Action(Of Form) = Sub(d) CType(d.AcceptButton, IButtonControl).PerformClick()
+
+        g.Button1.PerformClick()
+        Dim feuille = F.Feuille_de_calcul___Déperdition_global
+        Assert.True(feuille.Visible)
+        ' Une colonne par ligne du tableau (la dernière est la ligne vide de saisie) : nom, U, S, Ti, Te, b, Dep.
+        Dim colonnes = feuille.Controls.OfType(Of Label)().Where(Function(l) l.Left >= 70 And l.Top >= 100).GroupBy(Function(l) l.Left).OrderBy(Function(c) c.Key).
+            Select(Function(c) String.Join(" ", c.OrderBy(Function(l) l.Top).Select(Function(l) l.Text))).ToArray()
+        Assert.Equal({"Mur 1 0,5 10 19 -7 1 260", "Plafond 1 0,25 20 19 -7 0,8 104", "      "}, colonnes)
+        BibliothequeTests.Dialogues(Sub() Clic(feuille.PictureBox5), "DialogForm", imprimer)
+
+        g.Button2.PerformClick()
+        Dim methode = F.Méthode_de_calcul___Déperdition_globale
+        Assert.True(methode.Visible And methode.ShapeContainer1.Visible)
+        Assert.Equal(4, methode.ShapeContainer1.Shapes.Count)
+        BibliothequeTests.Dialogues(Sub() Clic(methode.PictureBox5), "DialogForm", imprimer)
+        Clic(methode.PictureBox6)
+        Assert.False(methode.Visible)
+        Assert.True(PagesImprimees(avant + 1) >= avant + 2)
+    End Sub
 End Class
