@@ -42,6 +42,9 @@ Public Class Feuille_de_calcul___Déperdition_global
             y = 70
         Next
     End Sub
+    Private Sub PictureBox6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+        Me.Close()
+    End Sub
     Private WithEvents PrintDocument As New System.Drawing.Printing.PrintDocument
     Dim memoryImage As Bitmap
     ''' <summary>
@@ -67,6 +70,7 @@ Public Class Feuille_de_calcul___Déperdition_global
         Dim dr As DialogResult = PrintDialog1.ShowDialog()
         ' Capturing after ShowDialog returns means the modal dialog has closed before the window
         ' is copied.
+        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
         CaptureScreen()
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (dr = System.Windows.Forms.DialogResult.OK) Then

@@ -47,6 +47,7 @@ Public Class Méthode_de_calcul___Déperdition_globale
         ' If the result is OK then print the document.
 
 
+        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
         CaptureScreen()
         ' Set after the dialog closes, so every print from here is landscape.
         Me.PrintDocument1.DefaultPageSettings.Landscape = True

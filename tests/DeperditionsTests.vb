@@ -54,6 +54,8 @@ Public Class DeperditionsTests
             Select(Function(c) String.Join(" ", c.OrderBy(Function(l) l.Top).Select(Function(l) l.Text))).ToArray()
         Assert.Equal({"Mur 1 0,5 10 19 -7 1 260", "Plafond 1 0,25 20 19 -7 0,8 104", "      "}, colonnes)
         BibliothequeTests.Dialogues(Sub() Clic(feuille.PictureBox5), "DialogForm", imprimer)
+        Clic(feuille.PictureBox6)
+        Assert.False(feuille.Visible)
 
         g.Button2.PerformClick()
         Dim methode = F.Méthode_de_calcul___Déperdition_globale
