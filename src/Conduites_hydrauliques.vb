@@ -83,6 +83,6 @@ Public Class Conduites_hydrauliques
     End Sub
 
     Private Sub PictureBox9_Click_1(sender As System.Object, e As System.EventArgs) Handles PictureBox9.Click
-
+        FAQ.Show()
     End Sub
 End Class

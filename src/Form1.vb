@@ -13,4 +13,16 @@ Public Class Form1
         Conduites_aérauliques.Show()
     End Sub
 
+    Private Sub BT_Hydrauliques_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Hydrauliques.Click
+        Conduites_hydrauliques.Show()
+    End Sub
+
+    Private Sub BT_Conditions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Conditions.Click
+        Conditions_extérieures_de_base.Show()
+    End Sub
+
+    Private Sub BT_Chaudiere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Chaudiere.Click
+        Methode_conformite_chaudiere.ShowDialog()
+    End Sub
+
 End Class
