@@ -13,10 +13,7 @@ Public Class HydrauliquesTests
         t.Start()
     End Sub
 
-    ' Le menu, après avoir vidé les messages en attente (un Application.Exit d'un autre test laisse
-    ' un WM_QUIT qui fermerait aussitôt le prochain dialogue modal).
     Private Function Menu() As Global.PrireNo.Form1
-        Application.DoEvents()
         Demarrer()
         Clic(F.Accueil.PictureBox2)
         Return F.Form1
