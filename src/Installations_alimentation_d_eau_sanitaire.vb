@@ -578,6 +578,9 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
     Private Sub PictureBox8_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox8.MouseLeave
         PictureBox8.Image = My.Resources.Aide_sur_la_page
     End Sub
+    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+        Méthode_de_calcul___Conduites_hydrauliques.Show()
+    End Sub
     Private Sub PictureBox9_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseEnter
         PictureBox9.Image = My.Resources.Bouton_FAQ_clique
     End Sub

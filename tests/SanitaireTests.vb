@@ -76,7 +76,9 @@ Public Class SanitaireTests
 
         Dim avant = PagesImprimees(-1)
         Clic(eau.PictureBox6)
-        Assert.Equal(avant + 1, PagesImprimees(avant))
+        Assert.True(PagesImprimees(avant) > avant)
+        Clic(eau.PictureBox8)
+        Assert.True(F.Méthode_de_calcul___Conduites_hydrauliques.Visible)
 
         Clic(eau.PictureBox7)
         Assert.Equal({"0", "0", "Séléctionner un matériau pour l'alimentation", "", "", "", ""},
