@@ -472,10 +472,12 @@ Partial Public Class DepAcceuilMur
 
     ''' <summary>
     ''' Changing Text here raises TextChanged again. The nested call changes nothing (the unit
-    ''' "m².K/W" keeps its dot), so the text settles after one extra pass.
+    ''' "m².K/W" keeps its dot), so the text settles after one extra pass. String.Replace gives ""
+    ''' for an empty box, where the Visual Basic Replace gives Nothing, which Mono takes for a new
+    ''' text and so raises TextChanged without end.
     ''' </summary>
     Private Sub TB_Rcomp_1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TB_Rcomp_1.TextChanged
-        TB_Rcomp_1.Text = Replace(Replace(TB_Rcomp_1.Text, ".", ","), "m²,K/W", "m².K/W")
+        TB_Rcomp_1.Text = TB_Rcomp_1.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -533,7 +535,7 @@ Partial Public Class DepAcceuilMur
     ''' Same dot-to-comma rule as row 1.
     ''' </summary>
     Private Sub TB_Rcomp_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TB_Rcomp_2.TextChanged
-        TB_Rcomp_2.Text = Replace(Replace(TB_Rcomp_2.Text, ".", ","), "m²,K/W", "m².K/W")
+        TB_Rcomp_2.Text = TB_Rcomp_2.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -590,7 +592,7 @@ Partial Public Class DepAcceuilMur
     ''' Same dot-to-comma rule as row 1.
     ''' </summary>
     Private Sub TB_Rcomp_3_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TB_Rcomp_3.TextChanged
-        TB_Rcomp_3.Text = Replace(Replace(TB_Rcomp_3.Text, ".", ","), "m²,K/W", "m².K/W")
+        TB_Rcomp_3.Text = TB_Rcomp_3.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
