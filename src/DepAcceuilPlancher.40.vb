@@ -475,9 +475,10 @@ Partial Public Class DepAcceuilPlancher
     ''' box.
     ''' </summary>
     Private Sub TB_Rcomp_1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TB_Rcomp_1.TextChanged
-        ' Assigning Text here raises TextChanged again. The second pass finds no dot left, so
-        ' Replace returns the same text and the repetition ends after one round.
-        TB_Rcomp_1.Text = Replace(TB_Rcomp_1.Text, ".", ",")
+        ' Assigning Text here raises TextChanged again. The second pass finds no dot left but the
+        ' unit's, which is put back, so the text stays the same and the repetition ends after one
+        ' round.
+        TB_Rcomp_1.Text = TB_Rcomp_1.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>

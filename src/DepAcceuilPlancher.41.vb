@@ -37,11 +37,11 @@ Partial Public Class DepAcceuilPlancher
     End Sub
     ''' <summary>
     ''' Setting Text inside TextChanged raises this event once more. The second pass finds no
-    ''' dot and leaves the text as it is, so the handler re-enters only once. This field gets no
-    ''' numeric check.
+    ''' dot but the unit's, put back, and leaves the text as it is, so the handler re-enters only
+    ''' once. This field gets no numeric check.
     ''' </summary>
     Private Sub TB_Rcomp_2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_2.TextChanged
-        TB_Rcomp_2.Text = Replace(TB_Rcomp_2.Text, ".", ",")
+        TB_Rcomp_2.Text = TB_Rcomp_2.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
     ''' <summary>
     ''' Thickness follows the same steps as conductivity but has no zero test, so a thickness of
@@ -88,7 +88,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2, with one re-entry of this handler.
     ''' </summary>
     Private Sub TB_Rcomp_3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_3.TextChanged
-        TB_Rcomp_3.Text = Replace(TB_Rcomp_3.Text, ".", ",")
+        TB_Rcomp_3.Text = TB_Rcomp_3.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -134,7 +134,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2.
     ''' </summary>
     Private Sub TB_Rcomp_4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_4.TextChanged
-        TB_Rcomp_4.Text = Replace(TB_Rcomp_4.Text, ".", ",")
+        TB_Rcomp_4.Text = TB_Rcomp_4.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -180,7 +180,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2.
     ''' </summary>
     Private Sub TB_Rcomp_5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_5.TextChanged
-        TB_Rcomp_5.Text = Replace(TB_Rcomp_5.Text, ".", ",")
+        TB_Rcomp_5.Text = TB_Rcomp_5.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -226,7 +226,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2.
     ''' </summary>
     Private Sub TB_Rcomp_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_6.TextChanged
-        TB_Rcomp_6.Text = Replace(TB_Rcomp_6.Text, ".", ",")
+        TB_Rcomp_6.Text = TB_Rcomp_6.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -272,7 +272,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2.
     ''' </summary>
     Private Sub TB_Rcomp_7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_7.TextChanged
-        TB_Rcomp_7.Text = Replace(TB_Rcomp_7.Text, ".", ",")
+        TB_Rcomp_7.Text = TB_Rcomp_7.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -318,7 +318,7 @@ Partial Public Class DepAcceuilPlancher
     ''' Same dot-to-comma rewrite as row 2.
     ''' </summary>
     Private Sub TB_Rcomp_8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_Rcomp_8.TextChanged
-        TB_Rcomp_8.Text = Replace(TB_Rcomp_8.Text, ".", ",")
+        TB_Rcomp_8.Text = TB_Rcomp_8.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>

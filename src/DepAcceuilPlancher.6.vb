@@ -615,4 +615,11 @@ Partial Public Class DepAcceuilPlancher
         TB_Box1.Text = "0"
         TB_Box2.Text = "0"
     End Sub
+
+    ''' <summary>
+    ''' Winter and summer use different surface resistances, so a change marks the result stale.
+    ''' </summary>
+    Private Sub CB_HIVER_ETE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_HIVER_ETE.SelectedIndexChanged
+        effschéma()
+    End Sub
 End Class

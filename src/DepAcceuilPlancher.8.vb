@@ -61,6 +61,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             ' This branch leaves the five selection flags as they were before the click.
             effacerButtons_10()
@@ -74,8 +75,8 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
-        Dispo = False
     End Sub
     Private Sub Button_3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_3.Click
         BT_retour.Visible = True
@@ -97,6 +98,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -109,8 +111,8 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
-        Dispo = False
     End Sub
     Private Sub Button_4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_4.Click
         BT_retour.Visible = True
@@ -132,6 +134,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -144,8 +147,8 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
-        Dispo = False
     End Sub
     Private Sub Button_5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_5.Click
         effschéma()
@@ -167,6 +170,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -179,9 +183,9 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
 
-        Dispo = False
     End Sub
     Private Sub Button_6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_6.Click
         BT_retour.Visible = True
@@ -205,6 +209,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -217,8 +222,8 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
-        Dispo = False
     End Sub
     Private Sub Button_7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_7.Click
         BT_retour.Visible = True
@@ -240,6 +245,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -252,8 +258,8 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
-        Dispo = False
     End Sub
     Private Sub Button_8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_8.Click
         BT_retour.Visible = True
@@ -277,6 +283,7 @@ Partial Public Class DepAcceuilPlancher
             IsoSelec = False
             RevetSelec = False
             SolSelec = True
+            Dispo = True
         Else
             effacerButtons_10()
             Button_19.Visible = True
@@ -289,9 +296,9 @@ Partial Public Class DepAcceuilPlancher
             Button_22.Text = "Revêtement de sol"
             Button_23.Visible = True
             Button_23.Text = "Membrane d'étanchéité"
+            Dispo = False
         End If
 
-        Dispo = False
     End Sub
     ''' <summary>
     ''' Position 9 always opens the floor-finish list without reading the combo, so it is always
@@ -315,7 +322,7 @@ Partial Public Class DepAcceuilPlancher
         B7 = False
         B8 = False
         B9 = True
-        Dispo = False
+        Dispo = True
     End Sub
 
 End Class
