@@ -108,7 +108,9 @@ Partial Public Class DepAcceuilPlancher
 
 
     Private Sub PictureBox10_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox10.Click
-        Me.Close()
+        ' Dispose ferme l'écran comme Close, sans la validation de toutes les zones que Mono fait à la
+        ' fermeture (un message par épaisseur ou conductivité vide des lignes inutilisées).
+        Me.Dispose()
         DepAcceuilGenerale.Show()
     End Sub
 

@@ -2,11 +2,10 @@ Imports System.Xml.Serialization
 
 Public Class PlancherTests
 
-    ' Bibliothèque des matériaux : celle copiée avec le programme, à côté des tests (sous l'hôte
-    ' de test, Application.StartupPath est le dossier de l'hôte).
+    ' Bibliothèque des matériaux copiée avec PrireNo.exe (celle que Demarrer donne au programme).
     Private ReadOnly Property Bibliotheque As String
         Get
-            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bibliothèque")
+            Return Path.Combine(Path.GetDirectoryName(New Uri(GetType(Global.PrireNo.Accueil).Assembly.CodeBase).LocalPath), "bibliothèque")
         End Get
     End Property
 
@@ -14,7 +13,6 @@ Public Class PlancherTests
     Private Function Ouvrir() As Global.PrireNo.DepAcceuilPlancher
         Demarrer()
         Clic(F.Accueil.PictureBox2)
-        Global.PrireNo.GlobalVar.bibpath = Bibliotheque
         F.Form1.BT_Deperditions.PerformClick()
         Clic(F.DepAcceuilGenerale.PictureBox012)
         Assert.True(F.DepAcceuilPlancher.Visible)
@@ -203,8 +201,7 @@ Public Class PlancherTests
             Assert.True(F.DepAcceuilPlafond.Visible)
             p.BT_MOD_LIN.PerformClick()
             Assert.True(F.PageAcceuilLineique.Visible)
-            ' Sous Mono, fermer la page valide chacune de ses cases : leurs messages sont fermés.
-            Modales(Sub() Clic(p.PictureBox10))
+            Clic(p.PictureBox10)
             Assert.True(p.IsDisposed)
             Assert.True(F.DepAcceuilGenerale.Visible)
         Finally
