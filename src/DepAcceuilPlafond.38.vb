@@ -411,11 +411,12 @@ Partial Public Class DepAcceuilPlafond
 
     End Sub
     ''' <summary>
-    ''' Assigning Text here raises TextChanged again. The nested call finds no dot left to replace.
+    ''' Assigning Text here raises TextChanged again. The nested call finds no dot left to replace
+    ''' but the unit's, which is put back.
     ''' Each rewrite of Text also moves the caret, even while the user is still typing.
     ''' </summary>
     Private Sub TB_Rcomp_1_TextChanged(sender As Object, e As EventArgs) Handles TB_Rcomp_1.TextChanged
-        TB_Rcomp_1.Text = Replace(TB_Rcomp_1.Text, ".", ",")
+        TB_Rcomp_1.Text = Replace(Replace(TB_Rcomp_1.Text, ".", ","), "m²,K", "m².K")
     End Sub
 
     ''' <summary>
@@ -465,7 +466,7 @@ Partial Public Class DepAcceuilPlafond
 
     End Sub
     Private Sub TB_Rcomp_2_TextChanged(sender As Object, e As EventArgs) Handles TB_Rcomp_2.TextChanged
-        TB_Rcomp_2.Text = Replace(TB_Rcomp_2.Text, ".", ",")
+        TB_Rcomp_2.Text = Replace(Replace(TB_Rcomp_2.Text, ".", ","), "m²,K", "m².K")
     End Sub
 
     ''' <summary>
