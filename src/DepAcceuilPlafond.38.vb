@@ -416,7 +416,7 @@ Partial Public Class DepAcceuilPlafond
     ''' Each rewrite of Text also moves the caret, even while the user is still typing.
     ''' </summary>
     Private Sub TB_Rcomp_1_TextChanged(sender As Object, e As EventArgs) Handles TB_Rcomp_1.TextChanged
-        If TB_Rcomp_1.Text <> "" Then TB_Rcomp_1.Text = Replace(Replace(TB_Rcomp_1.Text, ".", ","), "m²,K", "m².K")
+        TB_Rcomp_1.Text = TB_Rcomp_1.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>
@@ -466,7 +466,7 @@ Partial Public Class DepAcceuilPlafond
 
     End Sub
     Private Sub TB_Rcomp_2_TextChanged(sender As Object, e As EventArgs) Handles TB_Rcomp_2.TextChanged
-        If TB_Rcomp_2.Text <> "" Then TB_Rcomp_2.Text = Replace(Replace(TB_Rcomp_2.Text, ".", ","), "m²,K", "m².K")
+        TB_Rcomp_2.Text = TB_Rcomp_2.Text.Replace(".", ",").Replace("m²,K/W", "m².K/W")
     End Sub
 
     ''' <summary>

@@ -5,18 +5,9 @@ Public Class PlafondTests
     ' Accueil → Form1 → Déperditions → Plafond.
     Private Function Ouvrir() As Global.PrireNo.DepAcceuilPlafond
         Demarrer()
-        ' Sous Mono, un Application.Exit (test Quitter) laisse sa demande de sortie à la prochaine
-        ' boucle modale, qui rendrait la main sans rien montrer : un dialogue vide la consomme.
-        Using vide As New Form With {.ShowInTaskbar = False}
-            AddHandler vide.Shown, Sub() vide.Close()
-            vide.ShowDialog()
-        End Using
-        ' Sous le lanceur de tests, l'exécutable n'est pas le point de départ : les bibliothèques
-        ' sont celles copiées à côté du programme.
-        Global.PrireNo.GlobalVar.bibpath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "\bibliothèque"
         ' Première installation : seules les listes par défaut (_ini).
         For Each fichier In {"Bibli_Parement", "Bibli_Dalle_Plafond", "Bibli_Iso_Plafond", "Bibli_Revet_Plafond"}
-            File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bibliothèque", fichier & ".xml"))
+            File.Delete(Global.PrireNo.GlobalVar.bibpath.Replace("\", "/") & "/" & fichier & ".xml")
         Next
         Clic(F.Accueil.PictureBox2)
         F.Form1.BT_Deperditions.PerformClick()
@@ -154,8 +145,7 @@ Public Class PlafondTests
         p.BT_MOD_PLANCH.PerformClick()
         p.BT_MOD_LIN.PerformClick()
         Assert.Equal({True, True, True}, {F.DepAcceuilMur.Visible, F.DepAcceuilPlancher.Visible, F.PageAcceuilLineique.Visible})
-        ' En quittant, sous Mono, chaque case vide dit encore sa valeur invalide.
-        Dialogue(Sub() Clic(p.PictureBox3))
+        Clic(p.PictureBox3)
         Assert.True(p.IsDisposed)
         Assert.True(F.DepAcceuilGenerale.Visible)
     End Sub
