@@ -58,7 +58,7 @@ Partial Class Dép_Plafond_Feuille_Calcul
         Me.Label1.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(116, 6)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(544, 22)
+        Me.Label1.Size = New System.Drawing.Size(650, 22)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Feuille de calcul"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -68,7 +68,7 @@ Partial Class Dép_Plafond_Feuille_Calcul
         Me.Label2.Font = New System.Drawing.Font("Calibri", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(116, 27)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(544, 29)
+        Me.Label2.Size = New System.Drawing.Size(650, 29)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "Calcul du coefficient de transmission surfacique d'un plafond"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -184,6 +184,8 @@ Partial Class Dép_Plafond_Feuille_Calcul
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
+        Me.DataGridView1.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.White
+        Me.DataGridView1.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.Black
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Composant, Me.Materiau, Me.Epaisseur, Me.Lambda, Me.Resistance})
         Me.DataGridView1.Location = New System.Drawing.Point(40, 160)
