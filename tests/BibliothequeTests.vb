@@ -6,22 +6,15 @@ Imports System.Xml.Serialization
 Public Class BibliothequeTests
     Implements IDisposable
 
-    ' Le dossier bibliothèque copié avec les tests, celui que Demarrer donne au programme.
-    Private ReadOnly Property Dossier As String
-        Get
-            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "bibliothèque")
-        End Get
-    End Property
-
     ' Les fichiers de l'utilisateur sont effacés : les autres tests relisent les listes _ini.
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each fichier In Directory.GetFiles(Dossier, "Bibli_*.xml").Where(Function(x) Not x.EndsWith("_ini.xml"))
+        For Each fichier In Directory.GetFiles(Bibliotheque, "Bibli_*.xml").Where(Function(x) Not x.EndsWith("_ini.xml"))
             File.Delete(fichier)
         Next
     End Sub
 
     Private Function Lire(ByVal nom As String) As List(Of Global.PrireNo.Matériau)
-        Using flux = File.OpenRead(Path.Combine(Dossier, nom & ".xml"))
+        Using flux = File.OpenRead(Path.Combine(Bibliotheque, nom & ".xml"))
             Return CType(New XmlSerializer(GetType(List(Of Global.PrireNo.Matériau))).Deserialize(flux), List(Of Global.PrireNo.Matériau))
         End Using
     End Function

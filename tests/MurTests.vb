@@ -5,7 +5,7 @@ Public Class MurTests
     ' Accueil → Form1 → Déperditions → Mur, sur les bibliothèques par défaut (_ini).
     Private Function Ouvrir() As Global.PrireNo.DepAcceuilMur
         For Each nom In {"Bibli_Iso_mur.xml", "Bibli_StrucPort.xml", "Bibli_Habillage.xml"}
-            File.Delete(Path.Combine(Path.GetDirectoryName(GetType(Global.PrireNo.DepAcceuilMur).Assembly.Location), "bibliothèque", nom))
+            File.Delete(Path.Combine(Bibliotheque, nom))
         Next
         Demarrer()
         Clic(F.Accueil.PictureBox2)

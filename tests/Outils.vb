@@ -40,8 +40,15 @@ Friend Module Outils
         File.WriteAllLines(InfoTxt, {"nom societe =Société Test", "acceptation contrat licence = " & If(licenceAcceptee, 1, 0)})
         F.Accueil = Nothing
         F.Accueil.Show()
-        Global.PrireNo.GlobalVar.bibpath = Path.GetDirectoryName(New Uri(GetType(Global.PrireNo.Accueil).Assembly.CodeBase).LocalPath) & "\bibliothèque"
+        Global.PrireNo.GlobalVar.bibpath = Path.GetDirectoryName(Bibliotheque) & "\bibliothèque"
     End Sub
+
+    ' Le dossier bibliothèque copié à côté de PrireNo.exe.
+    Public ReadOnly Property Bibliotheque As String
+        Get
+            Return Path.Combine(Path.GetDirectoryName(New Uri(GetType(Global.PrireNo.Accueil).Assembly.CodeBase).LocalPath), "bibliothèque")
+        End Get
+    End Property
 
     ' Nombre de pages imprimées par l'imprimante PDF (~/PDF), après attente d'une nouvelle.
     Public Function PagesImprimees(ByVal avant As Integer) As Integer

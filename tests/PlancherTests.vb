@@ -2,13 +2,6 @@ Imports System.Xml.Serialization
 
 Public Class PlancherTests
 
-    ' Bibliothèque des matériaux copiée avec PrireNo.exe (celle que Demarrer donne au programme).
-    Private ReadOnly Property Bibliotheque As String
-        Get
-            Return Path.Combine(Path.GetDirectoryName(New Uri(GetType(Global.PrireNo.Accueil).Assembly.CodeBase).LocalPath), "bibliothèque")
-        End Get
-    End Property
-
     ' Accueil → Form1 → Déperditions → Plancher.
     Private Function Ouvrir() As Global.PrireNo.DepAcceuilPlancher
         Demarrer()
