@@ -69,8 +69,8 @@ Public Class Dép_Plafond_Feuille_Calcul
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = PrintDocument1
 
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
         CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             PrintDocument1.Print()

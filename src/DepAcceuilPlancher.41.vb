@@ -442,11 +442,11 @@ Partial Public Class DepAcceuilPlancher
 
         PrintDialog1.Document = PrintDocument1
 
+        Call CaptureScreen()
         Dim result As DialogResult = PrintDialog1.ShowDialog()
 
-        ' The capture runs after the print dialog has closed, so the dialog is not part of the
-        ' copied screen. It also runs when printing is cancelled.
-        Call CaptureScreen()
+        ' The capture ran before the print dialog opened, so the dialog is not part of the
+        ' copied screen. It also ran when printing is cancelled.
         ' Landscape is set on the document's default page settings before Print, so the page
         ' is laid out landscape.
         PrintDocument1.DefaultPageSettings.Landscape = True

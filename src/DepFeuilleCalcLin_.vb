@@ -313,10 +313,10 @@ Public Class DepFeuilleCalcLiné
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = PrintDocument1
 
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
-        ' The capture runs after the print dialog has returned, even when the user cancels it.
-        ' Print below needs memoryImage to be filled before PrintPage runs.
         CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
+        ' The capture ran before the print dialog opened, even when the user cancels it.
+        ' Print below needs memoryImage to be filled before PrintPage runs.
         ' Orientation is set before Print so the page is laid out in landscape.
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then

@@ -67,11 +67,10 @@ Public Class Feuille_de_calcul___Déperdition_global
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = PrintDocument1
-        Dim dr As DialogResult = PrintDialog1.ShowDialog()
-        ' Capturing after ShowDialog returns means the modal dialog has closed before the window
-        ' is copied.
-        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
         CaptureScreen()
+        Dim dr As DialogResult = PrintDialog1.ShowDialog()
+        ' Capturing before ShowDialog means the modal dialog is not yet on screen when the window
+        ' is copied.
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (dr = System.Windows.Forms.DialogResult.OK) Then
             PrintDocument1.Print()

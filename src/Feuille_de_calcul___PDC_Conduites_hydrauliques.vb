@@ -56,8 +56,8 @@ Public Class Feuille_de_calcul___PDC_Conduites_hydrauliques
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = Me.PrintDocument1
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
         Call CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             PrintDocument1.Print()

@@ -59,10 +59,10 @@ Public Class Feuille_de_clacul___Conduites_aérauliques
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = Me.PrintDocument1
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
-        ' This capture runs even when the dialog is cancelled. PrintPage relies on it having run
-        ' before Print.
         Call CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
+        ' The capture above ran even when the dialog is cancelled. PrintPage relies on it having run
+        ' before Print.
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             PrintDocument1.Print()

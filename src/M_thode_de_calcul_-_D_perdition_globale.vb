@@ -43,12 +43,11 @@ Public Class Méthode_de_calcul___Déperdition_globale
 
         Me.PrintDialog1.Document = PrintDocument1
 
+        CaptureScreen()
         Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
         ' If the result is OK then print the document.
 
 
-        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
-        CaptureScreen()
         ' Set after the dialog closes, so every print from here is landscape.
         Me.PrintDocument1.DefaultPageSettings.Landscape = True
 

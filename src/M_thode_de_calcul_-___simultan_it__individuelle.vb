@@ -105,9 +105,9 @@ Public Class Feuille_de_calcul___Simultanéité_individuelle
         PrintDialog1.AllowSomePages = True
         PrintDialog1.ShowHelp = True
         PrintDialog1.Document = PrintDocument1
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
-        ' The capture must exist before Print, because PrintPage draws memoryImage.
         CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
+        ' The capture above must exist before Print, because PrintPage draws memoryImage.
         ' Landscape is needed for the 776-pixel-wide sheet to fit across the page.
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then

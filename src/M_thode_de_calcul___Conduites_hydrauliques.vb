@@ -23,9 +23,8 @@ Public Class Méthode_de_calcul___Conduites_hydrauliques
 
     Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         Me.PrintDialog1.Document = PrintDocument1
-        Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
-        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
         CaptureScreen()
+        Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
         Me.PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             Me.PrintDocument1.Print()

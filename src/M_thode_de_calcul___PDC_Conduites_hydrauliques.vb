@@ -28,8 +28,8 @@ Public Class Méthode_de_calcul___PDC_Conduites_hydrauliques
         Me.PrintDialog1.AllowSomePages = True
         Me.PrintDialog1.ShowHelp = True
         Me.PrintDialog1.Document = PrintDocument1
-        Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
         CaptureScreen()
+        Dim result As DialogResult = Me.PrintDialog1.ShowDialog()
         Me.PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             Me.PrintDocument1.Print()

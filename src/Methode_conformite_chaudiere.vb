@@ -35,9 +35,8 @@ Public Class Methode_conformite_chaudiere
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         PrintDialog1.Document = PrintDocument1
-        Dim result As DialogResult = PrintDialog1.ShowDialog()
-        Me.Refresh() ' la zone quittée par le dialogue est repeinte avant la copie
         CaptureScreen()
+        Dim result As DialogResult = PrintDialog1.ShowDialog()
         PrintDocument1.DefaultPageSettings.Landscape = True
         If (result = DialogResult.OK) Then
             PrintDocument1.Print()

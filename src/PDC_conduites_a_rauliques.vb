@@ -1394,11 +1394,11 @@ Public Class PDC_conduites_aérauliques
 
         Me.PrintDialog1.Document = Me.PrintDocument1
 
+        CaptureScreen()
         Dim dr As DialogResult = Me.PrintDialog1.ShowDialog()
 
-        ' The capture runs after the dialog closes, whatever the user chose, and always before
+        ' The capture ran before the dialog opened, whatever the user chose, and always before
         ' Print. PrintPage draws memoryImage and depends on it having been set here.
-        CaptureScreen()
         ' Landscape is set on DefaultPageSettings before Print is called, so the printed page
         ' already uses it.
         Me.PrintDocument1.DefaultPageSettings.Landscape = True
