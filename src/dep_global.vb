@@ -14,6 +14,11 @@ Public Class dep_global
         Else
             ligne.Cells("Dep").Value = Nothing
         End If
+        Totaliser()
+    End Sub
+
+    ' Total des déperditions, aussi refait quand des lignes sont supprimées.
+    Private Sub Totaliser() Handles DataGridView1.RowsRemoved
         Dim total As Double = 0
         For Each r As DataGridViewRow In DataGridView1.Rows
             If IsNumeric(r.Cells("Dep").Value) Then total = total + CDbl(r.Cells("Dep").Value)

@@ -36,6 +36,18 @@ Public Class DeperditionsTests
     End Sub
 
     <Fact>
+    Public Sub Tableau_global_refait_le_total_apres_une_ligne_supprimee()
+        Demarrer()
+        Dim g = F.dep_global
+        g.Show()
+        g.DataGridView1.Rows.Add("Mur 1", "0,5", "10", "2", "1", "19", "-7")
+        g.DataGridView1.Rows.Add("Plafond 1", "0,25", "20", "1", "0,8", "19", "-7")
+        Assert.Equal("364", g.TB_total.Text)
+        g.DataGridView1.Rows.RemoveAt(0)
+        Assert.Equal("104", g.TB_total.Text)
+    End Sub
+
+    <Fact>
     Public Sub Feuille_de_calcul_et_methode_s_affichent_et_s_impriment()
         Demarrer()
         Dim g = F.dep_global
@@ -59,7 +71,7 @@ Public Class DeperditionsTests
 
         g.Button2.PerformClick()
         Dim methode = F.Méthode_de_calcul___Déperdition_globale
-        Assert.True(methode.Visible And methode.ShapeContainer1.Visible)
+        Assert.True(methode.Visible)
         Assert.Equal(4, methode.ShapeContainer1.Shapes.Count)
         BibliothequeTests.Dialogues(Sub() Clic(methode.PictureBox5), "DialogForm", imprimer)
         Clic(methode.PictureBox6)

@@ -1,5 +1,5 @@
 ' Stand-in for the Visual Basic PowerPacks shapes, which can't be had here: only the members that the
-' forms' designers use. A ShapeContainer is a control behind the form's others that draws its lines.
+' forms' designers use. A ShapeContainer is a hidden control that draws its lines on its parent.
 Namespace Global.Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
@@ -24,13 +24,18 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
 
         Public ReadOnly Property Shapes As New ShapeCollection
 
+        ' Left hidden, so it covers none of the form's controls: its lines are drawn on the parent's
+        ' surface, behind those controls.
         Public Sub New()
-            SetStyle(System.Windows.Forms.ControlStyles.SupportsTransparentBackColor, True)
-            BackColor = System.Drawing.Color.Transparent
+            Visible = False
         End Sub
 
-        Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(ByVal e As System.EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf Parent_Paint
+        End Sub
+
+        Private Sub Parent_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
             For Each s As Shape In Shapes
                 s.Dessiner(e.Graphics)
             Next
