@@ -36,6 +36,7 @@ Public Class A_propos_du_logiciel
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
         ' The bitmap takes the outer window size and the pixel format of the form's Graphics.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
 
@@ -49,6 +50,8 @@ Public Class A_propos_du_logiciel
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     ''' <summary>
     ''' The image is drawn at the page origin at its own size and is not scaled to fit the page.
