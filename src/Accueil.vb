@@ -25,8 +25,6 @@ Public Class Accueil
 
 
     Private Sub Accueil_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
-        Dispose()
-        Close()
     End Sub
 
     Private Sub Accueil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
