@@ -24,6 +24,7 @@ Public Class Conduites_hydrauliques
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
         ' The bitmap takes its resolution from the form's Graphics.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc()
@@ -35,6 +36,8 @@ Public Class Conduites_hydrauliques
         ' Both device contexts must be released before either Graphics object is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr,
        ByVal nXDest As Integer, ByVal nYDest As Integer,
