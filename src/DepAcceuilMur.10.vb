@@ -47,9 +47,9 @@ Partial Public Class DepAcceuilMur
             ' label is converted to a number before the comparison, so i = 3 matches Case "3". A
             ' Visual Basic Select Case runs only the block that matches and never falls through.
             ' For that reason each case lists every button from Button_10 up to its own last one,
-            ' and case n shows Button_10 through Button_(9+n). Only counts 1 to 27 have a case.
-            ' With zero entries, or with 28 or more, no block runs and no button is made visible
-            ' here, not even the first 27.
+            ' and case n shows Button_10 through Button_(9+n). Only counts 1 to 27 have a case,
+            ' and the last case also takes any larger count, showing the first 27. With zero
+            ' entries, no block runs and no button is made visible here.
             Case "1"
                 ' Button_10 is shown for every count from 1 to 27. It is the only button every
                 ' case sets.
@@ -862,11 +862,11 @@ Partial Public Class DepAcceuilMur
                 Button_35.Text = Liste_StrucPort_Interm(25).Nom
 
 
-            ' This is the largest count handled: twenty-seven entries, with indices 0 to 26 on
-            ' Button_10 to Button_36. Handling 28 would need a new case that repeats these 27
+            ' This case handles twenty-seven entries or more, with indices 0 to 26 on
+            ' Button_10 to Button_36. Handling 28 fully would need a new case that repeats these 27
             ' pairs and adds index 27 on Button_37. That control would have to exist on the form.
-            ' Without such a case, a 28-entry list shows no buttons at all.
-            Case "27"
+            ' Without such a case, entries past the twenty-seventh get no button.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_StrucPort_Interm(0).Nom
                 Button_11.Visible = True
