@@ -328,10 +328,10 @@ Partial Public Class DepAcceuilMur
                 TB_ep_9.Text = Liste_Habillage_Interm(13).Epbase
                 TB_lambda_9.Text = Liste_Habillage_Interm(13).lambda
             End If
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Dispo becomes True here on every path through this handler, including when no category
         ' flag was set and nothing was written.
         Dispo = True
