@@ -66,7 +66,7 @@ Partial Public Class DepAcceuilMur
         If File.Exists(bibpath & "\Bibli_Iso_mur.xml") Then
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Iso_mur.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Iso_mur.xml")
             ' The file must hold a List(Of Matériau) in the layout XmlSerializer writes for that
             ' type, root and item element names included. This constructor overload reuses its
             ' generated serializer across calls, so building one per load does not add new
@@ -76,18 +76,18 @@ Partial Public Class DepAcceuilMur
             ' XML as InvalidOperationException, and in that case the property keeps its previous
             ' list.
             Liste_Iso_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         Else
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Iso_mur_ini.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Iso_mur_ini.xml")
             ' The _ini file is the fallback library, read only when the user file is absent. The
             ' same rules apply: missing file throws, bad XML throws, and the list is assigned only
             ' on success.
             Dim AMSerialiseur As XmlSerializer = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Iso_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         End If
 
@@ -101,18 +101,18 @@ Partial Public Class DepAcceuilMur
         If File.Exists(bibpath & "\Bibli_StrucPort.xml") Then
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_StrucPort.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_StrucPort.xml")
             Dim AMSerialiseur As XmlSerializer = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_StrucPort_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         Else
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_StrucPort_ini.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_StrucPort_ini.xml")
             Dim AMSerialiseur As XmlSerializer = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_StrucPort_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         End If
 
@@ -126,18 +126,18 @@ Partial Public Class DepAcceuilMur
         If File.Exists(bibpath & "\Bibli_Habillage.xml") Then
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Habillage.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Habillage.xml")
             Dim AMSerialiseur As XmlSerializer = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Habillage_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         Else
 
             'Dé-sérialisation de la base
-            Dim flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Habillage_ini.xml")
+            Using flux As System.IO.Stream = System.IO.File.OpenRead(bibpath & "\Bibli_Habillage_ini.xml")
             Dim AMSerialiseur As XmlSerializer = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Habillage_Interm = CType(AMSerialiseur.Deserialize(flux), List(Of Matériau))
-            flux.Close()
+            End Using
 
         End If
 
