@@ -17,21 +17,21 @@ Partial Public Class DepAcceuilPlancher
         ' read. Each call replaces the whole list rather than merging into it.
         If IO.File.Exists(GlobalVar.bibpath & "\Bibli_Chape.xml") Then
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Chape.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Chape.xml")
             ' The XML root must be what XmlSerializer writes for List(Of Matériau). A file written
             ' for another type makes Deserialize throw InvalidOperationException.
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Chape_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         Else
             Dim reader As Xml.Serialization.XmlSerializer
             ' The default file is opened without an existence check. If it is also absent,
             ' OpenRead throws FileNotFoundException and Liste_Chape_Interm keeps its previous
             ' value.
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Chape_ini.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Chape_ini.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Chape_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -41,16 +41,16 @@ Partial Public Class DepAcceuilPlancher
     Sub Deserialisation_Sol_Interm()
         If IO.File.Exists(GlobalVar.bibpath & "\Bibli_Sol.xml") Then
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Sol.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Sol.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Sol_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         Else
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Sol_ini.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Sol_ini.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Sol_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         End If
 
     End Sub
@@ -61,16 +61,16 @@ Partial Public Class DepAcceuilPlancher
     Sub Deserialisation_Dalle_Interm()
         If IO.File.Exists(GlobalVar.bibpath & "\Bibli_Dalle_Plancher.xml") Then
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Dalle_Plancher.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Dalle_Plancher.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Dalle_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         Else
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Dalle_Plancher_ini.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Dalle_Plancher_ini.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Dalle_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         End If
 
     End Sub
@@ -80,16 +80,16 @@ Partial Public Class DepAcceuilPlancher
     Sub Deserialisation_Iso_Interm()
         If IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_Plancher.xml") Then
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_Plancher.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_Plancher.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Iso_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         Else
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_Plancher_ini.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_Plancher_ini.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Iso_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -99,16 +99,16 @@ Partial Public Class DepAcceuilPlancher
     Sub Deserialisation_Revet_Interm()
         If IO.File.Exists(GlobalVar.bibpath & "\Bibli_Revet_Plancher.xml") Then
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Revet_Plancher.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Revet_Plancher.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Revet_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         Else
             Dim reader As Xml.Serialization.XmlSerializer
-            Dim file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Revet_Plancher_ini.xml")
+            Using file As System.IO.Stream = System.IO.File.OpenRead(GlobalVar.bibpath & "\Bibli_Revet_Plancher_ini.xml")
             reader = New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Liste_Revet_Interm = CType(reader.Deserialize(file), List(Of Matériau))
-            file.Close()
+            End Using
         End If
 
     End Sub
