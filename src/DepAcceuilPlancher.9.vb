@@ -29,9 +29,8 @@ Partial Class DepAcceuilPlancher
         ' Each Case is compared with a string literal while count is an Integer. Visual Basic
         ' converts the string to a number for this comparison, so Case "3" matches count = 3. That
         ' conversion depends on Option Strict being Off. With it On, these cases will not compile.
-        ' There is no Case Else. A count of 0, or anything above 27, matches nothing, so this
-        ' method makes no button visible at all. A list of 28 entries shows none of them, not the
-        ' first 27.
+        ' There is no Case Else. A count of 0 matches nothing, so this method makes no button
+        ' visible at all. A list of more than 27 entries shows only the first 27.
         Select Case count
             ' The cases are cumulative. Case "n" repeats every line of Case "n-1" and adds one
             ' more button. Changing how one entry is shown means changing every case from that
@@ -774,11 +773,10 @@ Partial Class DepAcceuilPlancher
                 Button_34.Text = Liste_Chape_Interm.Item(24).Nom
                 Button_35.Visible = True
                 Button_35.Text = Liste_Chape_Interm.Item(25).Nom
-            ' This is the highest count handled. It uses Button_36 for item 26. Supporting a 28th
-            ' entry would need a new Case "28" that repeats all these lines and adds Button_37
-            ' with item 27. Until then, any longer list falls through the Select without showing
-            ' anything.
-            Case "27"
+            ' This is the last case, and it also takes every count above 27. It uses Button_36 for
+            ' item 26. Showing a 28th entry would need a Button_37 with item 27. Until then, any
+            ' longer list shows only its first 27 entries.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Chape_Interm.Item(0).Nom
                 Button_11.Visible = True
