@@ -195,7 +195,7 @@ Public Class DepBibli_Plancher
 
         ' The up button is hidden on the first row, which keeps i - 1 at 0 or above in
         ' BT_UP_Click.
-        If LB_ListMatériau.SelectedIndex = 0 Then
+        If LB_ListMatériau.SelectedIndex <= 0 Then
             BT_UP.Visible = False
         Else
             BT_UP.Visible = True
@@ -519,7 +519,7 @@ Public Class DepBibli_Plancher
         ' the active list.
         If LB_ListMatériau.Items.Count = 1 Then
             MsgBox("Attention, vous devez avoir au moins un élément dans votre bibliothèque")
-        Else
+        ElseIf LB_ListMatériau.SelectedItem IsNot Nothing Then
             'Pour optimiser l'affichage, on garde en mémoire l'index de l'élement sélectionné
             Dim IndexAConserv, msg As Integer
             IndexAConserv = LB_ListMatériau.SelectedIndex
