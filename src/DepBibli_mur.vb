@@ -450,6 +450,7 @@ Public Class DepBibli_mur
         If LB_ListMatériau.Items.Count = 1 Then
             MsgBox("Attention, vous devez avoir au moins un élément dans votre bibliothèque")
         Else
+            If LB_ListMatériau.SelectedItem Is Nothing Then Exit Sub
             Dim index As Integer = LB_ListMatériau.SelectedIndex
             Dim reponse As Integer = MsgBox("Etes vous certain de vouloir supprimer ce matériau ?", MsgBoxStyle.YesNo, "Confirmation")
             ' 6 is the Yes result of the message box. index is reset and reused as the loop
