@@ -20,6 +20,7 @@ Public Class Méthode_de_calcul___Déperdition_globale
         ' Create a bitmap and a Graphics to save the current image of the form.
 
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
 
@@ -33,6 +34,8 @@ Public Class Méthode_de_calcul___Déperdition_globale
         ' Both device contexts must be released before either Graphics is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
