@@ -405,6 +405,7 @@ Partial Public Class DepAcceuilPlancher
 
         ' Create a memory image.
 
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
 
         ' Create a graphics object from the memory image.
@@ -431,6 +432,8 @@ Partial Public Class DepAcceuilPlancher
         ' Release the device context from the memory image.
 
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
 
     End Sub
 

@@ -295,6 +295,7 @@ Public Class DepFeuilleCalcLiné
         Dim s As Size = Me.Size
         ' The bitmap takes the outer window size, but BitBlt below copies only the client
         ' rectangle from its top-left corner, so only the client area of the form is filled in.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' While a device context is taken from a Graphics object, that Graphics cannot be drawn
@@ -306,6 +307,8 @@ Public Class DepFeuilleCalcLiné
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click

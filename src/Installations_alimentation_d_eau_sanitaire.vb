@@ -533,6 +533,7 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc()
@@ -540,6 +541,8 @@ Partial Public Class Installations_alimentation_d_eau_sanitaire
         BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, 13369376)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr,
        ByVal nXDest As Integer, ByVal nYDest As Integer,
