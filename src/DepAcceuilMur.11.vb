@@ -28,8 +28,9 @@ Partial Public Class DepAcceuilMur
         ' The labels are strings, but i is an Integer, and VB compares them as numbers, so Case
         ' "12" matches a count of 12. VB runs only the first matching case and never falls
         ' through. That is why each case repeats every assignment from Button_10 upward instead of
-        ' adding one button to the case before it. A count of 0 or above 27 matches no case, so
-        ' nothing in this block runs and no button is shown or labelled here.
+        ' adding one button to the case before it. A count of 0 matches no case, so nothing in
+        ' this block runs and no button is shown or labelled here. A count above 27 takes the last
+        ' case.
         Select Case i
             ' In case N, Button_10 through Button_(9 + N) are shown, and Item(0) through Item(N -
             ' 1) are read. Because i equals Count at this point, every index used in a case is
@@ -804,9 +805,9 @@ Partial Public Class DepAcceuilMur
                 Button_35.Text = Liste_Habillage_Interm.Item(25).Nom
 
             ' This is the largest list this function can show: 27 entries fill Button_10 to
-            ' Button_36. Showing one more entry would take a new Case "28" that repeats all 27
-            ' pairs below and adds one more pair for Item(27).
-            Case "27"
+            ' Button_36, and a longer list shows its first 27. Showing one more entry would take a
+            ' new Case "28" that repeats all 27 pairs below and adds one more pair for Item(27).
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Habillage_Interm.Item(0).Nom
                 Button_11.Visible = True

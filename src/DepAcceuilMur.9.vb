@@ -5,7 +5,7 @@ Partial Public Class DepAcceuilMur
     ''' Fills the fixed bank of buttons Button_10 to Button_36 with the Nom of each entry in
     ''' Liste_Iso_Interm, in list order. Entry k always goes on Button_(10 + k), so the first entry
     ''' is on Button_10. When the list holds 1 to 27 entries, exactly that many buttons are given a
-    ''' text and made visible. The Function has no As clause, so it returns Object, and because
+    ''' text and made visible; a longer list shows its first 27. The Function has no As clause, so it returns Object, and because
     ''' nothing assigns a result, callers always receive Nothing.
     ''' </summary>
     Function affListeIso()
@@ -25,9 +25,8 @@ Partial Public Class DepAcceuilMur
         effacerButtons_10()
         ' Visual Basic Select Case never falls through, so exactly one case runs. That is why
         ' every case restates all buttons from Button_10 upward instead of adding only its own. A
-        ' count of 0, or any count above 27, matches no case and leaves every button as the call
-        ' above left it. For example, a list of 28 entries shows no buttons at all, not the first
-        ' 27.
+        ' count of 0 matches no case and leaves every button as the call above left it. A count
+        ' above 27 takes the last case, so a list of 28 entries shows its first 27.
         Select Case NbResultat
             ' The case labels are strings, but the count is numeric, so each label is converted to
             ' a number for the comparison. "10" therefore matches a count of 10 and is not
@@ -771,10 +770,10 @@ Partial Public Class DepAcceuilMur
                 Button_34.Text = Liste_Iso_Interm(24).Nom
                 Button_35.Visible = True
                 Button_35.Text = Liste_Iso_Interm(25).Nom
-            ' This is the largest count handled. Showing more entries would take another button on
-            ' the form and a new case listing every pair from Button_10 upward. Without that new
-            ' case, a longer list falls through to no match and shows nothing.
-            Case "27"
+            ' This is the largest count handled, and it also takes any longer list. Showing more
+            ' entries would take another button on the form and a new case listing every pair from
+            ' Button_10 upward. Without that new case, a longer list shows its first 27 entries.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Iso_Interm(0).Nom
                 Button_11.Visible = True

@@ -37,8 +37,8 @@ Partial Public Class DepAcceuilPlafond
         Select Case intCpt
 
             ' The case labels are strings, while intCpt is an Integer. A match depends on Visual
-            ' Basic converting between them, so count 1 matches "1". A count with no label, 0 or
-            ' anything above 27, matches no case and none of the assignments below run. No case
+            ' Basic converting between them, so count 1 matches "1". A count of 0 matches no case and
+            ' none of the assignments below run; anything above 27 takes the last case. No case
             ' ever sets Visible back to False. Buttons left over from an earlier, longer list are
             ' hidden only by the clearing call made before the Select Case, so that call must stay
             ' ahead of it.
@@ -785,10 +785,10 @@ Partial Public Class DepAcceuilPlafond
                 Button_35.Visible = True
                 Button_35.Text = Liste_Dalle_Interm.Item(25).Nom
             ' This is the largest list handled. 27 tiles fill Button_10 to Button_36 from Item(0)
-            ' to Item(26). A list of 28 tiles or more matches no case, so none of its names are
-            ' put on a button. Showing a 28th tile would need a further button and a new case that
+            ' to Item(26). A list of 28 tiles or more also comes here, so its first 27 names are put
+            ' on a button. Showing a 28th tile would need a further button and a new case that
             ' repeats all 27 assignments below, plus one more.
-            Case "27"
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Dalle_Interm.Item(0).Nom
                 Button_11.Visible = True

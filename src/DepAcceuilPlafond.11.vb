@@ -30,8 +30,8 @@ Partial Public Class DepAcceuilPlafond
         ' Each Case label is a string literal compared with the Integer x. Visual Basic converts
         ' the literal to a number for the test, so Case "3" matches x = 3 just as Case 3 would.
         ' This needs Option Strict Off. There is no Case Else. With a count of 0, no button is
-        ' written here. With a count of 28 or more, no case matches either, so not even the first
-        ' 27 entries get a button.
+        ' written here. A count of 28 or more takes the last case, so the first 27 entries get a
+        ' button.
         Select Case x
             ' Each case repeats every assignment of the case before it and adds one more button,
             ' so case n sets exactly the first n buttons. Case "1" shows only Button_10, with the
@@ -777,8 +777,8 @@ Partial Public Class DepAcceuilPlafond
                 Button_35.Text = Liste_Iso_Interm(25).Nom
             ' This is the largest case. 27 entries fill Button_10 through Button_36 (10 + 26 =
             ' 36). Button_36 is the highest button written anywhere in this function, which is
-            ' what caps the list shown at 27 entries.
-            Case "27"
+            ' what caps the list shown at 27 entries. Longer lists come here too.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Iso_Interm(0).Nom
                 Button_11.Visible = True

@@ -29,8 +29,8 @@ Partial Class DepAcceuilPlafond
         effacerButtons_10()
 
         ' The quoted labels are compared as numbers against the Integer inc, so "10" matches ten.
-        ' There is no Case "0" and no Case Else. An empty list, or one with more than 27 entries,
-        ' changes no button here, and the screen stays as effacerButtons_10 left it.
+        ' There is no Case "0". An empty list changes no button here, and the screen stays as
+        ' effacerButtons_10 left it. A list of more than 27 entries takes the last case.
         Select Case inc
 
             ' One entry: only Button_10 is shown, captioned with Item(0). Button_11 to Button_36
@@ -1523,9 +1523,9 @@ Partial Class DepAcceuilPlafond
                 Button_35.Text = Liste_Revet_Interm.Item(25).Nom
 
             ' Twenty-seven entries, the largest count handled: every button from Button_10 to
-            ' Button_36 is shown. A 28th entry would need its own case and a Button_37, since a
-            ' count of 28 or more matches nothing here.
-            Case "27"
+            ' Button_36 is shown. A 28th entry would need its own case and a Button_37; until then a
+            ' count of 28 or more shows the first 27 here.
+            Case Is >= 27
 
                 Button_10.Visible = True
 

@@ -3,7 +3,7 @@ Partial Public Class DepAcceuilPlafond
 
     ''' <summary>
     ''' Shows one button per entry of Liste_Parement_Interm, with the entry at index k on
-    ''' Button_(10+k), for lists of 1 to 27 entries. It is declared without a return type, so it
+    ''' Button_(10+k), for up to 27 entries. It is declared without a return type, so it
     ''' returns Object, and the only value it ever returns is Nothing.
     ''' </summary>
     Function affListeParement()
@@ -21,8 +21,8 @@ Partial Public Class DepAcceuilPlafond
         effacerButtons_10()
         ' The labels are strings while i is an Integer. This compiles only with Option Strict off,
         ' and each label is then converted to a number, so "10" matches 10 by value and not by
-        ' text. There is no Case Else, so a count of 0 or of more than 27 matches nothing and no
-        ' button is shown. A list of 28 entries shows none of its names, not the first 27.
+        ' text. A count of 0 matches nothing and no button is shown. A count of more than 27 takes
+        ' the last case, so a list of 28 entries shows its first 27 names.
         Select Case i
             ' Each case n shows Button_10 through Button_(9+n) and fills them from indexes 0
             ' through n-1. Every case repeats the one before it and adds one more button, so a
@@ -762,8 +762,9 @@ Partial Public Class DepAcceuilPlafond
                 Button_35.Visible = True
                 Button_35.Text = Liste_Parement_Interm(25).Nom
             ' This is the largest count handled. 27 entries fill Button_10 through Button_36, and
-            ' index 26 lands on Button_36 because every button number is the index plus 10.
-            Case "27"
+            ' index 26 lands on Button_36 because every button number is the index plus 10. A longer
+            ' list also comes here and shows its first 27 entries.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Parement_Interm(0).Nom
                 Button_11.Visible = True

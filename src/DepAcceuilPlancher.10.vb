@@ -33,7 +33,7 @@ Partial Public Class DepAcceuilPlancher
 		' The count is an Integer, but the case labels are string literals. Visual Basic converts
 		' the label and compares the two as numbers, so "1" matches a count of 1. Only counts from
 		' 1 to 27 have a case. A count of 0 matches nothing and every button stays hidden. A count
-		' of 28 or more also matches nothing, so no button is shown at all, not even the first 27.
+		' of 28 or more takes the last case, so the first 27 are shown.
 		Select Case nbrDalle
 			' Each case repeats all the assignments of the case before it and adds one more
 			' button. Case n therefore sets Button_10 through Button_(9 + n) from indexes 0 to n -
@@ -1129,8 +1129,8 @@ Partial Public Class DepAcceuilPlancher
 				
 			' This is the largest count handled. The last button, Button_36, shows index 26.
 			' Supporting a 28th slab would need a Button_37 on the form and a new case repeating
-			' all 28 assignments.
-			Case "27"
+			' all 28 assignments. Until then a longer list shows its first 27 slabs here.
+			Case Is >= 27
 				Me.Button_10.Visible = True
 				Me.Button_10.Text = Me.Liste_Dalle_Interm(0).Nom
 				
@@ -1209,7 +1209,7 @@ Partial Public Class DepAcceuilPlancher
 				Me.Button_35.Visible = True
 				Me.Button_35.Text = Me.Liste_Dalle_Interm(25).Nom
 				
-				' Index 26 is the last position read. A count of 27 guarantees that indexes 0 to
+				' Index 26 is the last position read. A count of 27 or more guarantees that indexes 0 to
 				' 26 exist, so every read in this case stays inside the list.
 				Me.Button_36.Visible = True
 				Me.Button_36.Text = Me.Liste_Dalle_Interm(26).Nom

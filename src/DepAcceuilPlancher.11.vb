@@ -4,9 +4,9 @@ Partial Public Class DepAcceuilPlancher
     ''' <summary>
     ''' Shows one button per entry of Liste_Iso_Interm, labelled with that entry's Nom, for lists of
     ''' 1 to 27 entries. Entry k goes on Button_(10+k), so the buttons used always run from
-    ''' Button_10 up without gaps. For example, 4 entries fill Button_10 to Button_13. A list of any
-    ''' other length, empty or longer than 27, matches no case below and gets no button turned on
-    ''' here. Entries are never partly shown: 30 entries do not show the first 27.
+    ''' Button_10 up without gaps. For example, 4 entries fill Button_10 to Button_13. An empty list
+    ''' matches no case below and gets no button turned on here. A longer list shows its first 27:
+    ''' 30 entries show the first 27.
     ''' </summary>
     Public Function affListeIso()
         ' Ends up holding the number of entries in the list. It drives the choice of case below.
@@ -23,8 +23,8 @@ Partial Public Class DepAcceuilPlancher
         ' on screen with its old label unless it is cleared here first.
         effacerButtons_10()
         ' The case labels are written as strings but are matched against the integer count by
-        ' value. Case "3" is taken when compteur is 3. There is no Case Else: a count of 0 or
-        ' above 27 falls through every case and leaves the buttons as effacerButtons_10 left them.
+        ' value. Case "3" is taken when compteur is 3. A count of 0 falls through every case and
+        ' leaves the buttons as effacerButtons_10 left them; a count above 27 takes the last case.
         Select Case compteur
             ' One entry shows only Button_10, using index 0. Index 0 is the first entry, and each
             ' case reads indexes 0 to compteur - 1, which all exist when compteur equals the
@@ -793,8 +793,8 @@ Partial Public Class DepAcceuilPlancher
 
             ' This is the largest list shown: 27 entries fill Button_10 to Button_36 from indexes
             ' 0 to 26. A 28th entry needs its own case with one more button. Without one, a
-            ' 28-entry list shows no buttons at all, not 27.
-            Case "27"
+            ' 28-entry list shows its first 27 here.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Iso_Interm(0).Nom
                 Button_11.Visible = True

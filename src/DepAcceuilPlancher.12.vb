@@ -5,8 +5,8 @@ Partial Public Class DepAcceuilPlancher
     ''' <summary>
     ''' Shows one button per covering in Liste_Revet_Interm, in list order. Item k goes to
     ''' Button_(10+k), so a list of n coverings fills Button_10 to Button_(9+n). With 27 coverings
-    ''' that is Button_10 to Button_36. Only counts from 1 to 27 have a case. With 0 coverings, or
-    ''' 28 and more, no button is set here and the buttons keep whatever effacerButtons_10 left.
+    ''' that is Button_10 to Button_36, and 28 and more show the first 27. With 0 coverings no
+    ''' button is set here and the buttons keep whatever effacerButtons_10 left.
     ''' </summary>
     Function affListeRevet()
         ' Ends up equal to Liste_Revet_Interm.Count. The Select below relies on this value being
@@ -784,9 +784,8 @@ Partial Public Class DepAcceuilPlancher
                 Button_35.Visible = True
                 Button_35.Text = Liste_Revet_Interm.Item(25).Nom
             ' Last case. 27 coverings fill Button_10 to Button_36 with Item(0) to Item(26). A list
-            ' with a 28th item falls through the Select, so no covering name is written at all,
-            ' not even the first 27.
-            Case "27"
+            ' with a 28th item also comes here and shows its first 27 coverings.
+            Case Is >= 27
                 Button_10.Visible = True
                 Button_10.Text = Liste_Revet_Interm.Item(0).Nom
                 Button_11.Visible = True

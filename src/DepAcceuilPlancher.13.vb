@@ -4,8 +4,8 @@ Partial Public Class DepAcceuilPlancher
     ''' <summary>
     ''' Fills the option buttons from Liste_Sol_Interm. Element i of the list always goes on
     ''' Button_(10 + i), with its Nom as the caption, so the list order is the button order. Only
-    ''' counts from 1 to 27 show anything. An empty list, or one with more than 27 elements, matches
-    ''' no case and leaves every button as effacerButtons_10 set it.
+    ''' counts from 1 show anything, and more than 27 elements show the first 27. An empty list
+    ''' matches no case and leaves every button as effacerButtons_10 set it.
     ''' </summary>
     Public Function affListeSol()
         ' Inferred as Integer from the literal 0. This matters for the string Case labels below.
@@ -1173,10 +1173,10 @@ Partial Public Class DepAcceuilPlancher
                 Button_35.Text = Liste_Sol_Interm(25).Nom
 
             ' This is the largest count handled, filling all 27 buttons from Button_10 to
-            ' Button_36. For a count of 28 or more, no case matches and no button is shown at all,
-            ' not just the first 27. Showing more elements would need another button beyond
-            ' Button_36 on the form and another case that repeats all these lines plus one.
-            Case "27"
+            ' Button_36. A count of 28 or more also comes here and shows the first 27. Showing more
+            ' elements would need another button beyond Button_36 on the form and another case
+            ' that repeats all these lines plus one.
+            Case Is >= 27
 
 
                 Button_10.Visible = True
