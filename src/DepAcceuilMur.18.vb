@@ -184,13 +184,12 @@ Partial Public Class DepAcceuilMur
                 TB_lambda_9.Text = Liste_Habillage_Interm(14).lambda
             End If
 
-            ' Clears all three list flags, so a later pick click with no new list choice writes no
-            ' row.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
-
         End If
+        ' Clears all three list flags, so a later pick click with no new list choice writes no
+        ' row.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
 
         ' Set on every path through the handler, including when no list flag or no row flag was
         ' true and nothing was written.
@@ -363,12 +362,11 @@ Partial Public Class DepAcceuilMur
                 TB_lambda_9.Text = Liste_Habillage_Interm(15).lambda
             End If
 
-            ' Clears the three list flags, matching the reset in Button_24_Click.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
-
         End If
+        ' Clears the three list flags, matching the reset in Button_24_Click.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
 
         ' As in Button_24_Click, this is set whether or not a row was actually filled.
         Dispo = True

@@ -169,14 +169,11 @@ Partial Public Class DepAcceuilMur
                 TB_lambda_9.Text = CStr(Liste_Habillage_Interm(16).lambda)
 
             End If
-            ' These three assignments sit inside the cladding branch and run only when that branch
-            ' was taken. Once all three flags are False, a later catalogue click writes into no
-            ' row.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
-
         End If
+        ' Once all three flags are False, a later catalogue click writes into no row.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
 
 
         ' This runs on every path through the handler, including when no category or no row was
@@ -356,14 +353,11 @@ Partial Public Class DepAcceuilMur
 
             End If
 
-            ' These resets run only inside the cladding branch, just as in Button_26_Click. After
-            ' they run, the next catalogue click writes into no row until a category flag is set
-            ' again.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
-
         End If
+        ' The same resets as in Button_26_Click.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
 
 
         ' This runs on every path, so the menus become available again even when nothing was

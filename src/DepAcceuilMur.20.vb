@@ -223,10 +223,10 @@ Partial Public Class DepAcceuilMur
                 TB_lambda_9.Text = Liste_Habillage_Interm(18).lambda
             End If
 
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Reached on every path, so the screen is marked ready even when no family or row flag was
         ' set and nothing was written.
         Dispo = True
@@ -440,10 +440,10 @@ Partial Public Class DepAcceuilMur
                 TB_lambda_9.Text = Liste_Habillage_Interm(19).lambda
             End If
 
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' As in Button_28, set on every path, including clicks that fill nothing.
         Dispo = True
     End Sub

@@ -171,12 +171,10 @@ Partial Public Class DepAcceuilMur
                 TB_ep_9.Text = Liste_Habillage_Interm(20).Epbase
                 TB_lambda_9.Text = Liste_Habillage_Interm(20).lambda
             End If
-            ' These three resets sit inside the Habillage branch. They run only when that branch
-            ' is taken.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Set even when no row was filled, for example when every row flag is False.
         Dispo = True
 
@@ -346,11 +344,10 @@ Partial Public Class DepAcceuilMur
                 TB_ep_9.Text = Liste_Habillage_Interm(21).Epbase
                 TB_lambda_9.Text = Liste_Habillage_Interm(21).lambda
             End If
-            ' These resets run only inside the Habillage branch, as in Button_30.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Set on every click, whether or not a row was filled.
         Dispo = True
 

@@ -222,16 +222,14 @@ Partial Public Class DepAcceuilMur
                             End If
                         End If
                     End If
-                    ' Only the cladding branch clears the three catalogue flags. After an
-                    ' insulation or structure copy those flags stay set, so the next click on
-                    ' either button copies from the same catalogue again. After a cladding copy
-                    ' nothing is copied on later clicks until a catalogue is chosen again.
-                    IsoSelec = False
-                    StrucPortSelec = False
-                    HabillageSelec = False
                 End If
             End If
         End If
+        ' The three catalogue flags are cleared after every copy, so nothing is copied on later
+        ' clicks until a catalogue is chosen again.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Reached on every click that does not throw, including clicks that copied nothing because
         ' no catalogue or no row was selected. If the Item(22) lookup throws, this line is skipped
         ' and Dispo keeps its previous value. By then effacerButtons_10 has already run and
@@ -448,15 +446,13 @@ Partial Public Class DepAcceuilMur
                             End If
                         End If
                     End If
-                    ' As in Button_32_Click, only the cladding branch resets the three flags. An
-                    ' insulation or structure choice therefore lasts across clicks, while a
-                    ' cladding choice is used for one click only.
-                    IsoSelec = False
-                    StrucPortSelec = False
-                    HabillageSelec = False
                 End If
             End If
         End If
+        ' As in Button_32_Click, the three flags are reset after every copy.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Same rule as in Button_32_Click: set even when nothing was copied, and skipped if the
         ' Item(23) lookup throws after the buttons were already cleared.
         Dispo = True

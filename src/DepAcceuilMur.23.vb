@@ -178,12 +178,12 @@ Partial Public Class DepAcceuilMur
                 TB_ep_9.Text = CStr(Liste_Habillage_Interm(24).Epbase)
                 TB_lambda_9.Text = CStr(Liste_Habillage_Interm(24).lambda)
             End If
-            ' After a cladding pick, all three category flags are cleared. Until one of them is
-            ' set again, a further click on this or the index 25 button writes no row.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        ' All three category flags are cleared. Until one of them is set again, a further click on
+        ' this or the index 25 button writes no row.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Dispo is set True on every click, including one where no category or row flag was set
         ' and nothing was written.
         Dispo = True
@@ -339,12 +339,11 @@ Partial Public Class DepAcceuilMur
                 TB_ep_9.Text = CStr(Liste_Habillage_Interm(25).Epbase)
                 TB_lambda_9.Text = CStr(Liste_Habillage_Interm(25).lambda)
             End If
-            ' Same clearing as after the index 24 cladding pick; the insulation and structure
-            ' branches leave their flag set.
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
         End If
+        ' Same clearing as after the index 24 pick.
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
         ' Raised unconditionally, as in the index 24 handler.
         Dispo = True
     End Sub

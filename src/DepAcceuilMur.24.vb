@@ -194,11 +194,10 @@ Partial Public Class DepAcceuilMur
 
             End If
 
-            IsoSelec = False
-            StrucPortSelec = False
-            HabillageSelec = False
-
         End If
+        IsoSelec = False
+        StrucPortSelec = False
+        HabillageSelec = False
 
         ' Set on every click, even when no flag or row was selected and nothing was filled.
         Dispo = True
