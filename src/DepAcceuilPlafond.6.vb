@@ -18,21 +18,21 @@ Partial Public Class DepAcceuilPlafond
         ' The saved library wins whenever it exists, so the default file is only read while no
         ' saved copy is present.
         If IO.File.Exists(bibpath & "\" & "Bibli_Parement.xml") Then
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Parement.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Parement.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             ' The XML root must be a serialized List(Of Matériau); any other root or malformed
             ' content makes Deserialize throw.
             Liste_Parement_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         Else
             ' There is no further fallback: if the _ini file is absent too, File.OpenRead throws,
             ' and nothing in this method catches exceptions from opening or reading either file.
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Parement_ini.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Parement_ini.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Parement_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -40,17 +40,17 @@ Partial Public Class DepAcceuilPlafond
     ''' </summary>
     Sub Deserialisation_Dalle_Interm() ' création d'un sous programme
         If IO.File.Exists(bibpath & "\" & "Bibli_Dalle_Plafond.xml") Then
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Dalle_Plafond.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Dalle_Plafond.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Dalle_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         Else
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Dalle_Plafond_ini.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Dalle_Plafond_ini.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Dalle_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -58,17 +58,17 @@ Partial Public Class DepAcceuilPlafond
     ''' </summary>
     Sub Deserialisation_Iso_Interm() ' création d'un sous programme
         If IO.File.Exists(bibpath & "\" & "Bibli_Iso_Plafond.xml") Then
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Iso_Plafond.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Iso_Plafond.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Iso_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         Else
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Iso_Plafond_ini.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Iso_Plafond_ini.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Iso_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -76,17 +76,17 @@ Partial Public Class DepAcceuilPlafond
     ''' </summary>
     Sub Deserialisation_Revet_Interm() ' création d'un sous programme
         If IO.File.Exists(bibpath & "\" & "Bibli_Revet_Plafond.xml") Then
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Revet_Plafond.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Revet_Plafond.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Revet_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         Else
-            Dim myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Revet_Plafond_ini.xml")
+            Using myFileStream2 As Stream = File.OpenRead(bibpath & "\" & "Bibli_Revet_Plafond_ini.xml")
             Dim mySerializer2 As XmlSerializer
             mySerializer2 = New XmlSerializer(GetType(List(Of Matériau)))
             Liste_Revet_Interm = CType(mySerializer2.Deserialize(myFileStream2), List(Of Matériau))
-            myFileStream2.Close()
+            End Using
         End If
     End Sub
     ''' <summary>

@@ -208,10 +208,10 @@ Public Class DepBibli_Plafond
     ''' </summary>
     Private Sub Deserialisation_Parement()
         If IO.File.Exists(bibpath & "\Bibli_Parement.xml") Or IO.File.Exists(bibpath & "\Bibli_Parement_ini.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Parement.xml"), "\Bibli_Parement.xml", "\Bibli_Parement_ini.xml"))
+            Using Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Parement.xml"), "\Bibli_Parement.xml", "\Bibli_Parement_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Parement = CType(XSer.Deserialize(Flux), List(Of Matériau))
-            Flux.Close()
+            End Using
         End If
     End Sub
     ''' <summary>
@@ -237,10 +237,10 @@ Public Class DepBibli_Plafond
 
     Private Sub Deserialisation_dalle_plafond()
         If IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond_ini.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml"), "\Bibli_Dalle_Plafond.xml", "\Bibli_Dalle_Plafond_ini.xml"))
+            Using Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond.xml"), "\Bibli_Dalle_Plafond.xml", "\Bibli_Dalle_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Dalle_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-            Flux.Close()
+            End Using
         End If
     End Sub
 
@@ -263,10 +263,10 @@ Public Class DepBibli_Plafond
 
     Private Sub Deserialisation_iso_plafond()
         If IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Iso_Plafond_ini.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml"), "\Bibli_Iso_Plafond.xml", "\Bibli_Iso_Plafond_ini.xml"))
+            Using Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Iso_Plafond.xml"), "\Bibli_Iso_Plafond.xml", "\Bibli_Iso_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Iso_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-            Flux.Close()
+            End Using
         End If
     End Sub
 
@@ -289,10 +289,10 @@ Public Class DepBibli_Plafond
 
     Private Sub Deserialisation_revet_plafond()
         If IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml") Or IO.File.Exists(bibpath & "\Bibli_Revet_Plafond_ini.xml") Then
-            Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml"), "\Bibli_Revet_Plafond.xml", "\Bibli_Revet_Plafond_ini.xml"))
+            Using Flux As IO.Stream = IO.File.OpenRead(bibpath & If(IO.File.Exists(bibpath & "\Bibli_Revet_Plafond.xml"), "\Bibli_Revet_Plafond.xml", "\Bibli_Revet_Plafond_ini.xml"))
             Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
             Me._Liste_Revet_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-            Flux.Close()
+            End Using
         End If
     End Sub
 
@@ -758,40 +758,40 @@ Public Class DepBibli_Plafond
         If Parement = True Then
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", vbYesNo, "Confirmation") <> vbYes Then Exit Sub
             If IO.File.Exists(bibpath & "\Bibli_Parement_ini.xml") Then
-                Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Parement_ini.xml")
+                Using Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Parement_ini.xml")
                 Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
                 Me._Liste_Parement = CType(XSer.Deserialize(Flux), List(Of Matériau))
-                Flux.Close()
+                End Using
             End If
             UpdateListe_Parement()
 
         ElseIf dalle_plafond = True Then
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", vbYesNo, "Confirmation") <> vbYes Then Exit Sub
             If IO.File.Exists(bibpath & "\Bibli_Dalle_Plafond_ini.xml") Then
-                Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Dalle_Plafond_ini.xml")
+                Using Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Dalle_Plafond_ini.xml")
                 Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
                 Me._Liste_Dalle_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-                Flux.Close()
+                End Using
             End If
             UpdateListe_dalle_plafond()
 
         ElseIf iso_plafond = True Then
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", vbYesNo, "Confirmation") <> vbYes Then Exit Sub
             If IO.File.Exists(bibpath & "\Bibli_Iso_Plafond_ini.xml") Then
-                Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Iso_Plafond_ini.xml")
+                Using Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Iso_Plafond_ini.xml")
                 Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
                 Me._Liste_Iso_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-                Flux.Close()
+                End Using
             End If
             UpdateListe_iso_plafond()
 
         ElseIf revet_plafond = True Then
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", vbYesNo, "Confirmation") <> vbYes Then Exit Sub
             If IO.File.Exists(bibpath & "\Bibli_Revet_Plafond_ini.xml") Then
-                Dim Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Revet_Plafond_ini.xml")
+                Using Flux As IO.Stream = IO.File.OpenRead(bibpath & "\Bibli_Revet_Plafond_ini.xml")
                 Dim XSer As New Xml.Serialization.XmlSerializer(GetType(List(Of Matériau)))
                 Me._Liste_Revet_plafond = CType(XSer.Deserialize(Flux), List(Of Matériau))
-                Flux.Close()
+                End Using
             End If
             UpdateListe_revet_plafond()
         End If

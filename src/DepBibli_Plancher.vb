@@ -257,14 +257,13 @@ Public Class DepBibli_Plancher
         ' The user file is read if it exists, otherwise the default _ini file. With neither, the
         ' list keeps its current content, which at load is the empty list created in Load.
         If File.Exists(bibpath & "\Bibli_Sol.xml") Or File.Exists(bibpath & "\Bibli_Sol_ini.xml") Then
-            Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Sol.xml"), "\Bibli_Sol.xml", "\Bibli_Sol_ini.xml"))
+            Using StreamRead As Stream = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Sol.xml"), "\Bibli_Sol.xml", "\Bibli_Sol_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             ' Deserialize replaces the list object itself, so any reference taken to the previous
             ' list no longer follows the library.
             _Liste_sol = reader.Deserialize(StreamRead)
-            StreamRead.Close()
+            End Using
         End If
     End Sub
 
@@ -290,12 +289,11 @@ Public Class DepBibli_Plancher
 
     Private Sub Deserialisation_Chape()
         If File.Exists(bibpath & "\Bibli_Chape.xml") Or File.Exists(bibpath & "\Bibli_Chape_ini.xml") Then
-            Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Chape.xml"), "\Bibli_Chape.xml", "\Bibli_Chape_ini.xml"))
+            Using StreamRead As Stream = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Chape.xml"), "\Bibli_Chape.xml", "\Bibli_Chape_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_chape = reader.Deserialize(StreamRead)
-            StreamRead.Close()
+            End Using
         End If
     End Sub
 
@@ -319,12 +317,11 @@ Public Class DepBibli_Plancher
 
     Private Sub Deserialisation_dalle_plancher()
         If File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Dalle_Plancher_ini.xml") Then
-            Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml"), "\Bibli_Dalle_Plancher.xml", "\Bibli_Dalle_Plancher_ini.xml"))
+            Using StreamRead As Stream = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Dalle_Plancher.xml"), "\Bibli_Dalle_Plancher.xml", "\Bibli_Dalle_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_dalle_plancher = reader.Deserialize(StreamRead)
-            StreamRead.Close()
+            End Using
         End If
     End Sub
 
@@ -348,12 +345,11 @@ Public Class DepBibli_Plancher
 
     Private Sub Deserialisation_iso_plancher()
         If File.Exists(bibpath & "\Bibli_Iso_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Iso_Plancher_ini.xml") Then
-            Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Iso_Plancher.xml"), "\Bibli_Iso_Plancher.xml", "\Bibli_Iso_Plancher_ini.xml"))
+            Using StreamRead As Stream = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Iso_Plancher.xml"), "\Bibli_Iso_Plancher.xml", "\Bibli_Iso_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Iso_plancher = reader.Deserialize(StreamRead)
-            StreamRead.Close()
+            End Using
         End If
     End Sub
 
@@ -377,12 +373,11 @@ Public Class DepBibli_Plancher
 
     Private Sub Deserialisation_revet_plancher()
         If File.Exists(bibpath & "\Bibli_Revet_Plancher.xml") Or File.Exists(bibpath & "\Bibli_Revet_Plancher_ini.xml") Then
-            Dim StreamRead As Stream
             Dim reader As XmlSerializer
-            StreamRead = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Revet_Plancher.xml"), "\Bibli_Revet_Plancher.xml", "\Bibli_Revet_Plancher_ini.xml"))
+            Using StreamRead As Stream = File.OpenRead(bibpath & If(File.Exists(bibpath & "\Bibli_Revet_Plancher.xml"), "\Bibli_Revet_Plancher.xml", "\Bibli_Revet_Plancher_ini.xml"))
             reader = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_revet_plancher = reader.Deserialize(StreamRead)
-            StreamRead.Close()
+            End Using
         End If
     End Sub
 
@@ -996,12 +991,11 @@ Public Class DepBibli_Plancher
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
 
                 If File.Exists(bibpath & "\Bibli_Sol_ini.xml") Then
-                    Dim StreamRead As Stream
                     Dim reader As XmlSerializer
-                    StreamRead = File.OpenRead(bibpath & "\Bibli_Sol_ini.xml")
+                    Using StreamRead As Stream = File.OpenRead(bibpath & "\Bibli_Sol_ini.xml")
                     reader = New XmlSerializer(GetType(List(Of Matériau)))
                     _Liste_sol = reader.Deserialize(StreamRead)
-                    StreamRead.Close()
+                    End Using
                 End If
             End If
 
@@ -1012,12 +1006,11 @@ Public Class DepBibli_Plancher
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
 
                 If File.Exists(bibpath & "\Bibli_Chape_ini.xml") Then
-                    Dim StreamRead As Stream
                     Dim reader As XmlSerializer
-                    StreamRead = File.OpenRead(bibpath & "\Bibli_Chape_ini.xml")
+                    Using StreamRead As Stream = File.OpenRead(bibpath & "\Bibli_Chape_ini.xml")
                     reader = New XmlSerializer(GetType(List(Of Matériau)))
                     _Liste_chape = reader.Deserialize(StreamRead)
-                    StreamRead.Close()
+                    End Using
                 End If
             End If
 
@@ -1026,12 +1019,11 @@ Public Class DepBibli_Plancher
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
 
                 If File.Exists(bibpath & "\Bibli_Dalle_Plancher_ini.xml") Then
-                    Dim StreamRead As Stream
                     Dim reader As XmlSerializer
-                    StreamRead = File.OpenRead(bibpath & "\Bibli_Dalle_Plancher_ini.xml")
+                    Using StreamRead As Stream = File.OpenRead(bibpath & "\Bibli_Dalle_Plancher_ini.xml")
                     reader = New XmlSerializer(GetType(List(Of Matériau)))
                     _Liste_dalle_plancher = reader.Deserialize(StreamRead)
-                    StreamRead.Close()
+                    End Using
                 End If
             End If
 
@@ -1041,12 +1033,11 @@ Public Class DepBibli_Plancher
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
 
                 If File.Exists(bibpath & "\Bibli_Iso_Plancher_ini.xml") Then
-                    Dim StreamRead As Stream
                     Dim reader As XmlSerializer
-                    StreamRead = File.OpenRead(bibpath & "\Bibli_Iso_Plancher_ini.xml")
+                    Using StreamRead As Stream = File.OpenRead(bibpath & "\Bibli_Iso_Plancher_ini.xml")
                     reader = New XmlSerializer(GetType(List(Of Matériau)))
                     _Liste_Iso_plancher = reader.Deserialize(StreamRead)
-                    StreamRead.Close()
+                    End Using
                 End If
             End If
 
@@ -1055,12 +1046,11 @@ Public Class DepBibli_Plancher
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
 
                 If File.Exists(bibpath & "\Bibli_Revet_Plancher_ini.xml") Then
-                    Dim StreamRead As Stream
                     Dim reader As XmlSerializer
-                    StreamRead = File.OpenRead(bibpath & "\Bibli_Revet_Plancher_ini.xml")
+                    Using StreamRead As Stream = File.OpenRead(bibpath & "\Bibli_Revet_Plancher_ini.xml")
                     reader = New XmlSerializer(GetType(List(Of Matériau)))
                     _Liste_revet_plancher = reader.Deserialize(StreamRead)
-                    StreamRead.Close()
+                    End Using
                 End If
             End If
 

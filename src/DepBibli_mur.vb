@@ -295,10 +295,10 @@ Public Class DepBibli_mur
         'vérification de l'existence du fichier
         If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml"), "\Bibli_Iso_mur.xml", "\Bibli_Iso_mur_ini.xml"))
+            Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur.xml"), "\Bibli_Iso_mur.xml", "\Bibli_Iso_mur_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Iso_mur = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-            lecteur.Close()
+            End Using
         End If
     End Sub
 
@@ -323,10 +323,10 @@ Public Class DepBibli_mur
         'vérification de l'existence du fichier
         If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml"), "\Bibli_StrucPort.xml", "\Bibli_StrucPort_ini.xml"))
+            Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort.xml"), "\Bibli_StrucPort.xml", "\Bibli_StrucPort_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_StrucPort = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-            lecteur.Close()
+            End Using
         End If
     End Sub
 
@@ -348,10 +348,10 @@ Public Class DepBibli_mur
         'vérification de l'existence du fichier
         If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml") Or System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage_ini.xml") Then
             Dim serial As XmlSerializer
-            Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml"), "\Bibli_Habillage.xml", "\Bibli_Habillage_ini.xml"))
+            Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & If(File.Exists(GlobalVar.bibpath & "\Bibli_Habillage.xml"), "\Bibli_Habillage.xml", "\Bibli_Habillage_ini.xml"))
             serial = New XmlSerializer(GetType(List(Of Matériau)))
             _Liste_Habillage = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-            lecteur.Close()
+            End Using
         End If
     End Sub
 
@@ -755,10 +755,10 @@ Public Class DepBibli_mur
             If MsgBox("Attention, toute modification apportée à la liste initiale sera perdue", MsgBoxStyle.YesNo, "Confirmation") <> MsgBoxResult.Yes Then Exit Sub
             If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Iso_mur_ini.xml") Then
                 Dim serial As XmlSerializer
-                Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_mur_ini.xml")
+                Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Iso_mur_ini.xml")
                 serial = New XmlSerializer(GetType(List(Of Matériau)))
                 _Liste_Iso_mur = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-                lecteur.Close()
+                End Using
             End If
             ' Rebuilding clears the selection, so the labels on the right still show the previous
             ' material.
@@ -767,20 +767,20 @@ Public Class DepBibli_mur
             If MsgBox("Attention, toute modification apportée à la liste sera perdue", MsgBoxStyle.YesNo, "Confirmation") <> MsgBoxResult.Yes Then Exit Sub
             If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_StrucPort_ini.xml") Then
                 Dim serial As XmlSerializer
-                Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_StrucPort_ini.xml")
+                Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_StrucPort_ini.xml")
                 serial = New XmlSerializer(GetType(List(Of Matériau)))
                 _Liste_StrucPort = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-                lecteur.Close()
+                End Using
             End If
             UpdateListe_StrucPort()
         ElseIf Habillage Then
             If MsgBox("Attention, toute modification apportée à la liste sera perdue", MsgBoxStyle.YesNo, "Confirmation") <> MsgBoxResult.Yes Then Exit Sub
             If System.IO.File.Exists(GlobalVar.bibpath & "\Bibli_Habillage_ini.xml") Then
                 Dim serial As XmlSerializer
-                Dim lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Habillage_ini.xml")
+                Using lecteur As Stream = File.OpenRead(GlobalVar.bibpath & "\Bibli_Habillage_ini.xml")
                 serial = New XmlSerializer(GetType(List(Of Matériau)))
                 _Liste_Habillage = CType(serial.Deserialize(XmlReader.Create(lecteur)), List(Of Matériau))
-                lecteur.Close()
+                End Using
             End If
             UpdateListe_Habillage()
         End If
