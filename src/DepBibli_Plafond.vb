@@ -154,8 +154,9 @@ Public Class DepBibli_Plafond
     Private Sub LB_ListMatériau_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB_ListMatériau.SelectedIndexChanged
         affMatSelec()
 
-        ' Hiding BT_UP at index 0 is what keeps BT_UP_Click from reading index -1.
-        If LB_ListMatériau.SelectedIndex = 0 Then
+        ' Hiding BT_UP at index 0 is what keeps BT_UP_Click from reading index -1. With no
+        ' selection (-1) it is hidden too.
+        If LB_ListMatériau.SelectedIndex <= 0 Then
             BT_UP.Visible = False
         Else
             BT_UP.Visible = True
@@ -390,6 +391,7 @@ Public Class DepBibli_Plafond
             MsgBox("Attention, vous devez avoir au moins un élément dans votre bibliothèque")
             Exit Sub
         End If
+        If LB_ListMatériau.SelectedItem Is Nothing Then Exit Sub
 
         Dim Choix_suppression As Integer
         Dim index As Integer

@@ -142,7 +142,7 @@ Public Class DepBibli_mur
         'à chaque clic on ajuste les informations à droite et à gauche
         affMatSelec()
         'on rajoute une gestion des affichages des flèches servant à déplacer les matériaux dans la liste _________________________-
-        If LB_ListMatériau.SelectedIndex = 0 Then
+        If LB_ListMatériau.SelectedIndex <= 0 Then
             BT_UP.Visible = False
         Else
             BT_UP.Visible = True
