@@ -453,8 +453,8 @@ Partial Public Class DepAcceuilMur
             LB_lambda_1.BackColor = Color.LightCoral
             LB_lambdaunit_1.BackColor = Color.LightCoral
 
-        ElseIf TB_lambda_1.Text = "0" Then
-            ' Reached only for the exact text "0". "0,0" is numeric and ends in the white branch.
+        ElseIf CDbl(TB_lambda_1.Text) = 0 Then
+            ' Reached for any numeric zero, "0" or "0,0" alike.
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_1.BackColor = Color.LightCoral
             LB_lambda_1.BackColor = Color.LightCoral
@@ -515,7 +515,7 @@ Partial Public Class DepAcceuilMur
             LB_lambda_2.BackColor = Color.LightCoral
             LB_lambdaunit_2.BackColor = Color.LightCoral
 
-        ElseIf TB_lambda_2.Text = "0" Then
+        ElseIf CDbl(TB_lambda_2.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_2.BackColor = Color.LightCoral
             LB_lambda_2.BackColor = Color.LightCoral
@@ -572,7 +572,7 @@ Partial Public Class DepAcceuilMur
             LB_lambda_3.BackColor = Color.LightCoral
             LB_lambdaunit_3.BackColor = Color.LightCoral
 
-        ElseIf TB_lambda_3.Text = "0" Then
+        ElseIf CDbl(TB_lambda_3.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_3.BackColor = Color.LightCoral
             LB_lambda_3.BackColor = Color.LightCoral
@@ -629,7 +629,7 @@ Partial Public Class DepAcceuilMur
             LB_lambda_4.BackColor = Color.LightCoral
             LB_lambdaunit_4.BackColor = Color.LightCoral
 
-        ElseIf TB_lambda_4.Text = "0" Then
+        ElseIf CDbl(TB_lambda_4.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_4.BackColor = Color.LightCoral
             LB_lambda_4.BackColor = Color.LightCoral

@@ -441,7 +441,7 @@ Partial Public Class DepAcceuilPlafond
     End Sub
 
     ''' <summary>
-    ''' Only the literal "0" is refused after the numeric test passes.
+    ''' Same rules as row 1: a zero value is refused after the numeric test passes.
     ''' </summary>
     Private Sub TB_lambda_2_validated(sender As Object, e As EventArgs) Handles TB_lambda_2.Validated
 
@@ -453,7 +453,7 @@ Partial Public Class DepAcceuilPlafond
             TB_lambda_2.BackColor = Color.LightCoral
             LB_lambda_2.BackColor = Color.LightCoral
             LB_lambdaunit_2.BackColor = Color.LightCoral
-        ElseIf TB_lambda_2.Text = "0" Then
+        ElseIf CDbl(TB_lambda_2.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_2.BackColor = Color.LightCoral
             LB_lambda_2.BackColor = Color.LightCoral

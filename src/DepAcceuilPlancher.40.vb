@@ -439,7 +439,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' A conductivity has two failure paths: non-numeric text and a value of exactly "0". Both use
+    ''' A conductivity has two failure paths: non-numeric text and a value of zero. Both use
     ''' the same red marking, and each shows its own message.
     ''' </summary>
     Private Sub TB_lambda_1_validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_lambda_1.Validated
@@ -452,9 +452,8 @@ Partial Public Class DepAcceuilPlancher
             LB_lambda_1.BackColor = Color.LightCoral
             LB_lambdaunit_1.BackColor = Color.LightCoral
         Else
-            ' Only the literal text "0" is rejected as a zero conductivity. Text such as "0,0" or
-            ' "0,00" is numeric, is not equal to "0", and is painted white.
-            If TB_lambda_1.Text = "0" Then
+            ' Any numeric zero, such as "0" or "0,00", is rejected as a zero conductivity.
+            If CDbl(TB_lambda_1.Text) = 0 Then
                 ' The message box is modal, so the red marking below is applied only after the
                 ' user dismisses it.
                 MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")

@@ -24,7 +24,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_2.BackColor = Color.LightCoral
             LB_lambda_2.BackColor = Color.LightCoral
             LB_lambdaunit_2.BackColor = Color.LightCoral
-        ElseIf TB_lambda_2.Text = "0" Then
+        ElseIf CDbl(TB_lambda_2.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_2.BackColor = Color.LightCoral
             LB_lambda_2.BackColor = Color.LightCoral
@@ -73,7 +73,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_3.BackColor = Color.LightCoral
             LB_lambda_3.BackColor = Color.LightCoral
             LB_lambdaunit_3.BackColor = Color.LightCoral
-        ElseIf TB_lambda_3.Text = "0" Then
+        ElseIf CDbl(TB_lambda_3.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_3.BackColor = Color.LightCoral
             LB_lambda_3.BackColor = Color.LightCoral
@@ -109,7 +109,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_4_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_4.Validated
         effschéma()
@@ -119,7 +119,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_4.BackColor = Color.LightCoral
             LB_lambda_4.BackColor = Color.LightCoral
             LB_lambdaunit_4.BackColor = Color.LightCoral
-        ElseIf TB_lambda_4.Text = "0" Then
+        ElseIf CDbl(TB_lambda_4.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_4.BackColor = Color.LightCoral
             LB_lambda_4.BackColor = Color.LightCoral
@@ -155,7 +155,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_5_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_5.Validated
         effschéma()
@@ -165,7 +165,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_5.BackColor = Color.LightCoral
             LB_lambda_5.BackColor = Color.LightCoral
             LB_lambdaunit_5.BackColor = Color.LightCoral
-        ElseIf TB_lambda_5.Text = "0" Then
+        ElseIf CDbl(TB_lambda_5.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_5.BackColor = Color.LightCoral
             LB_lambda_5.BackColor = Color.LightCoral
@@ -201,7 +201,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_6_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_6.Validated
         effschéma()
@@ -211,7 +211,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_6.BackColor = Color.LightCoral
             LB_lambda_6.BackColor = Color.LightCoral
             LB_lambdaunit_6.BackColor = Color.LightCoral
-        ElseIf TB_lambda_6.Text = "0" Then
+        ElseIf CDbl(TB_lambda_6.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_6.BackColor = Color.LightCoral
             LB_lambda_6.BackColor = Color.LightCoral
@@ -247,7 +247,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_7_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_7.Validated
         effschéma()
@@ -257,7 +257,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_7.BackColor = Color.LightCoral
             LB_lambda_7.BackColor = Color.LightCoral
             LB_lambdaunit_7.BackColor = Color.LightCoral
-        ElseIf TB_lambda_7.Text = "0" Then
+        ElseIf CDbl(TB_lambda_7.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_7.BackColor = Color.LightCoral
             LB_lambda_7.BackColor = Color.LightCoral
@@ -293,7 +293,7 @@ Partial Public Class DepAcceuilPlancher
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_8_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_8.Validated
         effschéma()
@@ -303,7 +303,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_8.BackColor = Color.LightCoral
             LB_lambda_8.BackColor = Color.LightCoral
             LB_lambdaunit_8.BackColor = Color.LightCoral
-        ElseIf TB_lambda_8.Text = "0" Then
+        ElseIf CDbl(TB_lambda_8.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_8.BackColor = Color.LightCoral
             LB_lambda_8.BackColor = Color.LightCoral
@@ -322,7 +322,7 @@ Partial Public Class DepAcceuilPlancher
     End Sub
 
     ''' <summary>
-    ''' Same steps as row 2 conductivity, including the rejection of "0".
+    ''' Same steps as row 2 conductivity, including the rejection of a zero value.
     ''' </summary>
     Private Sub TB_lambda_9_validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TB_lambda_9.Validated
         effschéma()
@@ -332,7 +332,7 @@ Partial Public Class DepAcceuilPlancher
             TB_lambda_9.BackColor = Color.LightCoral
             LB_lambda_9.BackColor = Color.LightCoral
             LB_lambdaunit_9.BackColor = Color.LightCoral
-        ElseIf TB_lambda_9.Text = "0" Then
+        ElseIf CDbl(TB_lambda_9.Text) = 0 Then
             MsgBox("Vous ne pouvez pas renseigner une conductivité nulle")
             TB_lambda_9.BackColor = Color.LightCoral
             LB_lambda_9.BackColor = Color.LightCoral
