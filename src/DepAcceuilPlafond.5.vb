@@ -20,9 +20,9 @@ Partial Public Class DepAcceuilPlafond
             ' higher-numbered layers are not read, whatever they hold. This case checks layer 1
             ' only; fields 2 to 9 are ignored.
             Case "_ 1 composant _"
-                ' Thickness rule: only empty text fails. The text is not parsed, so "0", a
-                ' negative number or letters all pass this check.
-                If TB_ep_1.Text = "" Then
+                ' Thickness rule: empty or non-numeric text fails. "0" or a negative number pass
+                ' this check.
+                If Not IsNumeric(TB_ep_1.Text) Then
                     ' The text box and both of its labels are coloured together, so the whole row
                     ' shows which entry failed. This method only ever sets the red colour and
                     ' never restores the normal one. A field that passes on a later call keeps
@@ -35,10 +35,9 @@ Partial Public Class DepAcceuilPlafond
                     bonnefrappe = False
                 End If
 
-                ' Conductivity rule: empty text or the exact text "0" fails. The comparison is on
-                ' raw text, so "0,0", "0.0" or " 0" are not caught here. Or evaluates both sides,
-                ' which is harmless because both are plain string comparisons.
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                ' Conductivity rule: empty or non-numeric text, or any numeric zero such as "0,0",
+                ' fails. OrElse skips CDbl when the text is not numeric.
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
@@ -47,7 +46,7 @@ Partial Public Class DepAcceuilPlafond
 
             ' Layers 1 and 2; fields 3 to 9 are not read.
             Case "_ 2 composants _"
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -55,13 +54,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -69,7 +68,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
@@ -78,7 +77,7 @@ Partial Public Class DepAcceuilPlafond
 
             ' Layers 1 to 3; fields 4 to 9 are not read.
             Case "_ 3 composants _"
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -86,13 +85,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -100,13 +99,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -114,7 +113,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
@@ -123,7 +122,7 @@ Partial Public Class DepAcceuilPlafond
 
             ' Layers 1 to 4; fields 5 to 9 are not read.
             Case "_ 4 composants _"
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -131,13 +130,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -145,13 +144,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -159,13 +158,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -173,7 +172,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
@@ -183,7 +182,7 @@ Partial Public Class DepAcceuilPlafond
             ' Layers 1 to 5; fields 6 to 9 are not read.
             Case "_ 5 composants _"
 
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -191,13 +190,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -205,13 +204,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -219,13 +218,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -233,13 +232,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_5.Text = "" Then
+                If Not IsNumeric(TB_ep_5.Text) Then
                     TB_ep_5.BackColor = Color.LightCoral
                     LB_epunit_5.BackColor = Color.LightCoral
                     LB_ep_5.BackColor = Color.LightCoral
@@ -247,7 +246,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_5.Text = "" Or TB_lambda_5.Text = "0" Then
+                If Not IsNumeric(TB_lambda_5.Text) OrElse CDbl(TB_lambda_5.Text) = 0 Then
                     TB_lambda_5.BackColor = Color.LightCoral
                     LB_lambdaunit_5.BackColor = Color.LightCoral
                     LB_lambda_5.BackColor = Color.LightCoral
@@ -257,7 +256,7 @@ Partial Public Class DepAcceuilPlafond
             ' Layers 1 to 6; fields 7 to 9 are not read.
             Case "_ 6 composants _"
 
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -265,13 +264,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -279,13 +278,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -293,13 +292,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -307,13 +306,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_5.Text = "" Then
+                If Not IsNumeric(TB_ep_5.Text) Then
                     TB_ep_5.BackColor = Color.LightCoral
                     LB_epunit_5.BackColor = Color.LightCoral
                     LB_ep_5.BackColor = Color.LightCoral
@@ -321,13 +320,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_5.Text = "" Or TB_lambda_5.Text = "0" Then
+                If Not IsNumeric(TB_lambda_5.Text) OrElse CDbl(TB_lambda_5.Text) = 0 Then
                     TB_lambda_5.BackColor = Color.LightCoral
                     LB_lambdaunit_5.BackColor = Color.LightCoral
                     LB_lambda_5.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_6.Text = "" Then
+                If Not IsNumeric(TB_ep_6.Text) Then
                     TB_ep_6.BackColor = Color.LightCoral
                     LB_epunit_6.BackColor = Color.LightCoral
                     LB_ep_6.BackColor = Color.LightCoral
@@ -335,7 +334,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_6.Text = "" Or TB_lambda_6.Text = "0" Then
+                If Not IsNumeric(TB_lambda_6.Text) OrElse CDbl(TB_lambda_6.Text) = 0 Then
                     TB_lambda_6.BackColor = Color.LightCoral
                     LB_lambdaunit_6.BackColor = Color.LightCoral
                     LB_lambda_6.BackColor = Color.LightCoral
@@ -345,7 +344,7 @@ Partial Public Class DepAcceuilPlafond
             ' Layers 1 to 7; fields 8 and 9 are not read.
             Case "_ 7 composants _"
 
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -353,13 +352,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -367,13 +366,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -381,13 +380,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -395,13 +394,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_5.Text = "" Then
+                If Not IsNumeric(TB_ep_5.Text) Then
                     TB_ep_5.BackColor = Color.LightCoral
                     LB_epunit_5.BackColor = Color.LightCoral
                     LB_ep_5.BackColor = Color.LightCoral
@@ -409,13 +408,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_5.Text = "" Or TB_lambda_5.Text = "0" Then
+                If Not IsNumeric(TB_lambda_5.Text) OrElse CDbl(TB_lambda_5.Text) = 0 Then
                     TB_lambda_5.BackColor = Color.LightCoral
                     LB_lambdaunit_5.BackColor = Color.LightCoral
                     LB_lambda_5.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_6.Text = "" Then
+                If Not IsNumeric(TB_ep_6.Text) Then
                     TB_ep_6.BackColor = Color.LightCoral
                     LB_epunit_6.BackColor = Color.LightCoral
                     LB_ep_6.BackColor = Color.LightCoral
@@ -423,13 +422,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_6.Text = "" Or TB_lambda_6.Text = "0" Then
+                If Not IsNumeric(TB_lambda_6.Text) OrElse CDbl(TB_lambda_6.Text) = 0 Then
                     TB_lambda_6.BackColor = Color.LightCoral
                     LB_lambdaunit_6.BackColor = Color.LightCoral
                     LB_lambda_6.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_7.Text = "" Then
+                If Not IsNumeric(TB_ep_7.Text) Then
                     TB_ep_7.BackColor = Color.LightCoral
                     LB_epunit_7.BackColor = Color.LightCoral
                     LB_ep_7.BackColor = Color.LightCoral
@@ -437,7 +436,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_7.Text = "" Or TB_lambda_7.Text = "0" Then
+                If Not IsNumeric(TB_lambda_7.Text) OrElse CDbl(TB_lambda_7.Text) = 0 Then
                     TB_lambda_7.BackColor = Color.LightCoral
                     LB_lambdaunit_7.BackColor = Color.LightCoral
                     LB_lambda_7.BackColor = Color.LightCoral
@@ -446,7 +445,7 @@ Partial Public Class DepAcceuilPlafond
 
             ' Layers 1 to 8; field 9 is not read.
             Case "_ 8 composants _"
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -454,13 +453,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -468,13 +467,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -482,13 +481,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -496,13 +495,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_5.Text = "" Then
+                If Not IsNumeric(TB_ep_5.Text) Then
                     TB_ep_5.BackColor = Color.LightCoral
                     LB_epunit_5.BackColor = Color.LightCoral
                     LB_ep_5.BackColor = Color.LightCoral
@@ -510,13 +509,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_5.Text = "" Or TB_lambda_5.Text = "0" Then
+                If Not IsNumeric(TB_lambda_5.Text) OrElse CDbl(TB_lambda_5.Text) = 0 Then
                     TB_lambda_5.BackColor = Color.LightCoral
                     LB_lambdaunit_5.BackColor = Color.LightCoral
                     LB_lambda_5.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_6.Text = "" Then
+                If Not IsNumeric(TB_ep_6.Text) Then
                     TB_ep_6.BackColor = Color.LightCoral
                     LB_epunit_6.BackColor = Color.LightCoral
                     LB_ep_6.BackColor = Color.LightCoral
@@ -524,13 +523,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_6.Text = "" Or TB_lambda_6.Text = "0" Then
+                If Not IsNumeric(TB_lambda_6.Text) OrElse CDbl(TB_lambda_6.Text) = 0 Then
                     TB_lambda_6.BackColor = Color.LightCoral
                     LB_lambdaunit_6.BackColor = Color.LightCoral
                     LB_lambda_6.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_7.Text = "" Then
+                If Not IsNumeric(TB_ep_7.Text) Then
                     TB_ep_7.BackColor = Color.LightCoral
                     LB_epunit_7.BackColor = Color.LightCoral
                     LB_ep_7.BackColor = Color.LightCoral
@@ -538,13 +537,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_7.Text = "" Or TB_lambda_7.Text = "0" Then
+                If Not IsNumeric(TB_lambda_7.Text) OrElse CDbl(TB_lambda_7.Text) = 0 Then
                     TB_lambda_7.BackColor = Color.LightCoral
                     LB_lambdaunit_7.BackColor = Color.LightCoral
                     LB_lambda_7.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_8.Text = "" Then
+                If Not IsNumeric(TB_ep_8.Text) Then
                     TB_ep_8.BackColor = Color.LightCoral
                     LB_epunit_8.BackColor = Color.LightCoral
                     LB_ep_8.BackColor = Color.LightCoral
@@ -552,7 +551,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_8.Text = "" Or TB_lambda_8.Text = "0" Then
+                If Not IsNumeric(TB_lambda_8.Text) OrElse CDbl(TB_lambda_8.Text) = 0 Then
                     TB_lambda_8.BackColor = Color.LightCoral
                     LB_lambdaunit_8.BackColor = Color.LightCoral
                     LB_lambda_8.BackColor = Color.LightCoral
@@ -564,7 +563,7 @@ Partial Public Class DepAcceuilPlafond
             ' labels per field.
             Case "_ 9 composants _"
 
-                If TB_ep_1.Text = "" Then
+                If Not IsNumeric(TB_ep_1.Text) Then
                     TB_ep_1.BackColor = Color.LightCoral
                     LB_epunit_1.BackColor = Color.LightCoral
                     LB_ep_1.BackColor = Color.LightCoral
@@ -572,13 +571,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_1.Text = "" Or TB_lambda_1.Text = "0" Then
+                If Not IsNumeric(TB_lambda_1.Text) OrElse CDbl(TB_lambda_1.Text) = 0 Then
                     TB_lambda_1.BackColor = Color.LightCoral
                     LB_lambdaunit_1.BackColor = Color.LightCoral
                     LB_lambda_1.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_2.Text = "" Then
+                If Not IsNumeric(TB_ep_2.Text) Then
                     TB_ep_2.BackColor = Color.LightCoral
                     LB_epunit_2.BackColor = Color.LightCoral
                     LB_ep_2.BackColor = Color.LightCoral
@@ -586,13 +585,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_2.Text = "" Or TB_lambda_2.Text = "0" Then
+                If Not IsNumeric(TB_lambda_2.Text) OrElse CDbl(TB_lambda_2.Text) = 0 Then
                     TB_lambda_2.BackColor = Color.LightCoral
                     LB_lambdaunit_2.BackColor = Color.LightCoral
                     LB_lambda_2.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_3.Text = "" Then
+                If Not IsNumeric(TB_ep_3.Text) Then
                     TB_ep_3.BackColor = Color.LightCoral
                     LB_epunit_3.BackColor = Color.LightCoral
                     LB_ep_3.BackColor = Color.LightCoral
@@ -600,13 +599,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_3.Text = "" Or TB_lambda_3.Text = "0" Then
+                If Not IsNumeric(TB_lambda_3.Text) OrElse CDbl(TB_lambda_3.Text) = 0 Then
                     TB_lambda_3.BackColor = Color.LightCoral
                     LB_lambdaunit_3.BackColor = Color.LightCoral
                     LB_lambda_3.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_4.Text = "" Then
+                If Not IsNumeric(TB_ep_4.Text) Then
                     TB_ep_4.BackColor = Color.LightCoral
                     LB_epunit_4.BackColor = Color.LightCoral
                     LB_ep_4.BackColor = Color.LightCoral
@@ -614,13 +613,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_4.Text = "" Or TB_lambda_4.Text = "0" Then
+                If Not IsNumeric(TB_lambda_4.Text) OrElse CDbl(TB_lambda_4.Text) = 0 Then
                     TB_lambda_4.BackColor = Color.LightCoral
                     LB_lambdaunit_4.BackColor = Color.LightCoral
                     LB_lambda_4.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_5.Text = "" Then
+                If Not IsNumeric(TB_ep_5.Text) Then
                     TB_ep_5.BackColor = Color.LightCoral
                     LB_epunit_5.BackColor = Color.LightCoral
                     LB_ep_5.BackColor = Color.LightCoral
@@ -628,13 +627,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_5.Text = "" Or TB_lambda_5.Text = "0" Then
+                If Not IsNumeric(TB_lambda_5.Text) OrElse CDbl(TB_lambda_5.Text) = 0 Then
                     TB_lambda_5.BackColor = Color.LightCoral
                     LB_lambdaunit_5.BackColor = Color.LightCoral
                     LB_lambda_5.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_6.Text = "" Then
+                If Not IsNumeric(TB_ep_6.Text) Then
                     TB_ep_6.BackColor = Color.LightCoral
                     LB_epunit_6.BackColor = Color.LightCoral
                     LB_ep_6.BackColor = Color.LightCoral
@@ -642,13 +641,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_6.Text = "" Or TB_lambda_6.Text = "0" Then
+                If Not IsNumeric(TB_lambda_6.Text) OrElse CDbl(TB_lambda_6.Text) = 0 Then
                     TB_lambda_6.BackColor = Color.LightCoral
                     LB_lambdaunit_6.BackColor = Color.LightCoral
                     LB_lambda_6.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_7.Text = "" Then
+                If Not IsNumeric(TB_ep_7.Text) Then
                     TB_ep_7.BackColor = Color.LightCoral
                     LB_epunit_7.BackColor = Color.LightCoral
                     LB_ep_7.BackColor = Color.LightCoral
@@ -656,13 +655,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_7.Text = "" Or TB_lambda_7.Text = "0" Then
+                If Not IsNumeric(TB_lambda_7.Text) OrElse CDbl(TB_lambda_7.Text) = 0 Then
                     TB_lambda_7.BackColor = Color.LightCoral
                     LB_lambdaunit_7.BackColor = Color.LightCoral
                     LB_lambda_7.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_8.Text = "" Then
+                If Not IsNumeric(TB_ep_8.Text) Then
                     TB_ep_8.BackColor = Color.LightCoral
                     LB_epunit_8.BackColor = Color.LightCoral
                     LB_ep_8.BackColor = Color.LightCoral
@@ -670,13 +669,13 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_8.Text = "" Or TB_lambda_8.Text = "0" Then
+                If Not IsNumeric(TB_lambda_8.Text) OrElse CDbl(TB_lambda_8.Text) = 0 Then
                     TB_lambda_8.BackColor = Color.LightCoral
                     LB_lambdaunit_8.BackColor = Color.LightCoral
                     LB_lambda_8.BackColor = Color.LightCoral
                     bonnefrappe = False
                 End If
-                If TB_ep_9.Text = "" Then
+                If Not IsNumeric(TB_ep_9.Text) Then
                     TB_ep_9.BackColor = Color.LightCoral
                     LB_epunit_9.BackColor = Color.LightCoral
                     LB_ep_9.BackColor = Color.LightCoral
@@ -684,7 +683,7 @@ Partial Public Class DepAcceuilPlafond
                 End If
 
 
-                If TB_lambda_9.Text = "" Or TB_lambda_9.Text = "0" Then
+                If Not IsNumeric(TB_lambda_9.Text) OrElse CDbl(TB_lambda_9.Text) = 0 Then
                     TB_lambda_9.BackColor = Color.LightCoral
                     LB_lambdaunit_9.BackColor = Color.LightCoral
                     LB_lambda_9.BackColor = Color.LightCoral
