@@ -89,6 +89,8 @@ Public Class MurTests
         Assert.Equal("la valeur de l'épaisseur à la ligne 3 est invalide", Message(Sub() Evenement(mur.TB_ep_3, "OnValidated")))
         Assert.Equal(Drawing.Color.LightCoral, mur.TB_ep_3.BackColor)
         Assert.False(mur.PB_1.Visible)
+        ' Calculer la refuse avant toute conversion.
+        Assert.Equal("Attention, vous avez oublié de renseigner une valeur", Message(Sub() mur.Button_calculer.PerformClick()))
     End Sub
 
     <Fact>

@@ -82,6 +82,10 @@ Public Class PlafondTests
         p.TB_lambda_2.Text = "a"
         Assert.Equal("la valeur de la conductivité à la ligne 2 est invalide", Dialogue(Sub() Evenement(p.TB_lambda_2, "OnValidated")))
         Assert.Equal(Drawing.Color.LightCoral, p.TB_lambda_2.BackColor)
+        ' Une conductivité nulle écrite « 0,0 » est refusée comme « 0 », à la saisie et au calcul.
+        p.TB_lambda_2.Text = "0,0"
+        Assert.Equal("Vous ne pouvez pas renseigner une conductivité nulle", Dialogue(Sub() Evenement(p.TB_lambda_2, "OnValidated")))
+        Assert.Equal("Attention, vous avez oublié de renseigner une valeur", Dialogue(Sub() p.Button_calculer.PerformClick()))
         p.TB_lambda_2.Text = ""
         Assert.Equal("Attention, vous avez oublié de renseigner une valeur", Dialogue(Sub() p.Button_calculer.PerformClick()))
         Assert.False(p.PB_1.Visible)
