@@ -47,7 +47,7 @@ Public Class A_propos_du_logiciel
         ' The handles from GetHdc lock both Graphics objects, so nothing else may draw with them
         ' until the two ReleaseHdc calls below. Only the client area is copied, from its top-left
         ' corner.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         memoryGraphics.Dispose()

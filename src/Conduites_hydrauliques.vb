@@ -32,7 +32,7 @@ Public Class Conduites_hydrauliques
         ' Copies the client area from the window's device context into the bitmap's, starting at
         ' 0,0. The bitmap is sized to the whole form, so the part outside the client area stays
         ' blank.
-        BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         ' Both device contexts must be released before either Graphics object is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)

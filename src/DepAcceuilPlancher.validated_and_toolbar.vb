@@ -423,7 +423,7 @@ Partial Public Class DepAcceuilPlancher
         ' Bitblt from the form's graphics to the memory image's graphics.
 
         BitBlt(dc2, 0, 0, Me.ClientRectangle.Width,
-        Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
 
         ' Release the device context from the graphics object.
 

@@ -520,8 +520,8 @@ Public Class DepBibli_Plancher
             IndexAConserv = LB_ListMatériau.SelectedIndex
             'message de validation
             msg = MsgBox("Etes vous certain de vouloir supprimer ce matériau ?", MsgBoxStyle.YesNo, "Confirmation")
-            ' MsgBox returns 6 for Yes. Any other answer leaves the list unchanged.
-            If (msg = 6) Then
+            ' Any answer other than Yes leaves the list unchanged.
+            If (msg = MsgBoxResult.Yes) Then
                 'si valide, on efface Matériau dans liste portant le nom de l'element selectionné
                 IndexAConserv = 0
 

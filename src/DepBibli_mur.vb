@@ -453,9 +453,9 @@ Public Class DepBibli_mur
             If LB_ListMatériau.SelectedItem Is Nothing Then Exit Sub
             Dim index As Integer = LB_ListMatériau.SelectedIndex
             Dim reponse As Integer = MsgBox("Etes vous certain de vouloir supprimer ce matériau ?", MsgBoxStyle.YesNo, "Confirmation")
-            ' 6 is the Yes result of the message box. index is reset and reused as the loop
-            ' counter, so after the removal it holds the position of the removed material.
-            If reponse = 6 Then
+            ' index is reset and reused as the loop counter, so after the removal it holds the
+            ' position of the removed material.
+            If reponse = MsgBoxResult.Yes Then
                 index = 0
                 If Iso_mur Then
                     While index <> Liste_Iso_mur.Count

@@ -304,7 +304,7 @@ Public Class DepFeuilleCalcLiné
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
         ' The copy reads the window's pixels as they are on screen at this moment, not the
         ' controls' own drawing.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         memoryGraphics.Dispose()

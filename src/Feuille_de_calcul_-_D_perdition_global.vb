@@ -60,7 +60,7 @@ Public Class Feuille_de_calcul___Déperdition_global
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
         ' Only the client area is copied, into the bitmap's top-left corner, although the bitmap
         ' is sized to the whole window.
-        BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, ClientRectangle.Width, ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         memoryGraphics.Dispose()

@@ -30,7 +30,7 @@ Public Class Méthode_de_calcul___Déperdition_globale
 
         ' Copies only the client area, starting at its top-left, into the bitmap; the source
         ' handle must still be held when this runs.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         ' Both device contexts must be released before either Graphics is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)

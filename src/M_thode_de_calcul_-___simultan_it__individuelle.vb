@@ -95,9 +95,9 @@ Public Class Feuille_de_calcul___Simultanéité_individuelle
         ' Both device contexts must be released before either Graphics object is used again.
         Dim dc1 As IntPtr = myGraphics.GetHdc
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        ' 13369376 is SRCCOPY. Only the client area is copied, so the part of the window-sized
+        ' Only the client area is copied, so the part of the window-sized
         ' bitmap beyond it stays unpainted.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         memoryGraphics.Dispose()

@@ -1379,7 +1379,7 @@ Public Class PDC_conduites_aérauliques
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         ' Each HDC must be released before its Graphics is used again, because GDI+ calls on a
         ' Graphics fail while the HDC from GetHdc is held.
         myGraphics.ReleaseHdc(dc1)
