@@ -20,12 +20,11 @@ Partial Public Class DepAcceuilPlancher
         Dim R7 As Double = 0
         Dim R8 As Double = 0
         Dim R9 As Double = 0
-        Dim R_ext As Double
-        Dim R_int As Double = 0
+        Dim lambda_sol As Double
 
         Dim Rtot As Double = 0
 
-        R_ext = 0
+        lambda_sol = 0
 
 
         Dim chaine As String = CB_nombre_comp.Text
@@ -37,8 +36,8 @@ Partial Public Class DepAcceuilPlancher
         Select Case chaine
 
             ' With N layers chosen, layers 1 to N-1 get a resistance from thickness and
-            ' conductivity. For layer N only its conductivity box is read, into R_ext. Each later
-            ' case repeats the same block for one more layer.
+            ' conductivity. For layer N, the ground, only its conductivity box is read, into
+            ' lambda_sol. Each later case repeats the same block for one more layer.
             Case "_ 2 composants _"
                 ' Thickness is entered in centimetres, so dividing by 100 gives metres and R = e /
                 ' λ comes out in m².K/W. Example: 5 cm at λ = 1.2 W/m.K gives 5 / 120 = 0.0417.
@@ -65,7 +64,7 @@ Partial Public Class DepAcceuilPlancher
                     R1 = Format(R1, "#.##")
                     TB_Rcomp_1.Text = "R1 =  " & R1 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_2.Text)
+                lambda_sol = CDbl(TB_lambda_2.Text)
 
             Case "_ 3 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -84,7 +83,7 @@ Partial Public Class DepAcceuilPlancher
                     R2 = Format(R2, "#.##")
                     TB_Rcomp_2.Text = "R2 =  " & R2 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_3.Text)
+                lambda_sol = CDbl(TB_lambda_3.Text)
 
             Case "_ 4 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -111,7 +110,7 @@ Partial Public Class DepAcceuilPlancher
                     R3 = Format(R3, "#.##")
                     TB_Rcomp_3.Text = "R3 =  " & R3 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_4.Text)
+                lambda_sol = CDbl(TB_lambda_4.Text)
 
             Case "_ 5 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -146,7 +145,7 @@ Partial Public Class DepAcceuilPlancher
                     R4 = Format(R4, "#.##")
                     TB_Rcomp_4.Text = "R4 =  " & R4 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_5.Text)
+                lambda_sol = CDbl(TB_lambda_5.Text)
 
             Case "_ 6 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -189,7 +188,7 @@ Partial Public Class DepAcceuilPlancher
                     R5 = Format(R5, "#.##")
                     TB_Rcomp_5.Text = "R5 =  " & R5 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_6.Text)
+                lambda_sol = CDbl(TB_lambda_6.Text)
 
             Case "_ 7 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -240,7 +239,7 @@ Partial Public Class DepAcceuilPlancher
                     R6 = Format(R6, "#.##")
                     TB_Rcomp_6.Text = "R6 =  " & R6 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_7.Text)
+                lambda_sol = CDbl(TB_lambda_7.Text)
 
             Case "_ 8 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -299,7 +298,7 @@ Partial Public Class DepAcceuilPlancher
                     R7 = Format(R7, "#.##")
                     TB_Rcomp_7.Text = "R7 =  " & R7 & "  m².K/W"
                 End If
-                R_ext = CDbl(TB_lambda_8.Text)
+                lambda_sol = CDbl(TB_lambda_8.Text)
 
             Case "_ 9 composants _"
                 R1 = CDbl(TB_ep_1.Text) / (100 * CDbl(TB_lambda_1.Text))
@@ -367,7 +366,7 @@ Partial Public Class DepAcceuilPlancher
                     TB_Rcomp_8.Text = "R8 =  " & R8 & "  m².K/W"
                 End If
 
-                R_ext = CDbl(TB_lambda_9.Text)
+                lambda_sol = CDbl(TB_lambda_9.Text)
 
         End Select
 
