@@ -51,11 +51,11 @@ Public Class AjoutMat
             CB_typemat.DataSource = New String() {"isolant"}
             CB_typemat.Text = "isolant"
         ElseIf DepBibli_mur.StrucPort = True Then
-            _MatAModifier = DepBibli_mur._Liste_Iso_mur.Item(0)
+            _MatAModifier = DepBibli_mur._Liste_StrucPort.Item(0)
             CB_typemat.DataSource = New String() {"parpaing", "brique", "défaut"}
             CB_typemat.Text = "parpaing"
         ElseIf DepBibli_mur.Habillage = True Then
-            _MatAModifier = DepBibli_mur._Liste_Iso_mur.Item(0)
+            _MatAModifier = DepBibli_mur._Liste_Habillage.Item(0)
             CB_typemat.DataSource = New String() {"enduit", "enduit2", "plâtre", "bois", "défaut"}
             CB_typemat.Text = "enduit"
         End If
