@@ -1056,8 +1056,10 @@ Public Class DepBibli_Plancher
 
             UpdateListe_revet_plancher()
         End If
-        ' The rebuilt list has no selection: nothing to delete until a material is picked again.
+        ' The rebuilt list has no selection: nothing to delete or modify until a material is
+        ' picked again.
         BT_SUPPRM_MAT.Visible = False
+        BT_MAJ_MAT.Visible = False
     End Sub
 #End Region
 #End Region

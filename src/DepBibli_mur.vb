@@ -784,8 +784,10 @@ Public Class DepBibli_mur
             End If
             UpdateListe_Habillage()
         End If
-        ' The rebuilt list has no selection: nothing to delete until a material is picked again.
+        ' The rebuilt list has no selection: nothing to delete or modify until a material is
+        ' picked again.
         BT_SUPPRM_MAT.Visible = False
+        BT_MAJ_MAT.Visible = False
     End Sub
 
     Private Sub BT_UP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_UP.Click

@@ -139,10 +139,10 @@ Public Class BibliothequeTests
         b.BT_UP.PerformClick()
         Assert.Equal(ini, Noms(b.LB_ListMatériau))
         b.BT_DOWN.PerformClick()
-        ' Réinitialiser : la liste par défaut revient, sans sélection ni bouton de suppression.
+        ' Réinitialiser : la liste par défaut revient, sans sélection ni bouton de suppression ou de modification.
         Dialogues(Sub() b.BT_Réinitialiser.PerformClick(), "MessageBoxForm", Oui)
         Assert.Equal(ini, Noms(b.LB_ListMatériau))
-        Assert.False(b.BT_SUPPRM_MAT.Visible)
+        Assert.False(b.BT_SUPPRM_MAT.Visible OrElse b.BT_MAJ_MAT.Visible)
         b.LB_ListMatériau.SelectedIndex = 0
         Dialogues(Sub() b.BT_SUPPRM_MAT.PerformClick(), "MessageBoxForm", Oui)
         Assert.Equal(ini.Skip(1), Noms(b.LB_ListMatériau))
