@@ -70,11 +70,12 @@ Public Class Feuille_de_calcul___Simultanéité_individuelle
             PictureBox10.Visible = True
         End If
         ' A bathtub volume of exactly 150 shows the lower row. PictureBox10 labels both volume
-        ' rows.
-        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text <= 150) Then
+        ' rows. The volume is read only when a bathtub is counted, so an empty box does no harm
+        ' otherwise.
+        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 AndAlso Installations_alimentation_d_eau_sanitaire.TextBox33.Text <= 150) Then
             PictureBox11.Visible = True
         End If
-        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 And Installations_alimentation_d_eau_sanitaire.TextBox33.Text > 150) Then
+        If (Installations_alimentation_d_eau_sanitaire.ComboBox14.Text > 0 AndAlso Installations_alimentation_d_eau_sanitaire.TextBox33.Text > 150) Then
             PictureBox12.Visible = True
         End If
         Label20.Text = Accueil.TextBox1.Text

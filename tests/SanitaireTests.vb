@@ -135,5 +135,13 @@ Public Class SanitaireTests
         Clic(eau.PictureBox12)
         s = F.Feuille_de_calcul___Simultanéité_individuelle
         Assert.Equal({True, True, False}, {s.PictureBox10.Visible, s.PictureBox11.Visible, s.PictureBox12.Visible})
+        s.Close()
+        ' Sans baignoire, une capacité laissée vide n'empêche pas la feuille de s'ouvrir.
+        eau.TextBox33.Text = ""
+        Calculer(eau, "Tube cuivre", "ComboBox14", 0, "ComboBox1", 2)
+        Clic(eau.PictureBox12)
+        s = F.Feuille_de_calcul___Simultanéité_individuelle
+        Assert.Equal({False, False, False}, {s.PictureBox10.Visible, s.PictureBox11.Visible, s.PictureBox12.Visible})
+        Assert.Equal("Le " & Date.Today, s.Label84.Text)
     End Sub
 End Class
