@@ -15,6 +15,8 @@ Public Class Feuille_de_calcul___Déperdition_global
         Dim Label_Dep(10) As Label
         Dim y, x As Double
         nbscroll = dep_global.DataGridView1.RowCount
+        ' One label of each column per grid row, however many rows the grid holds.
+        ReDim Label_Scroll(nbscroll), Label_U(nbscroll), Label_S(nbscroll), Label_Ti(nbscroll), Label_Te(nbscroll), Label_b(nbscroll), Label_Dep(nbscroll)
         x = 70
         y = 70
         ' Each grid row becomes one column of labels: x starts at 70 and moves 40 right per row

@@ -68,6 +68,14 @@ Public Class DeperditionsTests
         BibliothequeTests.Dialogues(Sub() Clic(feuille.PictureBox5), "DialogForm", imprimer)
         Clic(feuille.PictureBox6)
         Assert.False(feuille.Visible)
+        ' Plus de dix lignes : une colonne de libellés pour chacune.
+        For i = 3 To 12
+            g.DataGridView1.Rows.Add("Mur " & i, 0.5, "10", "2", "1", "19", "-7")
+        Next
+        g.Button1.PerformClick()
+        feuille = F.Feuille_de_calcul___Déperdition_global
+        Assert.Equal(13, feuille.Controls.OfType(Of Label)().Where(Function(l) l.Left >= 70 And l.Top >= 100).GroupBy(Function(l) l.Left).Count())
+        Clic(feuille.PictureBox6)
 
         g.Button2.PerformClick()
         Dim methode = F.Méthode_de_calcul___Déperdition_globale
