@@ -884,10 +884,13 @@ Public Class PDC_conduites_aérauliques
             TextBox12.Text = 900
         End If
 
-        ' Circular mode never shows the second rectangle pair.
-        If RadioButton1.Checked Then
-            TextBox2.Visible = False
-        End If
+        ' The second rectangle pair is hidden on every click, so a pair left from an earlier
+        ' click does not stay on screen. Circular mode never shows it again.
+        TextBox2.Visible = False
+        TextBox3.Visible = False
+        Label13.Visible = False
+        Label14.Visible = False
+        PictureBox2.Visible = False
 
 
         ' The a'/b' boxes, Label13, Label14 and PictureBox2 are made visible only in the bands

@@ -141,6 +141,10 @@ Public Class AerauliquesTests
         Clic(p.PictureBox5)
         Assert.Equal({"400", "100", "200", "200"}, {p.TextBox10.Text, p.TextBox12.Text, p.TextBox2.Text, p.TextBox3.Text})
         Assert.True(p.TextBox2.Visible AndAlso p.TextBox3.Visible AndAlso p.Label13.Visible AndAlso p.Label14.Visible)
+        ' 200 m³/h : 11111 mm², une seule paire (200 × 100) ; a' × b' n'est plus montré.
+        F.Conduites_aérauliques.TextBox9.Text = "200"
+        Clic(p.PictureBox5)
+        Assert.False(p.TextBox2.Visible OrElse p.TextBox3.Visible OrElse p.Label13.Visible OrElse p.Label14.Visible OrElse p.PictureBox2.Visible)
         ' 30 m³/h à 2 m/s : la perte de la gaine rectangulaire, sous 0,005 Pa, ne fait plus d'erreur.
         F.Conduites_aérauliques.TextBox9.Text = "30"
         F.Conduites_aérauliques.TextBox8.Text = "2"
