@@ -902,27 +902,14 @@ Public Class PDC_conduites_aérauliques
         If RadioButton2.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
             PictureBox2.Visible = True
         End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
-            PictureBox2.Visible = False
-        End If
-
-        If RadioButton1.Checked Then
-            TextBox3.Visible = False
-        End If
 
 
         If RadioButton2.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
             TextBox3.Visible = True
         End If
 
-        If RadioButton1.Checked Then
-            Label13.Visible = False
-        End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
             Label13.Visible = True
-        End If
-        If RadioButton1.Checked Then
-            Label14.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 40000 And Vitesse_rectangulaire > 30000 Then
             Label14.Visible = True
@@ -933,9 +920,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 60000 And Vitesse_rectangulaire > 50000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 60000 And Vitesse_rectangulaire > 50000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 60000 And Vitesse_rectangulaire > 50000 Then
             TextBox3.Visible = True
@@ -952,9 +936,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 80000 And Vitesse_rectangulaire > 70000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 80000 And Vitesse_rectangulaire > 70000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 80000 And Vitesse_rectangulaire > 70000 Then
             TextBox3.Visible = True
@@ -971,9 +952,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 90000 And Vitesse_rectangulaire > 80000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 90000 And Vitesse_rectangulaire > 80000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 90000 And Vitesse_rectangulaire > 80000 Then
             TextBox3.Visible = True
@@ -990,9 +968,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 120000 And Vitesse_rectangulaire > 100000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 120000 And Vitesse_rectangulaire > 100000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 120000 And Vitesse_rectangulaire > 100000 Then
             TextBox3.Visible = True
@@ -1009,9 +984,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 160000 And Vitesse_rectangulaire > 150000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 160000 And Vitesse_rectangulaire > 150000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 160000 And Vitesse_rectangulaire > 150000 Then
             TextBox3.Visible = True
@@ -1028,9 +1000,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 180000 And Vitesse_rectangulaire > 160000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 180000 And Vitesse_rectangulaire > 160000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 180000 And Vitesse_rectangulaire > 160000 Then
             TextBox3.Visible = True
@@ -1047,9 +1016,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 240000 And Vitesse_rectangulaire > 210000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 240000 And Vitesse_rectangulaire > 210000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 240000 And Vitesse_rectangulaire > 210000 Then
             TextBox3.Visible = True
@@ -1066,9 +1032,6 @@ Public Class PDC_conduites_aérauliques
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 360000 And Vitesse_rectangulaire > 350000 Then
             PictureBox2.Visible = True
-        End If
-        If RadioButton1.Checked And Vitesse_rectangulaire <= 360000 And Vitesse_rectangulaire > 350000 Then
-            PictureBox2.Visible = False
         End If
         If RadioButton2.Checked And Vitesse_rectangulaire <= 360000 And Vitesse_rectangulaire > 350000 Then
             TextBox3.Visible = True
