@@ -6,13 +6,13 @@ Public Class Feuille_de_calcul___Déperdition_global
     ''' </summary>
     Private Sub Feuille_de_calcul___Déperdition_global_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim nbscroll As Integer
-        Dim Label_Scroll(10) As Label
-        Dim Label_U(10) As Label
-        Dim Label_S(10) As Label
-        Dim Label_Ti(10) As Label
-        Dim Label_Te(10) As Label
-        Dim Label_b(10) As Label
-        Dim Label_Dep(10) As Label
+        Dim Label_Scroll() As Label
+        Dim Label_U() As Label
+        Dim Label_S() As Label
+        Dim Label_Ti() As Label
+        Dim Label_Te() As Label
+        Dim Label_b() As Label
+        Dim Label_Dep() As Label
         Dim y, x As Double
         nbscroll = dep_global.DataGridView1.RowCount
         ' One label of each column per grid row, however many rows the grid holds.
